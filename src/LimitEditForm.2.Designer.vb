@@ -1,0 +1,54 @@
+Partial Class LimitEditForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents AmpRange13TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AmpRange12TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AmpRange11TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AmpRange10TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AmpRange9TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AmpRange8TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AmpRange7TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AmpRange6TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AmpRange5TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AmpRange4TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AmpRange3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AmpRange2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AmpRange1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents OKButton As System.Windows.Forms.Button
+    Friend WithEvents CancelButton As System.Windows.Forms.Button
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Del1Button As System.Windows.Forms.Button
+    Friend WithEvents Del3Button As System.Windows.Forms.Button
+    Friend WithEvents Del5Button As System.Windows.Forms.Button
+End Class

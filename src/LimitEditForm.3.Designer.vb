@@ -1,0 +1,51 @@
+Partial Class LimitEditForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Del7Button As System.Windows.Forms.Button
+    Friend WithEvents Del9Button As System.Windows.Forms.Button
+    Friend WithEvents Del19Button As System.Windows.Forms.Button
+    Friend WithEvents Del17Button As System.Windows.Forms.Button
+    Friend WithEvents Del15Button As System.Windows.Forms.Button
+    Friend WithEvents Del13Button As System.Windows.Forms.Button
+    Friend WithEvents Del11Button As System.Windows.Forms.Button
+    Friend WithEvents Del29Button As System.Windows.Forms.Button
+    Friend WithEvents Del27Button As System.Windows.Forms.Button
+    Friend WithEvents Del25Button As System.Windows.Forms.Button
+    Friend WithEvents Del23Button As System.Windows.Forms.Button
+    Friend WithEvents Del21Button As System.Windows.Forms.Button
+    Friend WithEvents Del30Button As System.Windows.Forms.Button
+    Friend WithEvents Del28Button As System.Windows.Forms.Button
+    Friend WithEvents Del26Button As System.Windows.Forms.Button
+    Friend WithEvents Del24Button As System.Windows.Forms.Button
+    Friend WithEvents Del22Button As System.Windows.Forms.Button
+    Friend WithEvents Del20Button As System.Windows.Forms.Button
+    Friend WithEvents Del18Button As System.Windows.Forms.Button
+    Friend WithEvents Del16Button As System.Windows.Forms.Button
+    Friend WithEvents Del14Button As System.Windows.Forms.Button
+    Friend WithEvents Del12Button As System.Windows.Forms.Button
+    Friend WithEvents Del10Button As System.Windows.Forms.Button
+    Friend WithEvents Del8Button As System.Windows.Forms.Button
+    Friend WithEvents Del6Button As System.Windows.Forms.Button
+    Friend WithEvents Del4Button As System.Windows.Forms.Button
+    Friend WithEvents Del2Button As System.Windows.Forms.Button
+    Friend WithEvents Del32Button As System.Windows.Forms.Button
+    Friend WithEvents Del31Button As System.Windows.Forms.Button
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents AmpRange32TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AmpRange31TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents FreqRange32TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents FreqRange31TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Del34Button As System.Windows.Forms.Button
+    Friend WithEvents Del33Button As System.Windows.Forms.Button
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents AmpRange34TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AmpRange33TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents FreqRange34TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents FreqRange33TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Del36Button As System.Windows.Forms.Button
+    Friend WithEvents Del35Button As System.Windows.Forms.Button
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,52 @@
+Partial Class ReadTraceForm
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents AdditionalComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents FailMaskComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents FailMaskLabel As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxMarginAdd As System.Windows.Forms.CheckBox
+    Friend WithEvents MarginAddNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents WaringMaskComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents WaringMaskLabel As System.Windows.Forms.Label
+    Friend WithEvents MainLabelLine As System.Windows.Forms.Label
+    Friend WithEvents MainMarLabelLine As System.Windows.Forms.Label
+    Friend WithEvents AdditionalLabelLine As System.Windows.Forms.Label
+    Friend WithEvents AdditionalMarLabelLine As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents VBWComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Rel2Label As System.Windows.Forms.Label
+    Friend WithEvents Rel3Label As System.Windows.Forms.Label
+    Friend WithEvents Rel4Label As System.Windows.Forms.Label
+    Friend WithEvents Rel5Label As System.Windows.Forms.Label
+    Friend WithEvents Rel6Label As System.Windows.Forms.Label
+    Friend WithEvents Rel1Label As System.Windows.Forms.Label
+    Friend WithEvents Rel7Label As System.Windows.Forms.Label
+    Friend WithEvents Rel8Label As System.Windows.Forms.Label
+    Friend WithEvents Rel9Label As System.Windows.Forms.Label
+    Friend WithEvents Rel10Label As System.Windows.Forms.Label
+    Friend WithEvents Rel11Label As System.Windows.Forms.Label
+    Friend WithEvents WebToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents RTFFileRichTextBox As System.Windows.Forms.RichTextBox
+    Friend WithEvents SaveFileDialog2 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents ViewTraceSaveToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PictureToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripDropDownButton1 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ViewTrace1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewTrace2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewTrace3ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewTrace4ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewTrace5ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewTrace6ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewTrace7ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewTrace8ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewTrace9ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewTrace10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripDropDownButton2 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents Trace1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Trace2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Trace3ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Trace4ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Trace5ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

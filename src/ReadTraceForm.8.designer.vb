@@ -1,0 +1,55 @@
+Partial Class ReadTraceForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Peak10PictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents Peak11PictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents Peak12PictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents Peak13PictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents Peak14PictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents Peak15PictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents Peak16PictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents Peak18PictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents Peak19PictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents Peak20PictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents Peak1PictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents ProbeFactorGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents ProbeFactorDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents ProbeFactorTableGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents SaveProbeFactorButton As System.Windows.Forms.Button
+    Friend WithEvents OpenProbeFactorButton As System.Windows.Forms.Button
+    Friend WithEvents OpenProbeFactorFileDialog As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents SaveFileDialogProbeFactor As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ProbeFactorToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CableLossToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CableLossGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents SaveCableLossButton As System.Windows.Forms.Button
+    Friend WithEvents OpenCableLossButton As System.Windows.Forms.Button
+    Friend WithEvents CableLossTableGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents CableLossDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents PreampFactorGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents SavePreampFactorButton As System.Windows.Forms.Button
+    Friend WithEvents OpenPreampFactorButton As System.Windows.Forms.Button
+    Friend WithEvents PreampFactorTableGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents PreampFactorDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents OpenPreampFactorFileDialog As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents SaveCableLossFileDialog As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents OpenCableLossFileDialog As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents SavePreampFactorFileDialog As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents PreampFactorToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents IntervalX1PictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents IntervalX2PictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents IntervalPinkPictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents EditPeakSearchGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents OpenIntervalCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents AddPeakButton As System.Windows.Forms.Button
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents DataLabel As System.Windows.Forms.Label
+    Friend WithEvents EMIFolderTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents OpenFolderButton As System.Windows.Forms.Button
+    Friend WithEvents AddLimitButton As System.Windows.Forms.Button
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents ModeNameDescriptionLabel As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+End Class

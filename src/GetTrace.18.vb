@@ -8,6 +8,7 @@ Partial Public Class GetTrace
     Inherits System.Windows.Forms.Form
 
     Const MAIN_SHIFT_X As Integer = 10 'for SplitContainer1.SplitterDistance change to increase x
+    Const MAIN_SHIFT_Y As Integer = 10
 
     ''' <summary>
     ''' Returns True only when a trace crosses the limit, and only then saves a screenshot and sends

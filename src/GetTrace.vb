@@ -46,6 +46,12 @@ Partial Public Class GetTrace
 
     Dim TimerRun As Boolean = False
 
+    ' Power unit of the traces in TraDataValue, as a record file names it.
+    Dim UnitString As String
+    ' Captures a recording takes, and the captures taken so far.
+    Dim LengthOfTime As Integer
+    Dim LengthOfTimeCount As Integer
+
     Public Sub New()
         InitializeComponent()
     End Sub

@@ -2,6 +2,9 @@ Imports System.Net.Sockets
 Imports System.Text
 Imports System.Threading
 
+Public Delegate Sub Image930UpdateDelegate(ByVal image As Bitmap)
+Public Delegate Sub Image930StateDelegate(ByVal connected As Boolean)
+
 Public Class ImageRead930Class
 
     ' define the imageUpdateCallBack calback pointer

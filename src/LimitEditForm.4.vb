@@ -1,9 +1,6 @@
 Partial Public Class LimitEditForm
     Inherits System.Windows.Forms.Form
 
-    Const FREQ_MAXVALUE As Double = 3000
-    Const AMP_MAXVALUE As Double = 150
-    Const AMP_MINVALUE As Double = -20
 
     Private Sub FreqRangeTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FreqRange1TextBox.TextChanged, FreqRange2TextBox.TextChanged, FreqRange3TextBox.TextChanged, FreqRange5TextBox.TextChanged, FreqRange6TextBox.TextChanged, FreqRange7TextBox.TextChanged, FreqRange8TextBox.TextChanged, FreqRange9TextBox.TextChanged, FreqRange10TextBox.TextChanged, FreqRange11TextBox.TextChanged, FreqRange12TextBox.TextChanged, FreqRange13TextBox.TextChanged, FreqRange14TextBox.TextChanged, FreqRange15TextBox.TextChanged, FreqRange16TextBox.TextChanged, FreqRange17TextBox.TextChanged, FreqRange18TextBox.TextChanged, FreqRange19TextBox.TextChanged, FreqRange20TextBox.TextChanged  '制限線グループボックスコンテンツ
         If sender.Text <> "" Then

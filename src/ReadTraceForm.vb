@@ -101,4 +101,24 @@ Partial Public Class ReadTraceForm
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Redraws the limit lines after the Limit Line dialog closes.
+    ''' </summary>
+    Public Sub ReDrawLimit()
+    End Sub
+
+    Private Sub ReDrawMarker()
+    End Sub
+
+    Private Sub EditPeakFreqFix(ByVal index As Integer)
+    End Sub
+
+    ''' <summary>
+    ''' One point of a limit line, as the limit .csv files hold it: frequency in MHz, level in dBuV.
+    ''' </summary>
+    Structure LIMITVALUE
+        Dim Freq As Double
+        Dim Amp As Double
+    End Structure
+
 End Class

@@ -58,7 +58,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("192")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("127")>  _
         Public Property Ipaddr1() As String
             Get
                 Return CType(Me("Ipaddr1"),String)
@@ -70,7 +70,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("168")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
         Public Property Ipaddr2() As String
             Get
                 Return CType(Me("Ipaddr2"),String)
@@ -82,7 +82,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("1")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
         Public Property Ipaddr3() As String
             Get
                 Return CType(Me("Ipaddr3"),String)

@@ -397,6 +397,7 @@ Partial Class GetTrace
         '
         Me.DisconnectToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.DisconnectToolStripButton.Text = "Disconnect"
+        Me.DisconnectToolStripButton.Enabled = False
         Me.DisconnectToolStripButton.Name = "DisconnectToolStripButton"
         '
         'RefreshToolStripButton
@@ -1315,32 +1316,32 @@ Partial Class GetTrace
         '
         'ComPortRadioButton
         '
-        Me.ComPortRadioButton.AutoSize = True
         Me.ComPortRadioButton.Location = New System.Drawing.Point(6, 20)
+        Me.ComPortRadioButton.Size = New System.Drawing.Size(60, 17)
         Me.ComPortRadioButton.TabIndex = 0
         Me.ComPortRadioButton.Text = "COM"
         Me.ComPortRadioButton.Name = "ComPortRadioButton"
         '
         'USBRadioButton
         '
-        Me.USBRadioButton.AutoSize = True
         Me.USBRadioButton.Location = New System.Drawing.Point(70, 20)
+        Me.USBRadioButton.Size = New System.Drawing.Size(60, 17)
         Me.USBRadioButton.TabIndex = 1
         Me.USBRadioButton.Text = "USB"
         Me.USBRadioButton.Name = "USBRadioButton"
         '
         'GPIBRadioButton
         '
-        Me.GPIBRadioButton.AutoSize = True
         Me.GPIBRadioButton.Location = New System.Drawing.Point(134, 20)
+        Me.GPIBRadioButton.Size = New System.Drawing.Size(60, 17)
         Me.GPIBRadioButton.TabIndex = 2
         Me.GPIBRadioButton.Text = "GPIB"
         Me.GPIBRadioButton.Name = "GPIBRadioButton"
         '
         'TCPIPRadioButton
         '
-        Me.TCPIPRadioButton.AutoSize = True
         Me.TCPIPRadioButton.Location = New System.Drawing.Point(198, 20)
+        Me.TCPIPRadioButton.Size = New System.Drawing.Size(70, 17)
         Me.TCPIPRadioButton.TabIndex = 3
         Me.TCPIPRadioButton.Text = "TCP/IP"
         Me.TCPIPRadioButton.Name = "TCPIPRadioButton"
@@ -1407,8 +1408,8 @@ Partial Class GetTrace
         '
         'WirelessRadioButton
         '
-        Me.WirelessRadioButton.AutoSize = True
         Me.WirelessRadioButton.Location = New System.Drawing.Point(6, 20)
+        Me.WirelessRadioButton.Size = New System.Drawing.Size(80, 17)
         Me.WirelessRadioButton.TabIndex = 0
         Me.WirelessRadioButton.Text = "Wireless"
         Me.WirelessRadioButton.Name = "WirelessRadioButton"
@@ -1743,8 +1744,8 @@ Partial Class GetTrace
         '
         'SweepAutoRadioButton
         '
-        Me.SweepAutoRadioButton.AutoSize = True
         Me.SweepAutoRadioButton.Location = New System.Drawing.Point(6, 20)
+        Me.SweepAutoRadioButton.Size = New System.Drawing.Size(60, 17)
         Me.SweepAutoRadioButton.TabIndex = 0
         Me.SweepAutoRadioButton.Text = "Auto"
         Me.SweepAutoRadioButton.Checked = True
@@ -1752,8 +1753,8 @@ Partial Class GetTrace
         '
         'SweepManRadioButton
         '
-        Me.SweepManRadioButton.AutoSize = True
         Me.SweepManRadioButton.Location = New System.Drawing.Point(70, 20)
+        Me.SweepManRadioButton.Size = New System.Drawing.Size(70, 17)
         Me.SweepManRadioButton.TabIndex = 1
         Me.SweepManRadioButton.Text = "Manual"
         Me.SweepManRadioButton.Name = "SweepManRadioButton"
@@ -1790,8 +1791,8 @@ Partial Class GetTrace
         '
         'AvgOFFRadioButton
         '
-        Me.AvgOFFRadioButton.AutoSize = True
         Me.AvgOFFRadioButton.Location = New System.Drawing.Point(6, 20)
+        Me.AvgOFFRadioButton.Size = New System.Drawing.Size(50, 17)
         Me.AvgOFFRadioButton.TabIndex = 0
         Me.AvgOFFRadioButton.Text = "Off"
         Me.AvgOFFRadioButton.Checked = True
@@ -1799,8 +1800,8 @@ Partial Class GetTrace
         '
         'AvgONRadioButton
         '
-        Me.AvgONRadioButton.AutoSize = True
         Me.AvgONRadioButton.Location = New System.Drawing.Point(60, 20)
+        Me.AvgONRadioButton.Size = New System.Drawing.Size(50, 17)
         Me.AvgONRadioButton.TabIndex = 1
         Me.AvgONRadioButton.Text = "On"
         Me.AvgONRadioButton.Name = "AvgONRadioButton"
@@ -1854,8 +1855,8 @@ Partial Class GetTrace
         '
         'Tra1CWRadioButton
         '
-        Me.Tra1CWRadioButton.AutoSize = True
         Me.Tra1CWRadioButton.Location = New System.Drawing.Point(6, 20)
+        Me.Tra1CWRadioButton.Size = New System.Drawing.Size(95, 17)
         Me.Tra1CWRadioButton.TabIndex = 0
         Me.Tra1CWRadioButton.Text = "Clear/Write"
         Me.Tra1CWRadioButton.Checked = True
@@ -1863,32 +1864,32 @@ Partial Class GetTrace
         '
         'Tra1MaxRadioButton
         '
-        Me.Tra1MaxRadioButton.AutoSize = True
         Me.Tra1MaxRadioButton.Location = New System.Drawing.Point(105, 20)
+        Me.Tra1MaxRadioButton.Size = New System.Drawing.Size(85, 17)
         Me.Tra1MaxRadioButton.TabIndex = 1
         Me.Tra1MaxRadioButton.Text = "Max hold"
         Me.Tra1MaxRadioButton.Name = "Tra1MaxRadioButton"
         '
         'Tra1MinRadioButton
         '
-        Me.Tra1MinRadioButton.AutoSize = True
         Me.Tra1MinRadioButton.Location = New System.Drawing.Point(194, 20)
+        Me.Tra1MinRadioButton.Size = New System.Drawing.Size(85, 17)
         Me.Tra1MinRadioButton.TabIndex = 2
         Me.Tra1MinRadioButton.Text = "Min hold"
         Me.Tra1MinRadioButton.Name = "Tra1MinRadioButton"
         '
         'Tra1ViewRadioButton
         '
-        Me.Tra1ViewRadioButton.AutoSize = True
         Me.Tra1ViewRadioButton.Location = New System.Drawing.Point(6, 46)
+        Me.Tra1ViewRadioButton.Size = New System.Drawing.Size(95, 17)
         Me.Tra1ViewRadioButton.TabIndex = 3
         Me.Tra1ViewRadioButton.Text = "View"
         Me.Tra1ViewRadioButton.Name = "Tra1ViewRadioButton"
         '
         'Tra1BlankRadioButton
         '
-        Me.Tra1BlankRadioButton.AutoSize = True
         Me.Tra1BlankRadioButton.Location = New System.Drawing.Point(105, 46)
+        Me.Tra1BlankRadioButton.Size = New System.Drawing.Size(85, 17)
         Me.Tra1BlankRadioButton.TabIndex = 4
         Me.Tra1BlankRadioButton.Text = "Blank"
         Me.Tra1BlankRadioButton.Name = "Tra1BlankRadioButton"
@@ -1926,40 +1927,40 @@ Partial Class GetTrace
         '
         'Tra2CWRadioButton
         '
-        Me.Tra2CWRadioButton.AutoSize = True
         Me.Tra2CWRadioButton.Location = New System.Drawing.Point(6, 20)
+        Me.Tra2CWRadioButton.Size = New System.Drawing.Size(95, 17)
         Me.Tra2CWRadioButton.TabIndex = 0
         Me.Tra2CWRadioButton.Text = "Clear/Write"
         Me.Tra2CWRadioButton.Name = "Tra2CWRadioButton"
         '
         'Tra2MaxRadioButton
         '
-        Me.Tra2MaxRadioButton.AutoSize = True
         Me.Tra2MaxRadioButton.Location = New System.Drawing.Point(105, 20)
+        Me.Tra2MaxRadioButton.Size = New System.Drawing.Size(85, 17)
         Me.Tra2MaxRadioButton.TabIndex = 1
         Me.Tra2MaxRadioButton.Text = "Max hold"
         Me.Tra2MaxRadioButton.Name = "Tra2MaxRadioButton"
         '
         'Tra2MinRadioButton
         '
-        Me.Tra2MinRadioButton.AutoSize = True
         Me.Tra2MinRadioButton.Location = New System.Drawing.Point(194, 20)
+        Me.Tra2MinRadioButton.Size = New System.Drawing.Size(85, 17)
         Me.Tra2MinRadioButton.TabIndex = 2
         Me.Tra2MinRadioButton.Text = "Min hold"
         Me.Tra2MinRadioButton.Name = "Tra2MinRadioButton"
         '
         'Tra2ViewRadioButton
         '
-        Me.Tra2ViewRadioButton.AutoSize = True
         Me.Tra2ViewRadioButton.Location = New System.Drawing.Point(6, 46)
+        Me.Tra2ViewRadioButton.Size = New System.Drawing.Size(95, 17)
         Me.Tra2ViewRadioButton.TabIndex = 3
         Me.Tra2ViewRadioButton.Text = "View"
         Me.Tra2ViewRadioButton.Name = "Tra2ViewRadioButton"
         '
         'Tra2BlankRadioButton
         '
-        Me.Tra2BlankRadioButton.AutoSize = True
         Me.Tra2BlankRadioButton.Location = New System.Drawing.Point(105, 46)
+        Me.Tra2BlankRadioButton.Size = New System.Drawing.Size(85, 17)
         Me.Tra2BlankRadioButton.TabIndex = 4
         Me.Tra2BlankRadioButton.Text = "Blank"
         Me.Tra2BlankRadioButton.Checked = True
@@ -1998,40 +1999,40 @@ Partial Class GetTrace
         '
         'Tra3CWRadioButton
         '
-        Me.Tra3CWRadioButton.AutoSize = True
         Me.Tra3CWRadioButton.Location = New System.Drawing.Point(6, 20)
+        Me.Tra3CWRadioButton.Size = New System.Drawing.Size(95, 17)
         Me.Tra3CWRadioButton.TabIndex = 0
         Me.Tra3CWRadioButton.Text = "Clear/Write"
         Me.Tra3CWRadioButton.Name = "Tra3CWRadioButton"
         '
         'Tra3MaxRadioButton
         '
-        Me.Tra3MaxRadioButton.AutoSize = True
         Me.Tra3MaxRadioButton.Location = New System.Drawing.Point(105, 20)
+        Me.Tra3MaxRadioButton.Size = New System.Drawing.Size(85, 17)
         Me.Tra3MaxRadioButton.TabIndex = 1
         Me.Tra3MaxRadioButton.Text = "Max hold"
         Me.Tra3MaxRadioButton.Name = "Tra3MaxRadioButton"
         '
         'Tra3MinRadioButton
         '
-        Me.Tra3MinRadioButton.AutoSize = True
         Me.Tra3MinRadioButton.Location = New System.Drawing.Point(194, 20)
+        Me.Tra3MinRadioButton.Size = New System.Drawing.Size(85, 17)
         Me.Tra3MinRadioButton.TabIndex = 2
         Me.Tra3MinRadioButton.Text = "Min hold"
         Me.Tra3MinRadioButton.Name = "Tra3MinRadioButton"
         '
         'Tra3ViewRadioButton
         '
-        Me.Tra3ViewRadioButton.AutoSize = True
         Me.Tra3ViewRadioButton.Location = New System.Drawing.Point(6, 46)
+        Me.Tra3ViewRadioButton.Size = New System.Drawing.Size(95, 17)
         Me.Tra3ViewRadioButton.TabIndex = 3
         Me.Tra3ViewRadioButton.Text = "View"
         Me.Tra3ViewRadioButton.Name = "Tra3ViewRadioButton"
         '
         'Tra3BlankRadioButton
         '
-        Me.Tra3BlankRadioButton.AutoSize = True
         Me.Tra3BlankRadioButton.Location = New System.Drawing.Point(105, 46)
+        Me.Tra3BlankRadioButton.Size = New System.Drawing.Size(85, 17)
         Me.Tra3BlankRadioButton.TabIndex = 4
         Me.Tra3BlankRadioButton.Text = "Blank"
         Me.Tra3BlankRadioButton.Checked = True
@@ -2070,40 +2071,40 @@ Partial Class GetTrace
         '
         'Tra4CWRadioButton
         '
-        Me.Tra4CWRadioButton.AutoSize = True
         Me.Tra4CWRadioButton.Location = New System.Drawing.Point(6, 20)
+        Me.Tra4CWRadioButton.Size = New System.Drawing.Size(95, 17)
         Me.Tra4CWRadioButton.TabIndex = 0
         Me.Tra4CWRadioButton.Text = "Clear/Write"
         Me.Tra4CWRadioButton.Name = "Tra4CWRadioButton"
         '
         'Tra4MaxRadioButton
         '
-        Me.Tra4MaxRadioButton.AutoSize = True
         Me.Tra4MaxRadioButton.Location = New System.Drawing.Point(105, 20)
+        Me.Tra4MaxRadioButton.Size = New System.Drawing.Size(85, 17)
         Me.Tra4MaxRadioButton.TabIndex = 1
         Me.Tra4MaxRadioButton.Text = "Max hold"
         Me.Tra4MaxRadioButton.Name = "Tra4MaxRadioButton"
         '
         'Tra4MinRadioButton
         '
-        Me.Tra4MinRadioButton.AutoSize = True
         Me.Tra4MinRadioButton.Location = New System.Drawing.Point(194, 20)
+        Me.Tra4MinRadioButton.Size = New System.Drawing.Size(85, 17)
         Me.Tra4MinRadioButton.TabIndex = 2
         Me.Tra4MinRadioButton.Text = "Min hold"
         Me.Tra4MinRadioButton.Name = "Tra4MinRadioButton"
         '
         'Tra4ViewRadioButton
         '
-        Me.Tra4ViewRadioButton.AutoSize = True
         Me.Tra4ViewRadioButton.Location = New System.Drawing.Point(6, 46)
+        Me.Tra4ViewRadioButton.Size = New System.Drawing.Size(95, 17)
         Me.Tra4ViewRadioButton.TabIndex = 3
         Me.Tra4ViewRadioButton.Text = "View"
         Me.Tra4ViewRadioButton.Name = "Tra4ViewRadioButton"
         '
         'Tra4BlankRadioButton
         '
-        Me.Tra4BlankRadioButton.AutoSize = True
         Me.Tra4BlankRadioButton.Location = New System.Drawing.Point(105, 46)
+        Me.Tra4BlankRadioButton.Size = New System.Drawing.Size(85, 17)
         Me.Tra4BlankRadioButton.TabIndex = 4
         Me.Tra4BlankRadioButton.Text = "Blank"
         Me.Tra4BlankRadioButton.Checked = True
@@ -2225,8 +2226,8 @@ Partial Class GetTrace
         '
         'Mkr1NorCheckBox
         '
-        Me.Mkr1NorCheckBox.AutoSize = True
         Me.Mkr1NorCheckBox.Location = New System.Drawing.Point(6, 46)
+        Me.Mkr1NorCheckBox.Size = New System.Drawing.Size(40, 17)
         Me.Mkr1NorCheckBox.TabIndex = 0
         Me.Mkr1NorCheckBox.Text = "M1"
         Me.Mkr1NorCheckBox.Name = "Mkr1NorCheckBox"
@@ -2242,8 +2243,8 @@ Partial Class GetTrace
         '
         'Mkr1DeltaCheckBox
         '
-        Me.Mkr1DeltaCheckBox.AutoSize = True
         Me.Mkr1DeltaCheckBox.Location = New System.Drawing.Point(109, 46)
+        Me.Mkr1DeltaCheckBox.Size = New System.Drawing.Size(30, 17)
         Me.Mkr1DeltaCheckBox.TabIndex = 2
         Me.Mkr1DeltaCheckBox.Text = "D"
         Me.Mkr1DeltaCheckBox.Name = "Mkr1DeltaCheckBox"
@@ -2287,8 +2288,8 @@ Partial Class GetTrace
         '
         'Mkr2NorCheckBox
         '
-        Me.Mkr2NorCheckBox.AutoSize = True
         Me.Mkr2NorCheckBox.Location = New System.Drawing.Point(6, 72)
+        Me.Mkr2NorCheckBox.Size = New System.Drawing.Size(40, 17)
         Me.Mkr2NorCheckBox.TabIndex = 7
         Me.Mkr2NorCheckBox.Text = "M2"
         Me.Mkr2NorCheckBox.Name = "Mkr2NorCheckBox"
@@ -2304,8 +2305,8 @@ Partial Class GetTrace
         '
         'Mkr2DeltaCheckBox
         '
-        Me.Mkr2DeltaCheckBox.AutoSize = True
         Me.Mkr2DeltaCheckBox.Location = New System.Drawing.Point(109, 72)
+        Me.Mkr2DeltaCheckBox.Size = New System.Drawing.Size(30, 17)
         Me.Mkr2DeltaCheckBox.TabIndex = 9
         Me.Mkr2DeltaCheckBox.Text = "D"
         Me.Mkr2DeltaCheckBox.Name = "Mkr2DeltaCheckBox"
@@ -2349,8 +2350,8 @@ Partial Class GetTrace
         '
         'Mkr3NorCheckBox
         '
-        Me.Mkr3NorCheckBox.AutoSize = True
         Me.Mkr3NorCheckBox.Location = New System.Drawing.Point(6, 98)
+        Me.Mkr3NorCheckBox.Size = New System.Drawing.Size(40, 17)
         Me.Mkr3NorCheckBox.TabIndex = 14
         Me.Mkr3NorCheckBox.Text = "M3"
         Me.Mkr3NorCheckBox.Name = "Mkr3NorCheckBox"
@@ -2366,8 +2367,8 @@ Partial Class GetTrace
         '
         'Mkr3DeltaCheckBox
         '
-        Me.Mkr3DeltaCheckBox.AutoSize = True
         Me.Mkr3DeltaCheckBox.Location = New System.Drawing.Point(109, 98)
+        Me.Mkr3DeltaCheckBox.Size = New System.Drawing.Size(30, 17)
         Me.Mkr3DeltaCheckBox.TabIndex = 16
         Me.Mkr3DeltaCheckBox.Text = "D"
         Me.Mkr3DeltaCheckBox.Name = "Mkr3DeltaCheckBox"
@@ -2411,8 +2412,8 @@ Partial Class GetTrace
         '
         'Mkr4NorCheckBox
         '
-        Me.Mkr4NorCheckBox.AutoSize = True
         Me.Mkr4NorCheckBox.Location = New System.Drawing.Point(6, 124)
+        Me.Mkr4NorCheckBox.Size = New System.Drawing.Size(40, 17)
         Me.Mkr4NorCheckBox.TabIndex = 21
         Me.Mkr4NorCheckBox.Text = "M4"
         Me.Mkr4NorCheckBox.Name = "Mkr4NorCheckBox"
@@ -2428,8 +2429,8 @@ Partial Class GetTrace
         '
         'Mkr4DeltaCheckBox
         '
-        Me.Mkr4DeltaCheckBox.AutoSize = True
         Me.Mkr4DeltaCheckBox.Location = New System.Drawing.Point(109, 124)
+        Me.Mkr4DeltaCheckBox.Size = New System.Drawing.Size(30, 17)
         Me.Mkr4DeltaCheckBox.TabIndex = 23
         Me.Mkr4DeltaCheckBox.Text = "D"
         Me.Mkr4DeltaCheckBox.Name = "Mkr4DeltaCheckBox"
@@ -2473,8 +2474,8 @@ Partial Class GetTrace
         '
         'Mkr5NorCheckBox
         '
-        Me.Mkr5NorCheckBox.AutoSize = True
         Me.Mkr5NorCheckBox.Location = New System.Drawing.Point(6, 150)
+        Me.Mkr5NorCheckBox.Size = New System.Drawing.Size(40, 17)
         Me.Mkr5NorCheckBox.TabIndex = 28
         Me.Mkr5NorCheckBox.Text = "M5"
         Me.Mkr5NorCheckBox.Name = "Mkr5NorCheckBox"
@@ -2490,8 +2491,8 @@ Partial Class GetTrace
         '
         'Mkr5DeltaCheckBox
         '
-        Me.Mkr5DeltaCheckBox.AutoSize = True
         Me.Mkr5DeltaCheckBox.Location = New System.Drawing.Point(109, 150)
+        Me.Mkr5DeltaCheckBox.Size = New System.Drawing.Size(30, 17)
         Me.Mkr5DeltaCheckBox.TabIndex = 30
         Me.Mkr5DeltaCheckBox.Text = "D"
         Me.Mkr5DeltaCheckBox.Name = "Mkr5DeltaCheckBox"
@@ -2535,8 +2536,8 @@ Partial Class GetTrace
         '
         'Mkr6NorCheckBox
         '
-        Me.Mkr6NorCheckBox.AutoSize = True
         Me.Mkr6NorCheckBox.Location = New System.Drawing.Point(6, 176)
+        Me.Mkr6NorCheckBox.Size = New System.Drawing.Size(40, 17)
         Me.Mkr6NorCheckBox.TabIndex = 35
         Me.Mkr6NorCheckBox.Text = "M6"
         Me.Mkr6NorCheckBox.Name = "Mkr6NorCheckBox"
@@ -2552,8 +2553,8 @@ Partial Class GetTrace
         '
         'Mkr6DeltaCheckBox
         '
-        Me.Mkr6DeltaCheckBox.AutoSize = True
         Me.Mkr6DeltaCheckBox.Location = New System.Drawing.Point(109, 176)
+        Me.Mkr6DeltaCheckBox.Size = New System.Drawing.Size(30, 17)
         Me.Mkr6DeltaCheckBox.TabIndex = 37
         Me.Mkr6DeltaCheckBox.Text = "D"
         Me.Mkr6DeltaCheckBox.Name = "Mkr6DeltaCheckBox"
@@ -2728,8 +2729,8 @@ Partial Class GetTrace
         '
         'PeakThresholdCheckBox
         '
-        Me.PeakThresholdCheckBox.AutoSize = True
         Me.PeakThresholdCheckBox.Location = New System.Drawing.Point(6, 72)
+        Me.PeakThresholdCheckBox.Size = New System.Drawing.Size(90, 17)
         Me.PeakThresholdCheckBox.TabIndex = 6
         Me.PeakThresholdCheckBox.Text = "Threshold"
         Me.PeakThresholdCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "gettracepeakthreshold", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
@@ -2774,8 +2775,8 @@ Partial Class GetTrace
         '
         'PeakTrackCheckBox
         '
-        Me.PeakTrackCheckBox.AutoSize = True
         Me.PeakTrackCheckBox.Location = New System.Drawing.Point(145, 98)
+        Me.PeakTrackCheckBox.Size = New System.Drawing.Size(70, 17)
         Me.PeakTrackCheckBox.TabIndex = 9
         Me.PeakTrackCheckBox.Text = "Track"
         Me.PeakTrackCheckBox.Name = "PeakTrackCheckBox"
@@ -2973,8 +2974,8 @@ Partial Class GetTrace
         '
         'ChannelPowerCheckBox
         '
-        Me.ChannelPowerCheckBox.AutoSize = True
         Me.ChannelPowerCheckBox.Location = New System.Drawing.Point(6, 20)
+        Me.ChannelPowerCheckBox.Size = New System.Drawing.Size(120, 17)
         Me.ChannelPowerCheckBox.TabIndex = 0
         Me.ChannelPowerCheckBox.Text = "Channel power"
         Me.ChannelPowerCheckBox.Name = "ChannelPowerCheckBox"
@@ -3538,8 +3539,6 @@ Partial Class GetTrace
         '
         'GetTrace
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1100, 725)
         Me.Name = "GetTrace"
         Me.Text = "Get Trace"
@@ -3549,6 +3548,7 @@ Partial Class GetTrace
         Me.PerformLayout()
 
     End Sub
+
 
 
 

@@ -1341,8 +1341,6 @@ Partial Class LimitEditForm
         '
         'LimitEditForm
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(680, 735)
         Me.Name = "LimitEditForm"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
@@ -1511,6 +1509,7 @@ Partial Class LimitEditForm
         Me.PerformLayout()
 
     End Sub
+
 
 
 

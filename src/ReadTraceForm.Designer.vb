@@ -800,6 +800,7 @@ Partial Class ReadTraceForm
         '
         Me.StopToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.StopToolStripButton.Text = "Stop"
+        Me.StopToolStripButton.Enabled = False
         Me.StopToolStripButton.Name = "StopToolStripButton"
         '
         'PictureToolStripButton
@@ -1701,32 +1702,32 @@ Partial Class ReadTraceForm
         '
         'ComPortRadioButton
         '
-        Me.ComPortRadioButton.AutoSize = True
         Me.ComPortRadioButton.Location = New System.Drawing.Point(6, 20)
+        Me.ComPortRadioButton.Size = New System.Drawing.Size(60, 17)
         Me.ComPortRadioButton.TabIndex = 0
         Me.ComPortRadioButton.Text = "COM"
         Me.ComPortRadioButton.Name = "ComPortRadioButton"
         '
         'USBRadioButton
         '
-        Me.USBRadioButton.AutoSize = True
         Me.USBRadioButton.Location = New System.Drawing.Point(70, 20)
+        Me.USBRadioButton.Size = New System.Drawing.Size(60, 17)
         Me.USBRadioButton.TabIndex = 1
         Me.USBRadioButton.Text = "USB"
         Me.USBRadioButton.Name = "USBRadioButton"
         '
         'GPIBRadioButton
         '
-        Me.GPIBRadioButton.AutoSize = True
         Me.GPIBRadioButton.Location = New System.Drawing.Point(134, 20)
+        Me.GPIBRadioButton.Size = New System.Drawing.Size(60, 17)
         Me.GPIBRadioButton.TabIndex = 2
         Me.GPIBRadioButton.Text = "GPIB"
         Me.GPIBRadioButton.Name = "GPIBRadioButton"
         '
         'TCPIPRadioButton
         '
-        Me.TCPIPRadioButton.AutoSize = True
         Me.TCPIPRadioButton.Location = New System.Drawing.Point(198, 20)
+        Me.TCPIPRadioButton.Size = New System.Drawing.Size(70, 17)
         Me.TCPIPRadioButton.TabIndex = 3
         Me.TCPIPRadioButton.Text = "TCP/IP"
         Me.TCPIPRadioButton.Name = "TCPIPRadioButton"
@@ -1795,8 +1796,8 @@ Partial Class ReadTraceForm
         '
         'WirelessRadioButton
         '
-        Me.WirelessRadioButton.AutoSize = True
         Me.WirelessRadioButton.Location = New System.Drawing.Point(6, 20)
+        Me.WirelessRadioButton.Size = New System.Drawing.Size(80, 17)
         Me.WirelessRadioButton.TabIndex = 0
         Me.WirelessRadioButton.Text = "Wireless"
         Me.WirelessRadioButton.Name = "WirelessRadioButton"
@@ -1899,8 +1900,8 @@ Partial Class ReadTraceForm
         '
         'CWRadioButton
         '
-        Me.CWRadioButton.AutoSize = True
         Me.CWRadioButton.Location = New System.Drawing.Point(162, 20)
+        Me.CWRadioButton.Size = New System.Drawing.Size(100, 17)
         Me.CWRadioButton.TabIndex = 1
         Me.CWRadioButton.Text = "Clear write"
         Me.CWRadioButton.Checked = True
@@ -1908,8 +1909,8 @@ Partial Class ReadTraceForm
         '
         'MaxHoldRadioButton
         '
-        Me.MaxHoldRadioButton.AutoSize = True
         Me.MaxHoldRadioButton.Location = New System.Drawing.Point(266, 20)
+        Me.MaxHoldRadioButton.Size = New System.Drawing.Size(90, 17)
         Me.MaxHoldRadioButton.TabIndex = 2
         Me.MaxHoldRadioButton.Text = "Max hold"
         Me.MaxHoldRadioButton.Name = "MaxHoldRadioButton"
@@ -1979,8 +1980,8 @@ Partial Class ReadTraceForm
         '
         'ThresholdCheckBox
         '
-        Me.ThresholdCheckBox.AutoSize = True
         Me.ThresholdCheckBox.Location = New System.Drawing.Point(6, 98)
+        Me.ThresholdCheckBox.Size = New System.Drawing.Size(120, 17)
         Me.ThresholdCheckBox.TabIndex = 7
         Me.ThresholdCheckBox.Text = "Peak threshold"
         Me.ThresholdCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "threshold", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
@@ -2005,8 +2006,8 @@ Partial Class ReadTraceForm
         '
         'OpenIntervalCheckBox
         '
-        Me.OpenIntervalCheckBox.AutoSize = True
         Me.OpenIntervalCheckBox.Location = New System.Drawing.Point(226, 98)
+        Me.OpenIntervalCheckBox.Size = New System.Drawing.Size(130, 17)
         Me.OpenIntervalCheckBox.TabIndex = 9
         Me.OpenIntervalCheckBox.Text = "Interval window"
         Me.OpenIntervalCheckBox.Name = "OpenIntervalCheckBox"
@@ -2112,8 +2113,8 @@ Partial Class ReadTraceForm
         '
         'PreampAutoCheckBox
         '
-        Me.PreampAutoCheckBox.AutoSize = True
         Me.PreampAutoCheckBox.Location = New System.Drawing.Point(6, 72)
+        Me.PreampAutoCheckBox.Size = New System.Drawing.Size(110, 17)
         Me.PreampAutoCheckBox.TabIndex = 5
         Me.PreampAutoCheckBox.Text = "Preamp auto"
         Me.PreampAutoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "PreampAuto", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
@@ -2200,8 +2201,8 @@ Partial Class ReadTraceForm
         '
         'AdditionalCheckBox
         '
-        Me.AdditionalCheckBox.AutoSize = True
         Me.AdditionalCheckBox.Location = New System.Drawing.Point(6, 72)
+        Me.AdditionalCheckBox.Size = New System.Drawing.Size(100, 17)
         Me.AdditionalCheckBox.TabIndex = 4
         Me.AdditionalCheckBox.Text = "Additional"
         Me.AdditionalCheckBox.Name = "AdditionalCheckBox"
@@ -2260,8 +2261,8 @@ Partial Class ReadTraceForm
         '
         'CheckBoxMarginAdd
         '
-        Me.CheckBoxMarginAdd.AutoSize = True
         Me.CheckBoxMarginAdd.Location = New System.Drawing.Point(6, 124)
+        Me.CheckBoxMarginAdd.Size = New System.Drawing.Size(80, 17)
         Me.CheckBoxMarginAdd.TabIndex = 9
         Me.CheckBoxMarginAdd.Text = "Margin"
         Me.CheckBoxMarginAdd.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "MarginAdd", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
@@ -4725,8 +4726,8 @@ Partial Class ReadTraceForm
         '
         'SortFreqRadioButton
         '
-        Me.SortFreqRadioButton.AutoSize = True
         Me.SortFreqRadioButton.Location = New System.Drawing.Point(6, 20)
+        Me.SortFreqRadioButton.Size = New System.Drawing.Size(100, 17)
         Me.SortFreqRadioButton.TabIndex = 0
         Me.SortFreqRadioButton.Text = "Frequency"
         Me.SortFreqRadioButton.Checked = True
@@ -4734,8 +4735,8 @@ Partial Class ReadTraceForm
         '
         'SortAmpRadioButton
         '
-        Me.SortAmpRadioButton.AutoSize = True
         Me.SortAmpRadioButton.Location = New System.Drawing.Point(110, 20)
+        Me.SortAmpRadioButton.Size = New System.Drawing.Size(100, 17)
         Me.SortAmpRadioButton.TabIndex = 1
         Me.SortAmpRadioButton.Text = "Amplitude"
         Me.SortAmpRadioButton.Name = "SortAmpRadioButton"
@@ -7078,8 +7079,6 @@ Partial Class ReadTraceForm
         '
         'ReadTraceForm
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1260, 860)
         Me.Name = "ReadTraceForm"
         Me.Text = "EMI Pretest"
@@ -7089,6 +7088,7 @@ Partial Class ReadTraceForm
         Me.PerformLayout()
 
     End Sub
+
 
 
 

@@ -45,8 +45,6 @@ Partial Class RemoteForm
         '
         'RemoteForm
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(800, 624)
         Me.Controls.Add(Me.StateLabel)
         Me.Controls.Add(Me.ScreenPictureBox)

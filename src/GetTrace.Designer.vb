@@ -2924,6 +2924,8 @@ Partial Class GetTrace
         Me.LimitTraceSelectComboBox.Location = New System.Drawing.Point(45, 18)
         Me.LimitTraceSelectComboBox.Size = New System.Drawing.Size(80, 20)
         Me.LimitTraceSelectComboBox.TabIndex = 0
+        Me.LimitTraceSelectComboBox.Items.AddRange(New Object() {"Trace1", "Trace2", "Trace3", "Trace4"})
+        Me.LimitTraceSelectComboBox.Text = "Trace1"
         Me.LimitTraceSelectComboBox.Name = "LimitTraceSelectComboBox"
         '
         'Label64
@@ -3548,6 +3550,7 @@ Partial Class GetTrace
         Me.PerformLayout()
 
     End Sub
+
 
 
 

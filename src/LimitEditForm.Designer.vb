@@ -1513,6 +1513,7 @@ Partial Class LimitEditForm
 
 
 
+
     Friend WithEvents FreqRange16TextBox As System.Windows.Forms.TextBox
     Friend WithEvents FreqRange15TextBox As System.Windows.Forms.TextBox
     Friend WithEvents FreqRange14TextBox As System.Windows.Forms.TextBox

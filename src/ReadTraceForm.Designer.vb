@@ -7092,6 +7092,7 @@ Partial Class ReadTraceForm
 
 
 
+
     Friend WithEvents TracePictureBox As System.Windows.Forms.PictureBox
     Friend WithEvents COMComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents Label1 As System.Windows.Forms.Label

@@ -386,7 +386,7 @@ Public Class Instrument
                 For Each p As Integer In peaks
                     If p < current Then found = p
                 Next
-            Case "RIGH"
+            Case "RIGH", "RIGHT"
                 For Each p As Integer In peaks
                     If p > current AndAlso found < 0 Then found = p
                 Next

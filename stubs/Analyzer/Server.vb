@@ -68,7 +68,12 @@ Public Class Server
                     End If
                     Dim command As String = Text.Encoding.ASCII.GetString(line.ToArray()).TrimEnd(ChrW(13))
                     line.Clear()
-                    Dim reply() As Byte = Instrument.Execute(command)
+                    Dim reply() As Byte = Nothing
+                    Try
+                        reply = Instrument.Execute(command)
+                    Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException OrElse TypeOf ex Is IndexOutOfRangeException
+                        Console.Error.WriteLine("cannot run " & command & ": " & ex.Message)
+                    End Try
                     If reply IsNot Nothing Then stream.Write(reply, 0, reply.Length)
                 End While
             Catch ex As IO.IOException

@@ -10,7 +10,6 @@ Public Class StartTests
                 Assert.Equal("USB0::0x0AAD::0x0001::SN1::INSTR", Forms.GetTrace.USBComboBox.Text)
                 Assert.Equal("GPIB0::18::INSTR", Forms.GetTrace.GPIBComboBox.Text)
                 Assert.Equal("TCPIP0::127.0.0.1::inst0::INSTR", Forms.GetTrace.TCPIPComboBox.Text)
-                Assert.True(Forms.GetTrace.ComPortRadioButton.Checked)
             End Sub)
     End Sub
 

@@ -37,19 +37,16 @@ Friend Module Ui
         Run(Sub() MySettings.Default.Reset())
     End Sub
 
-    ''' <summary>Runs the action on the message-loop thread and passes its exception on.</summary>
+    ''' <summary>
+    ''' Runs the action on the message-loop thread and passes its exception on. A message box it
+    ''' raises is answered with its default button and fails the test.
+    ''' </summary>
     Public Sub Run(ByVal action As Action)
-        Dim failure As Exception = Nothing
-        Context.Send(Sub()
-                         Try
-                             action()
-                         Catch ex As Exception
-                             failure = ex
-                         End Try
-                     End Sub, Nothing)
-        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+        Dim shown As List(Of String) = Answering(action)
+        If shown.Count > 0 Then Throw New Exception("Unexpected message: " & String.Join(" | ", shown))
     End Sub
 
+    ''' <summary>The program's forms; only on the message-loop thread (inside Run) are they the program's.</summary>
     Public ReadOnly Property Forms As MyProject.MyForms
         Get
             Return MyProject.Forms
@@ -74,25 +71,85 @@ Friend Module Ui
     ''' </summary>
     Public Function Answering(ByVal action As Action) As List(Of String)
         Dim shown As New List(Of String)
-        Run(Sub()
-                Dim closer As New Windows.Forms.Timer() With {.Interval = 100}
-                AddHandler closer.Tick, Sub()
-                                            For Each open As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().ToList()
-                                                If open.GetType().Name.Contains("MessageBox") Then
-                                                    Dim text = open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                                    shown.Add(open.Text & ": " & If(text Is Nothing, "", text.GetValue(open)))
-                                                    open.Close()
-                                                End If
-                                            Next
-                                        End Sub
-                closer.Start()
-                Try
-                    action()
-                Finally
-                    closer.Stop()
-                End Try
-            End Sub)
+        Dim failure As Exception = Nothing
+        Context.Send(Sub()
+                         Dim closer As New Windows.Forms.Timer() With {.Interval = 100}
+                         AddHandler closer.Tick, Sub()
+                                                     For Each open As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().ToList()
+                                                         If open.GetType().Name.Contains("MessageBox") Then
+                                                             Dim text = open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                                             shown.Add(open.Text & ": " & If(text Is Nothing, "", text.GetValue(open)))
+                                                             open.Close()
+                                                         End If
+                                                     Next
+                                                 End Sub
+                         closer.Start()
+                         Try
+                             action()
+                         Catch ex As Exception
+                             failure = ex
+                         Finally
+                             closer.Stop()
+                         End Try
+                     End Sub, Nothing)
+        If failure IsNot Nothing Then Throw New Exception(failure.Message & If(shown.Count > 0, " after messages: " & String.Join(" | ", shown), ""), failure)
         Return shown
     End Function
+
+End Module
+
+Friend Module Actions
+
+    ''' <summary>Raises a control's protected event method, as a user's focus change or key does.</summary>
+    Public Sub Fire(ByVal target As Control, ByVal eventName As String, Optional ByVal args As EventArgs = Nothing)
+        target.GetType().GetMethod("On" & eventName, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, New Object() {If(args, EventArgs.Empty)})
+    End Sub
+
+    ''' <summary>Clicks a button, radio button or check box as a user does, wherever it is.</summary>
+    Public Sub Click(ByVal target As ButtonBase)
+        Fire(target, "Click")
+    End Sub
+
+    ''' <summary>Picks an item of a list as a user does.</summary>
+    Public Sub Pick(ByVal list As ComboBox, ByVal item As String)
+        list.SelectedIndex = list.Items.IndexOf(item)
+    End Sub
+
+    ''' <summary>Types text into a box and presses Enter.</summary>
+    Public Sub TypeEnter(ByVal box As Control, ByVal text As String)
+        Fire(box, "Enter")
+        box.Text = text
+        Fire(box, "KeyUp", New KeyEventArgs(Keys.Enter))
+    End Sub
+
+    ''' <summary>Types text into a box the way a user does: enter it, replace the text, leave it.</summary>
+    Public Sub TypeInto(ByVal box As Control, ByVal text As String)
+        Fire(box, "Enter")
+        box.Text = text
+        Fire(box, "Leave")
+    End Sub
+
+    ''' <summary>Shows the main window (and so Get Trace) and connects Get Trace over the chosen interface.</summary>
+    Public Sub ConnectGetTrace(ByVal port As RadioButton)
+        If Forms.GetTrace.DisconnectToolStripButton.Enabled Then Forms.GetTrace.DisconnectToolStripButton.PerformClick()
+        Click(port)
+        Forms.GetTrace.ConnectToolStripButton.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Asks the analyzer through Get Trace's own session: the answer comes after every command
+    ''' sent before it has been carried out.
+    ''' </summary>
+    Public Function Ask(ByVal query As String) As String
+        Return Forms.GetTrace.SendCommand(query, True, False)
+    End Function
+
+    ''' <summary>Presses Capture and waits for the read to finish.</summary>
+    Public Sub Capture()
+        Run(Sub()
+                Forms.GetTrace.PictureToolStripButton.PerformClick()
+            End Sub)
+        Assert.True(WaitFor(Function() Forms.GetTrace.PictureToolStripButton.Enabled AndAlso Not Forms.GetTrace.Timer1.Enabled))
+    End Sub
 
 End Module

@@ -28,7 +28,7 @@ Namespace AVIclass
                 WriteHeaders()
             End If
             Dim data As BitmapData = bmp.LockBits(New Rectangle(0, 0, Width, Height), ImageLockMode.ReadOnly, PixelFormat.Format24bppRgb)
-            Dim row((Width * 3 + 3) \ 4 * 4 - 1) As Byte
+            Dim row(((Width * 3 + 3) \ 4) * 4 - 1) As Byte
             FrameOffsets.Add(CInt(Writer.BaseStream.Position - MoviStart))
             WriteFourCC("00db")
             Writer.Write(FrameSize)

@@ -65,6 +65,13 @@ Friend Module Ui
         Return False
     End Function
 
+    ''' <summary>What a test does with a dialog of the program's own that opens while it runs.</summary>
+    Public DialogAnswer As Action(Of Form)
+
+    Private Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
     ''' <summary>
     ''' Runs the action while a timer answers every message box it raises with its default button;
     ''' returns the boxes' captions and texts, as "caption: text".
@@ -80,6 +87,11 @@ Friend Module Ui
                                                              Dim text = open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                                                              shown.Add(open.Text & ": " & If(text Is Nothing, "", text.GetValue(open)))
                                                              open.Close()
+                                                         ElseIf open.GetType().Name = "DialogForm" AndAlso open.Visible Then
+                                                             ' A file dialog: its FileName was set beforehand; press Save or Open.
+                                                             AllControls(open).OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+                                                         ElseIf open.Modal AndAlso DialogAnswer IsNot Nothing Then
+                                                             DialogAnswer(open)
                                                          End If
                                                      Next
                                                  End Sub

@@ -33,7 +33,7 @@ Partial Public Class GetTrace
             ' A trace holds 601 points, indexed 0 to 600. The scan stops at the first point above
             ' the limit.
             For PointScanX As Integer = 0 To 600
-                If (TraValue(LimitTraNum, PointScanX) > LimitValueDouble) Then
+                If (TraValue(LimitTraNum - 1, PointScanX) > LimitValueDouble) Then
                     SendEmailTempBitmap = True
 
                     Exit For
@@ -132,7 +132,7 @@ Partial Public Class GetTrace
 
             For Integer1 = 1 To 4
                 IntegralDa = 0.0
-                If TraStat(Integer1, 0) = 4 Then
+                If TraStat(Integer1 - 1, 0) = 4 Then
                     Me.Controls.Find("ChannelBWTr" + CStr(Integer1) + "Label", True)(0).Text = "--"
                     Me.Controls.Find("ChPowerLabelTr" + CStr(Integer1) + "Label", True)(0).Text = "--"
                 Else

@@ -29,10 +29,10 @@ Partial Public Class LimitEditForm
                 ' name is also the file name inside the EMI folder.
                 LimitNameTextBox.Text = LimitSetForm.LimitDataGridView(0, LimitSetForm.LimitDataGridView.CurrentCell.RowIndex).Value
                 DescriptionTextBox.Text = LimitSetForm.LimitDataGridView(1, LimitSetForm.LimitDataGridView.CurrentCell.RowIndex).Value
-                If My.Computer.FileSystem.FileExists(ReadTraceForm.EMIFolderTextBox.Text & "\" & LimitNameTextBox.Text) Then
+                If My.Computer.FileSystem.FileExists(ReadTraceForm.EMIFolderTextBox.Text & IO.Path.DirectorySeparatorChar & LimitNameTextBox.Text) Then
                     Dim textLine() As Char
                     Dim fileReader As System.IO.StreamReader
-                    fileReader = My.Computer.FileSystem.OpenTextFileReader(ReadTraceForm.EMIFolderTextBox.Text & "\" & LimitNameTextBox.Text, System.Text.Encoding.ASCII)
+                    fileReader = My.Computer.FileSystem.OpenTextFileReader(ReadTraceForm.EMIFolderTextBox.Text & IO.Path.DirectorySeparatorChar & LimitNameTextBox.Text, System.Text.Encoding.ASCII)
                     Dim I As Integer = 1
                     Do While fileReader.Peek() >= 0
                         textLine = fileReader.ReadLine()
@@ -195,7 +195,7 @@ Partial Public Class LimitEditForm
             Dim fileWriter As System.IO.StreamWriter
             ' Append is False, so an existing file of the same name is overwritten. ASCII encoding
             ' turns non-ASCII characters in the description or values into "?".
-            fileWriter = My.Computer.FileSystem.OpenTextFileWriter(ReadTraceForm.EMIFolderTextBox.Text & "\" & LimitNameTextBox.Text, False, System.Text.Encoding.ASCII)
+            fileWriter = My.Computer.FileSystem.OpenTextFileWriter(ReadTraceForm.EMIFolderTextBox.Text & IO.Path.DirectorySeparatorChar & LimitNameTextBox.Text, False, System.Text.Encoding.ASCII)
             ' The loader skips this line and the header below because they do not split into two
             ' numeric fields.
             fileWriter.WriteLine("Description:" & DescriptionTextBox.Text)

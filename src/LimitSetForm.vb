@@ -28,8 +28,8 @@ Public Class LimitSetForm
         ' reselects row 2.
         lastselectrow = LimitDataGridView.CurrentCell.RowIndex - 1
         ' Column 0 holds the bare file name, so the full path is rebuilt from the folder box.
-        If My.Computer.FileSystem.FileExists(filedirestr + "\" + LimitDataGridView(0, LimitDataGridView.CurrentCell.RowIndex).Value.ToString) Then
-            My.Computer.FileSystem.DeleteFile(filedirestr + "\" + LimitDataGridView(0, LimitDataGridView.CurrentCell.RowIndex).Value.ToString)
+        If My.Computer.FileSystem.FileExists(filedirestr + IO.Path.DirectorySeparatorChar + LimitDataGridView(0, LimitDataGridView.CurrentCell.RowIndex).Value.ToString) Then
+            My.Computer.FileSystem.DeleteFile(filedirestr + IO.Path.DirectorySeparatorChar + LimitDataGridView(0, LimitDataGridView.CurrentCell.RowIndex).Value.ToString)
         Else
             MessageBox.Show("File not found.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
@@ -70,7 +70,7 @@ Public Class LimitSetForm
                     End While
                     ' Strips the folder prefix so column 0 keeps only the file name that Remove
                     ' and SelectShowFilename match on.
-                    LimitDataGridView.Rows.Add(Replace(sFile, ReadTraceForm.EMIFolderTextBox.Text + "\", ""), desstring)
+                    LimitDataGridView.Rows.Add(Replace(sFile, ReadTraceForm.EMIFolderTextBox.Text + IO.Path.DirectorySeparatorChar, ""), desstring)
                     readcsvStream.Close()
                 End If
             Next

@@ -1,6 +1,8 @@
 Public Class MainForm
 
     Private Sub MainForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The limit-line files live in the EMI folder; until one is chosen it is the start folder.
+        If My.Settings.pathfolder = "" Then My.Settings.pathfolder = CurDir()
         GetTraceToolStripMenuItem.Checked = My.Settings.gettracemode
         EMIPretestToolStripMenuItem.Checked = My.Settings.emipretest
         RemoteControlToolStripMenuItem.Checked = My.Settings.remotecontrol
@@ -48,6 +50,15 @@ Public Class MainForm
     ''' Called when the Limit Line dialog closes: the limit files in the EMI folder may have changed.
     ''' </summary>
     Public Sub ReShowList()
+        ReadTraceForm.AdditionalComboBox.Items.Clear()
+        ReadTraceForm.OtherMenuItem.DropDownItems.Clear()
+        ReadTraceForm.AddOtherMenuItem.DropDownItems.Clear()
+        For Each limitFile As String In My.Computer.FileSystem.GetFiles(ReadTraceForm.EMIFolderTextBox.Text, FileIO.SearchOption.SearchTopLevelOnly, "*.csv")
+            Dim limitName As String = IO.Path.GetFileName(limitFile)
+            ReadTraceForm.AdditionalComboBox.Items.Add(limitName)
+            ReadTraceForm.OtherMenuItem.DropDownItems.Add(limitName)
+            ReadTraceForm.AddOtherMenuItem.DropDownItems.Add(limitName)
+        Next
     End Sub
 
 End Class

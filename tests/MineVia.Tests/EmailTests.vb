@@ -68,8 +68,12 @@ Public Class EmailTests
                     G.RecordSaveFileDialog.FileName = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".rec")
                     G.RecordToolStripButton.PerformClick()
                 End Sub)
-            Assert.True(WaitFor(Function() G.RecordToolStripButton.Enabled, 20000))
-            Assert.True(WaitFor(Function() server.Count() >= 1))
+            Try
+                Assert.True(WaitFor(Function() Not G.StopToolStripButton.Enabled, 20000), "recording ends")
+            Finally
+                Run(Sub() If G.StopToolStripButton.Enabled Then G.StopToolStripButton.PerformClick())
+            End Try
+            Assert.True(WaitFor(Function() server.Count() >= 1), "mail sent")
             Threading.Thread.Sleep(500)
             Assert.Equal(1, server.Count())
             Assert.True(File.Exists(picture))

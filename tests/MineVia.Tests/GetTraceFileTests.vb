@@ -44,7 +44,11 @@ Public Class GetTraceFileTests
                 Assert.True(G.StopToolStripButton.Enabled)
             End Sub)
         ' Two seconds every second: three captures, then the recording ends by itself.
-        Assert.True(WaitFor(Function() G.RecordToolStripButton.Enabled, 20000))
+        Try
+            Assert.True(WaitFor(Function() Not G.StopToolStripButton.Enabled, 20000), "recording ends")
+        Finally
+            Run(Sub() If G.StopToolStripButton.Enabled Then G.StopToolStripButton.PerformClick())
+        End Try
         Dim lines() As String = File.ReadAllLines(record)
         Assert.Equal("Recording interval:0:1", lines(0))
         Assert.Equal(3, lines.Count(Function(l) l.StartsWith("Data:")))

@@ -18,9 +18,9 @@ Public Class RemoteForm
         Timer1.Enabled = True
     End Sub
 
+    ' The reading thread then only waits; it is a background thread and ends with the program.
     Private Sub RemoteForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ImageReader.connectFlag = False
-        ReadThread.Abort()
     End Sub
 
     ' Called on the reading thread with the bitmap it overwrites on the next frame, so a copy is shown.

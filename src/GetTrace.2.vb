@@ -180,6 +180,7 @@ Partial Public Class GetTrace
 
 
             TraReadCounter = 1
+            UnitString = UnitComboBox.Text
 
 
 

@@ -166,4 +166,20 @@ Public Class GetTraceFileTests
         Assert.True(lines.Length > 601)
     End Sub
 
+    <Fact>
+    Public Sub ChannelPowerBarsMeasureEachShownTrace()
+        Capture()
+        Run(Sub()
+                Click(G.ChannelPowerCheckBox)
+                Assert.True(G.IntervalPinkPictureBox.Visible)
+                ' Letting go of the pink window measures between the bars: the whole 180 MHz span.
+                Fire(G.IntervalPinkPictureBox, "MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+                Assert.Equal("180MHz", G.ChannelBWTr1Label.Text)
+                Assert.EndsWith("dBm", G.ChPowerLabelTr1Label.Text)
+                Assert.Equal("--", G.ChannelBWTr3Label.Text)
+                Click(G.ChannelPowerCheckBox)
+                Assert.False(G.IntervalPinkPictureBox.Visible)
+            End Sub)
+    End Sub
+
 End Class

@@ -280,7 +280,7 @@ Partial Public Class ReadTraceForm
     End Function
 #End Region
     '---------checking ip address---------------------------------------------
-    Private Sub IP1TextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub IP1TextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IP1TextBox.TextChanged
         If Not IP1TextBox.Text = "" Then
             ' The first octet must be 1..223, the other octets 0..255. An out-of-range value is
             ' replaced by the upper limit, and that change raises TextChanged again with a valid
@@ -298,7 +298,7 @@ Partial Public Class ReadTraceForm
 
     End Sub
     '----------------------------------
-    Private Sub IP2TextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub IP2TextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IP2TextBox.TextChanged
 
         If Not (IP2TextBox.Text = "") Then
             If (CDbl(IP2TextBox.Text) > 255 Or CDbl(IP2TextBox.Text) < 0) Then
@@ -311,7 +311,7 @@ Partial Public Class ReadTraceForm
         End If
     End Sub
     '------------------------------------------------
-    Private Sub IP3TextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub IP3TextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IP3TextBox.TextChanged
 
         If Not (IP3TextBox.Text = "") Then
             If (CDbl(IP3TextBox.Text) > 255 Or CDbl(IP3TextBox.Text) < 0) Then
@@ -336,7 +336,7 @@ Partial Public Class ReadTraceForm
     '--------------------------------------
 
     Private Sub IP1TextBox_KeyPress(ByVal sender As System.Object,
-              ByVal e As System.Windows.Forms.KeyPressEventArgs)
+              ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles IP1TextBox.KeyPress
         If (e.KeyChar >= "0" And e.KeyChar <= "9" _
                                Or e.KeyChar = ChrW(Keys.Back)) Then
             e.Handled = False
@@ -354,7 +354,7 @@ Partial Public Class ReadTraceForm
     End Sub
     '-------------------
     Private Sub IP2TextBox_KeyPress(ByVal sender As System.Object,
-              ByVal e As System.Windows.Forms.KeyPressEventArgs)
+              ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles IP2TextBox.KeyPress
         If (e.KeyChar >= "0" And e.KeyChar <= "9" _
                                Or e.KeyChar = ChrW(Keys.Back)) Then
             e.Handled = False
@@ -374,7 +374,7 @@ Partial Public Class ReadTraceForm
     End Sub
     '-------------------
     Private Sub IP3TextBox_KeyPress(ByVal sender As System.Object,
-              ByVal e As System.Windows.Forms.KeyPressEventArgs)
+              ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles IP3TextBox.KeyPress
         If (e.KeyChar >= "0" And e.KeyChar <= "9" _
                                Or e.KeyChar = ChrW(Keys.Back)) Then
             e.Handled = False
@@ -454,7 +454,7 @@ Partial Public Class ReadTraceForm
                 sender.Text = "0"
                 sender.Select(sender.Text.Length, 0)
             End If
-            If StartToolStripButton.Checked Then
+            If StartToolStripButton.Checked And Val(sender.Text) > 0 Then
                 tmpNumber = Fix(sender.Text * 10 ^ 6 - FreqStartValue) \ tmpPixel
                 If tmpNumber < 0 Then
                     tmpNumber = 0

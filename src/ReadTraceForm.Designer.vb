@@ -22,6 +22,7 @@ Partial Class ReadTraceForm
         Me.CableLossToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.PreampFactorToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator
+        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton
         Me.SaveToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.PrintToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.printerpreviewToolStripButton = New System.Windows.Forms.ToolStripButton
@@ -825,6 +826,9 @@ Partial Class ReadTraceForm
         '
         'ViewTraceSaveToolStripButton
         '
+        Me.ToolStripButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton1.Text = "Open traces"
+        Me.ToolStripButton1.Name = "ToolStripButton1"
         Me.ViewTraceSaveToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.ViewTraceSaveToolStripButton.Text = "Save traces"
         Me.ViewTraceSaveToolStripButton.Name = "ViewTraceSaveToolStripButton"
@@ -1068,7 +1072,7 @@ Partial Class ReadTraceForm
         '
         'ReadTraceToolStrip
         '
-        Me.ReadTraceToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SettingToolStripButton, Me.RefreshToolStripButton, Me.ToolStripSeparator1, Me.StartToolStripButton, Me.StopToolStripButton, Me.PictureToolStripButton, Me.ToolStripSeparator2, Me.ToolStripDropDownButton2, Me.ToolStripDropDownButton1, Me.ViewTraceSaveToolStripButton, Me.ToolStripSeparator3, Me.PeakTableToolStripButton, Me.EditPeakTableToolStripButton, Me.ProbeFactorToolStripButton, Me.CableLossToolStripButton, Me.PreampFactorToolStripButton, Me.ToolStripSeparator4, Me.SaveToolStripButton, Me.PrintToolStripButton, Me.printerpreviewToolStripButton, Me.ToolStripSeparator5, Me.WebToolStripButton})
+        Me.ReadTraceToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SettingToolStripButton, Me.RefreshToolStripButton, Me.ToolStripSeparator1, Me.StartToolStripButton, Me.StopToolStripButton, Me.PictureToolStripButton, Me.ToolStripSeparator2, Me.ToolStripDropDownButton2, Me.ToolStripDropDownButton1, Me.ViewTraceSaveToolStripButton, Me.ToolStripButton1, Me.ToolStripSeparator3, Me.PeakTableToolStripButton, Me.EditPeakTableToolStripButton, Me.ProbeFactorToolStripButton, Me.CableLossToolStripButton, Me.PreampFactorToolStripButton, Me.ToolStripSeparator4, Me.SaveToolStripButton, Me.PrintToolStripButton, Me.printerpreviewToolStripButton, Me.ToolStripSeparator5, Me.WebToolStripButton})
         Me.ReadTraceToolStrip.Location = New System.Drawing.Point(0, 0)
         Me.ReadTraceToolStrip.Size = New System.Drawing.Size(1260, 25)
         Me.ReadTraceToolStrip.TabIndex = 0
@@ -1414,7 +1418,7 @@ Partial Class ReadTraceForm
         Me.Peak1PictureBox.Location = New System.Drawing.Point(0, 0)
         Me.Peak1PictureBox.Size = New System.Drawing.Size(9, 9)
         Me.Peak1PictureBox.Image = New System.Drawing.Bitmap(9, 9)
-        Me.Peak1PictureBox.BackColor = System.Drawing.Color.Transparent
+        Me.Peak1PictureBox.BackColor = System.Drawing.Color.Red
         Me.Peak1PictureBox.Visible = False
         Me.Peak1PictureBox.Name = "Peak1PictureBox"
         '
@@ -1423,7 +1427,7 @@ Partial Class ReadTraceForm
         Me.Peak2PictureBox.Location = New System.Drawing.Point(0, 0)
         Me.Peak2PictureBox.Size = New System.Drawing.Size(9, 9)
         Me.Peak2PictureBox.Image = New System.Drawing.Bitmap(9, 9)
-        Me.Peak2PictureBox.BackColor = System.Drawing.Color.Transparent
+        Me.Peak2PictureBox.BackColor = System.Drawing.Color.Red
         Me.Peak2PictureBox.Visible = False
         Me.Peak2PictureBox.Name = "Peak2PictureBox"
         '
@@ -1432,7 +1436,7 @@ Partial Class ReadTraceForm
         Me.Peak3PictureBox.Location = New System.Drawing.Point(0, 0)
         Me.Peak3PictureBox.Size = New System.Drawing.Size(9, 9)
         Me.Peak3PictureBox.Image = New System.Drawing.Bitmap(9, 9)
-        Me.Peak3PictureBox.BackColor = System.Drawing.Color.Transparent
+        Me.Peak3PictureBox.BackColor = System.Drawing.Color.Red
         Me.Peak3PictureBox.Visible = False
         Me.Peak3PictureBox.Name = "Peak3PictureBox"
         '
@@ -1441,7 +1445,7 @@ Partial Class ReadTraceForm
         Me.Peak4PictureBox.Location = New System.Drawing.Point(0, 0)
         Me.Peak4PictureBox.Size = New System.Drawing.Size(9, 9)
         Me.Peak4PictureBox.Image = New System.Drawing.Bitmap(9, 9)
-        Me.Peak4PictureBox.BackColor = System.Drawing.Color.Transparent
+        Me.Peak4PictureBox.BackColor = System.Drawing.Color.Red
         Me.Peak4PictureBox.Visible = False
         Me.Peak4PictureBox.Name = "Peak4PictureBox"
         '
@@ -1450,7 +1454,7 @@ Partial Class ReadTraceForm
         Me.Peak5PictureBox.Location = New System.Drawing.Point(0, 0)
         Me.Peak5PictureBox.Size = New System.Drawing.Size(9, 9)
         Me.Peak5PictureBox.Image = New System.Drawing.Bitmap(9, 9)
-        Me.Peak5PictureBox.BackColor = System.Drawing.Color.Transparent
+        Me.Peak5PictureBox.BackColor = System.Drawing.Color.Red
         Me.Peak5PictureBox.Visible = False
         Me.Peak5PictureBox.Name = "Peak5PictureBox"
         '
@@ -1459,7 +1463,7 @@ Partial Class ReadTraceForm
         Me.Peak6PictureBox.Location = New System.Drawing.Point(0, 0)
         Me.Peak6PictureBox.Size = New System.Drawing.Size(9, 9)
         Me.Peak6PictureBox.Image = New System.Drawing.Bitmap(9, 9)
-        Me.Peak6PictureBox.BackColor = System.Drawing.Color.Transparent
+        Me.Peak6PictureBox.BackColor = System.Drawing.Color.Red
         Me.Peak6PictureBox.Visible = False
         Me.Peak6PictureBox.Name = "Peak6PictureBox"
         '
@@ -1468,7 +1472,7 @@ Partial Class ReadTraceForm
         Me.Peak7PictureBox.Location = New System.Drawing.Point(0, 0)
         Me.Peak7PictureBox.Size = New System.Drawing.Size(9, 9)
         Me.Peak7PictureBox.Image = New System.Drawing.Bitmap(9, 9)
-        Me.Peak7PictureBox.BackColor = System.Drawing.Color.Transparent
+        Me.Peak7PictureBox.BackColor = System.Drawing.Color.Red
         Me.Peak7PictureBox.Visible = False
         Me.Peak7PictureBox.Name = "Peak7PictureBox"
         '
@@ -1477,7 +1481,7 @@ Partial Class ReadTraceForm
         Me.Peak8PictureBox.Location = New System.Drawing.Point(0, 0)
         Me.Peak8PictureBox.Size = New System.Drawing.Size(9, 9)
         Me.Peak8PictureBox.Image = New System.Drawing.Bitmap(9, 9)
-        Me.Peak8PictureBox.BackColor = System.Drawing.Color.Transparent
+        Me.Peak8PictureBox.BackColor = System.Drawing.Color.Red
         Me.Peak8PictureBox.Visible = False
         Me.Peak8PictureBox.Name = "Peak8PictureBox"
         '
@@ -1486,7 +1490,7 @@ Partial Class ReadTraceForm
         Me.Peak9PictureBox.Location = New System.Drawing.Point(0, 0)
         Me.Peak9PictureBox.Size = New System.Drawing.Size(9, 9)
         Me.Peak9PictureBox.Image = New System.Drawing.Bitmap(9, 9)
-        Me.Peak9PictureBox.BackColor = System.Drawing.Color.Transparent
+        Me.Peak9PictureBox.BackColor = System.Drawing.Color.Red
         Me.Peak9PictureBox.Visible = False
         Me.Peak9PictureBox.Name = "Peak9PictureBox"
         '
@@ -1495,7 +1499,7 @@ Partial Class ReadTraceForm
         Me.Peak10PictureBox.Location = New System.Drawing.Point(0, 0)
         Me.Peak10PictureBox.Size = New System.Drawing.Size(9, 9)
         Me.Peak10PictureBox.Image = New System.Drawing.Bitmap(9, 9)
-        Me.Peak10PictureBox.BackColor = System.Drawing.Color.Transparent
+        Me.Peak10PictureBox.BackColor = System.Drawing.Color.Red
         Me.Peak10PictureBox.Visible = False
         Me.Peak10PictureBox.Name = "Peak10PictureBox"
         '
@@ -1504,7 +1508,7 @@ Partial Class ReadTraceForm
         Me.Peak11PictureBox.Location = New System.Drawing.Point(0, 0)
         Me.Peak11PictureBox.Size = New System.Drawing.Size(9, 9)
         Me.Peak11PictureBox.Image = New System.Drawing.Bitmap(9, 9)
-        Me.Peak11PictureBox.BackColor = System.Drawing.Color.Transparent
+        Me.Peak11PictureBox.BackColor = System.Drawing.Color.Red
         Me.Peak11PictureBox.Visible = False
         Me.Peak11PictureBox.Name = "Peak11PictureBox"
         '
@@ -1513,7 +1517,7 @@ Partial Class ReadTraceForm
         Me.Peak12PictureBox.Location = New System.Drawing.Point(0, 0)
         Me.Peak12PictureBox.Size = New System.Drawing.Size(9, 9)
         Me.Peak12PictureBox.Image = New System.Drawing.Bitmap(9, 9)
-        Me.Peak12PictureBox.BackColor = System.Drawing.Color.Transparent
+        Me.Peak12PictureBox.BackColor = System.Drawing.Color.Red
         Me.Peak12PictureBox.Visible = False
         Me.Peak12PictureBox.Name = "Peak12PictureBox"
         '
@@ -1522,7 +1526,7 @@ Partial Class ReadTraceForm
         Me.Peak13PictureBox.Location = New System.Drawing.Point(0, 0)
         Me.Peak13PictureBox.Size = New System.Drawing.Size(9, 9)
         Me.Peak13PictureBox.Image = New System.Drawing.Bitmap(9, 9)
-        Me.Peak13PictureBox.BackColor = System.Drawing.Color.Transparent
+        Me.Peak13PictureBox.BackColor = System.Drawing.Color.Red
         Me.Peak13PictureBox.Visible = False
         Me.Peak13PictureBox.Name = "Peak13PictureBox"
         '
@@ -1531,7 +1535,7 @@ Partial Class ReadTraceForm
         Me.Peak14PictureBox.Location = New System.Drawing.Point(0, 0)
         Me.Peak14PictureBox.Size = New System.Drawing.Size(9, 9)
         Me.Peak14PictureBox.Image = New System.Drawing.Bitmap(9, 9)
-        Me.Peak14PictureBox.BackColor = System.Drawing.Color.Transparent
+        Me.Peak14PictureBox.BackColor = System.Drawing.Color.Red
         Me.Peak14PictureBox.Visible = False
         Me.Peak14PictureBox.Name = "Peak14PictureBox"
         '
@@ -1540,7 +1544,7 @@ Partial Class ReadTraceForm
         Me.Peak15PictureBox.Location = New System.Drawing.Point(0, 0)
         Me.Peak15PictureBox.Size = New System.Drawing.Size(9, 9)
         Me.Peak15PictureBox.Image = New System.Drawing.Bitmap(9, 9)
-        Me.Peak15PictureBox.BackColor = System.Drawing.Color.Transparent
+        Me.Peak15PictureBox.BackColor = System.Drawing.Color.Red
         Me.Peak15PictureBox.Visible = False
         Me.Peak15PictureBox.Name = "Peak15PictureBox"
         '
@@ -1549,7 +1553,7 @@ Partial Class ReadTraceForm
         Me.Peak16PictureBox.Location = New System.Drawing.Point(0, 0)
         Me.Peak16PictureBox.Size = New System.Drawing.Size(9, 9)
         Me.Peak16PictureBox.Image = New System.Drawing.Bitmap(9, 9)
-        Me.Peak16PictureBox.BackColor = System.Drawing.Color.Transparent
+        Me.Peak16PictureBox.BackColor = System.Drawing.Color.Red
         Me.Peak16PictureBox.Visible = False
         Me.Peak16PictureBox.Name = "Peak16PictureBox"
         '
@@ -1558,7 +1562,7 @@ Partial Class ReadTraceForm
         Me.Peak17PictureBox.Location = New System.Drawing.Point(0, 0)
         Me.Peak17PictureBox.Size = New System.Drawing.Size(9, 9)
         Me.Peak17PictureBox.Image = New System.Drawing.Bitmap(9, 9)
-        Me.Peak17PictureBox.BackColor = System.Drawing.Color.Transparent
+        Me.Peak17PictureBox.BackColor = System.Drawing.Color.Red
         Me.Peak17PictureBox.Visible = False
         Me.Peak17PictureBox.Name = "Peak17PictureBox"
         '
@@ -1567,7 +1571,7 @@ Partial Class ReadTraceForm
         Me.Peak18PictureBox.Location = New System.Drawing.Point(0, 0)
         Me.Peak18PictureBox.Size = New System.Drawing.Size(9, 9)
         Me.Peak18PictureBox.Image = New System.Drawing.Bitmap(9, 9)
-        Me.Peak18PictureBox.BackColor = System.Drawing.Color.Transparent
+        Me.Peak18PictureBox.BackColor = System.Drawing.Color.Red
         Me.Peak18PictureBox.Visible = False
         Me.Peak18PictureBox.Name = "Peak18PictureBox"
         '
@@ -1576,7 +1580,7 @@ Partial Class ReadTraceForm
         Me.Peak19PictureBox.Location = New System.Drawing.Point(0, 0)
         Me.Peak19PictureBox.Size = New System.Drawing.Size(9, 9)
         Me.Peak19PictureBox.Image = New System.Drawing.Bitmap(9, 9)
-        Me.Peak19PictureBox.BackColor = System.Drawing.Color.Transparent
+        Me.Peak19PictureBox.BackColor = System.Drawing.Color.Red
         Me.Peak19PictureBox.Visible = False
         Me.Peak19PictureBox.Name = "Peak19PictureBox"
         '
@@ -1585,7 +1589,7 @@ Partial Class ReadTraceForm
         Me.Peak20PictureBox.Location = New System.Drawing.Point(0, 0)
         Me.Peak20PictureBox.Size = New System.Drawing.Size(9, 9)
         Me.Peak20PictureBox.Image = New System.Drawing.Bitmap(9, 9)
-        Me.Peak20PictureBox.BackColor = System.Drawing.Color.Transparent
+        Me.Peak20PictureBox.BackColor = System.Drawing.Color.Red
         Me.Peak20PictureBox.Visible = False
         Me.Peak20PictureBox.Name = "Peak20PictureBox"
         '
@@ -2009,7 +2013,7 @@ Partial Class ReadTraceForm
         Me.OpenIntervalCheckBox.Location = New System.Drawing.Point(226, 98)
         Me.OpenIntervalCheckBox.Size = New System.Drawing.Size(130, 17)
         Me.OpenIntervalCheckBox.TabIndex = 9
-        Me.OpenIntervalCheckBox.Text = "Interval window"
+        Me.OpenIntervalCheckBox.Text = "Sweep interval"
         Me.OpenIntervalCheckBox.Name = "OpenIntervalCheckBox"
         '
         'GroupBox3
@@ -2190,6 +2194,7 @@ Partial Class ReadTraceForm
         Me.FailMaskComboBox.Size = New System.Drawing.Size(70, 20)
         Me.FailMaskComboBox.TabIndex = 3
         Me.FailMaskComboBox.Items.AddRange(New Object() {"0", "1", "2", "3", "4", "5", "6"})
+        Me.FailMaskComboBox.SelectedIndex = 0
         Me.FailMaskComboBox.Name = "FailMaskComboBox"
         '
         'FailMaskLabel
@@ -2250,6 +2255,7 @@ Partial Class ReadTraceForm
         Me.WaringMaskComboBox.Size = New System.Drawing.Size(70, 20)
         Me.WaringMaskComboBox.TabIndex = 8
         Me.WaringMaskComboBox.Items.AddRange(New Object() {"0", "1", "2", "3", "4", "5", "6"})
+        Me.WaringMaskComboBox.SelectedIndex = 6
         Me.WaringMaskComboBox.Name = "WaringMaskComboBox"
         '
         'WaringMaskLabel

@@ -105,12 +105,47 @@ Partial Public Class ReadTraceForm
     ''' Redraws the limit lines after the Limit Line dialog closes.
     ''' </summary>
     Public Sub ReDrawLimit()
+        ' A limit read from a file is read again, as the dialog may have changed or removed it.
+        If MainLabelLine.Tag IsNot Nothing Then
+            LimitLineCounter = ReadLimitFile(MainLabelLine.Tag, LimitLineValue)
+        End If
+        If AdditionalLabelLine.Tag IsNot Nothing Then
+            LimitLineAdditionalCounter = ReadLimitFile(AdditionalLabelLine.Tag, LimitLineAdditionalValue)
+        End If
+        DrawTraceImage()
+        PeakTableShow()
     End Sub
 
+    ''' <summary>
+    ''' Puts each edit-table marker on the trace at its frequency and fills its row; an empty box
+    ''' hides its marker.
+    ''' </summary>
     Private Sub ReDrawMarker()
+        For index = 1 To PEAK_COUNTER
+            Dim FreqText As String = Me.Controls.Find("EditFreq" & index & "TextBox", True)(0).Text
+            Dim Marker As Control = Me.Controls.Find("Peak" & index & "PictureBox", True)(0)
+            Dim RowLabels() As String = {"EditReadAmp" & index & "Label", "EditReadPeak" & index & "ProbeLabel", "EditReadPeak" & index & "CableLabel", "EditReadPeak" & index & "PreampLabel", _
+                                         "EditReadLevel" & index & "Label", "EditLimit" & index & "Label", "EditOver" & index & "Label", "EditWarning" & index & "Label", "EditFail" & index & "Label"}
+            If StartToolStripButton.Checked And FreqText <> "" AndAlso Val(FreqText) >= FREQ_MINVALUE Then
+                ShowPeakRow(RowLabels, Val(FreqText))
+                Marker.Location = New Point(Math.Min(600, FreqToPixel(Val(FreqText))), TraPixelValue(Math.Min(600, FreqToPixel(Val(FreqText)))))
+                Marker.Visible = True
+            Else
+                ShowPeakRow(RowLabels, Double.NaN)
+                Marker.Visible = False
+            End If
+        Next
     End Sub
 
+    ''' <summary>
+    ''' A clicked frequency is moved to the trace point drawn in its pixel, so that its row reads
+    ''' the level shown there.
+    ''' </summary>
     Private Sub EditPeakFreqFix(ByVal index As Integer)
+        Dim FreqBox As Control = Me.Controls.Find("EditFreq" & index & "TextBox", True)(0)
+        If Val(FreqBox.Text) >= FREQ_MINVALUE Then
+            FreqBox.Text = Peak_Table_Freq(Math.Min(600, FreqToPixel(Val(FreqBox.Text)))).ToString("0.000")
+        End If
     End Sub
 
     ''' <summary>

@@ -80,9 +80,14 @@ Partial Public Class ReadTraceForm
         PageTop = PageTop + 7 * 14 + 6
         e.Graphics.DrawImage(TracePictureBox.Image, PageLeft, PageTop, e.MarginBounds.Width, CInt(e.MarginBounds.Width * TracePictureBox.Image.Height / TracePictureBox.Image.Width))
         PageTop = PageTop + CInt(e.MarginBounds.Width * TracePictureBox.Image.Height / TracePictureBox.Image.Width) + 6
-        e.Graphics.DrawString("No    Freq (MHz)    Read    Probe    Cable    Preamp    Level    Limit    Over    Warn    Fail", ReportFont, Brushes.Black, PageLeft, PageTop)
-        For index = 1 To PEAK_COUNTER
-            e.Graphics.DrawString(Join(PeakRowText(index), "    "), ReportFont, Brushes.Black, PageLeft, PageTop + index * 14)
+        For index = 0 To PEAK_COUNTER
+            Dim RowText() As String = {"No", "Freq (MHz)", "Read", "Probe", "Cable", "Preamp", "Level", "Limit", "Over", "Warn", "Fail"}
+            If index > 0 Then
+                RowText = PeakRowText(index)
+            End If
+            For index2 = 0 To RowText.Length - 1
+                e.Graphics.DrawString(RowText(index2), ReportFont, Brushes.Black, PageLeft + index2 * e.MarginBounds.Width \ 11, PageTop + index * 14)
+            Next
         Next
         ReportFont.Dispose()
     End Sub

@@ -75,6 +75,20 @@ Public Class EmiLimitTests
     End Sub
 
     <Fact>
+    Public Sub OpenFolderButtonChoosesTheEmiFolder()
+        Dim other As String = Path.Combine(Folder, "other")
+        Directory.CreateDirectory(other)
+        File.WriteAllLines(Path.Combine(other, "second.csv"), {"1,50", "2,50"})
+        Run(Sub()
+                ' The dialog opens on the folder of the box; its OK keeps it and the lists are read from it.
+                R.EMIFolderTextBox.Text = other
+                Click(R.OpenFolderButton)
+                Assert.Equal(other, R.EMIFolderTextBox.Text)
+                Assert.Equal({"second.csv"}, R.AdditionalComboBox.Items.Cast(Of String)())
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RemovedLimitFileIsNoLongerDrawn()
         Run(Sub()
                 R.OtherMenuItem.DropDownItems.Cast(Of ToolStripItem)().First(Function(item) item.Text = "user.csv").PerformClick()

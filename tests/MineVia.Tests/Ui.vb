@@ -88,8 +88,8 @@ Friend Module Ui
                                                              shown.Add(open.Text & ": " & If(text Is Nothing, "", text.GetValue(open)))
                                                              open.Close()
                                                          ElseIf open.GetType().Name = "DialogForm" AndAlso open.Visible Then
-                                                             ' A file dialog: its FileName was set beforehand; press Save or Open.
-                                                             AllControls(open).OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+                                                             ' A file or folder dialog: its FileName or SelectedPath was set beforehand; press Save, Open or OK.
+                                                             AllControls(open).OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open" OrElse b.Text = "OK").PerformClick()
                                                          ElseIf open.Modal AndAlso DialogAnswer IsNot Nothing Then
                                                              DialogAnswer(open)
                                                          End If

@@ -278,15 +278,19 @@ Partial Public Class ReadTraceForm
         For Each DecadeValue As Double In {FREQ_MINVALUE, 0.01, 0.1, 1, 10, 100, 1000, FREQ_MAXVALUE}
             gbmp.DrawLine(Pens.DimGray, MAIN_SHIFT_X + FreqToPixel(DecadeValue), MAIN_SHIFT_Y, MAIN_SHIFT_X + FreqToPixel(DecadeValue), MAIN_SHIFT_Y + 450)
         Next
+        'the line colours are those of the limit labels under the trace
         DrawLimitLine(gbmp, Pens.Red, LimitLineValue, LimitLineCounter, 0)
         If CheckBoxMarginAdd.Checked Then
-            DrawLimitLine(gbmp, Pens.Magenta, LimitLineValue, LimitLineCounter, MarginAddNumericUpDown.Value)
+            DrawLimitLine(gbmp, Pens.Orange, LimitLineValue, LimitLineCounter, MarginAddNumericUpDown.Value)
         End If
         If AdditionalCheckBox.Checked Then
-            DrawLimitLine(gbmp, Pens.Orange, LimitLineAdditionalValue, LimitLineAdditionalCounter, 0)
+            DrawLimitLine(gbmp, Pens.Blue, LimitLineAdditionalValue, LimitLineAdditionalCounter, 0)
+            If CheckBoxMarginAdd.Checked Then
+                DrawLimitLine(gbmp, Pens.DarkCyan, LimitLineAdditionalValue, LimitLineAdditionalCounter, MarginAddNumericUpDown.Value)
+            End If
         End If
         If ThresholdCheckBox.Checked Then
-            gbmp.DrawLine(Pens.RoyalBlue, MAIN_SHIFT_X, MAIN_SHIFT_Y + LevelToPixel(ThresholdNumericUpDown.Value), MAIN_SHIFT_X + 600, MAIN_SHIFT_Y + LevelToPixel(ThresholdNumericUpDown.Value))
+            gbmp.DrawLine(Pens.Green, MAIN_SHIFT_X, MAIN_SHIFT_Y + LevelToPixel(ThresholdNumericUpDown.Value), MAIN_SHIFT_X + 600, MAIN_SHIFT_Y + LevelToPixel(ThresholdNumericUpDown.Value))
         End If
         DrawViewTrace(gbmp)
         If StartToolStripButton.Checked Then

@@ -80,8 +80,9 @@ Partial Public Class ReadTraceForm
         If CheckBoxMarginAdd.Checked Then
             MainMarLabelLine.Text = "Margin: -" & MarginAddNumericUpDown.Value & " dB"
         Else
-            MainMarLabelLine.Text = ""
+            MainMarLabelLine.Text = "Margin: --"
         End If
+        AdditionalMarLabelLine.Text = MainMarLabelLine.Text
         If StartFormFlag Then
             DrawTraceImage()
         End If

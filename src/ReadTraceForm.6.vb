@@ -164,7 +164,7 @@ Partial Public Class ReadTraceForm
     End Function
 
     Public Function DrawViewTrace(ByVal gbmp As Graphics)
-        Dim ViewTraceColor() As Color = {Color.Cyan, Color.Lime, Color.Orange, Color.Violet, Color.White, Color.Pink, Color.SkyBlue, Color.Gold, Color.SpringGreen, Color.Salmon}
+        Dim ViewTraceColor() As Color = {Color.Cyan, Color.Lime, Color.Violet, Color.White, Color.Pink, Color.SkyBlue, Color.Gold, Color.SpringGreen, Color.Salmon, Color.Khaki}
         For TraceSlot = 0 To MAIN_SHIFT_X - 1
             If ViewTraceToolStripMenuItemCheckedFlag(TraceSlot) Then
                 Dim ViewTracePen As New Pen(ViewTraceColor(TraceSlot))

@@ -2989,82 +2989,72 @@ Partial Class ReadTraceForm
         '
         'Peak1FreqLabel
         '
-        Me.Peak1FreqLabel.AutoSize = True
         Me.Peak1FreqLabel.Location = New System.Drawing.Point(32, 47)
         Me.Peak1FreqLabel.Text = "--"
-        Me.Peak1FreqLabel.AutoSize = False
+        Me.Peak1FreqLabel.Size = New System.Drawing.Size(70, 15)
         Me.Peak1FreqLabel.Name = "Peak1FreqLabel"
         '
         'ReadPeak1AmpLabel
         '
-        Me.ReadPeak1AmpLabel.AutoSize = True
         Me.ReadPeak1AmpLabel.Location = New System.Drawing.Point(106, 47)
         Me.ReadPeak1AmpLabel.Text = "--"
-        Me.ReadPeak1AmpLabel.AutoSize = False
+        Me.ReadPeak1AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak1AmpLabel.Name = "ReadPeak1AmpLabel"
         '
         'ReadPeak1ProbeLabel
         '
-        Me.ReadPeak1ProbeLabel.AutoSize = True
         Me.ReadPeak1ProbeLabel.Location = New System.Drawing.Point(158, 47)
         Me.ReadPeak1ProbeLabel.Text = "--"
-        Me.ReadPeak1ProbeLabel.AutoSize = False
+        Me.ReadPeak1ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak1ProbeLabel.Name = "ReadPeak1ProbeLabel"
         '
         'ReadPeak1CableLabel
         '
-        Me.ReadPeak1CableLabel.AutoSize = True
         Me.ReadPeak1CableLabel.Location = New System.Drawing.Point(206, 47)
         Me.ReadPeak1CableLabel.Text = "--"
-        Me.ReadPeak1CableLabel.AutoSize = False
+        Me.ReadPeak1CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak1CableLabel.Name = "ReadPeak1CableLabel"
         '
         'ReadPeak1PreampLabel
         '
-        Me.ReadPeak1PreampLabel.AutoSize = True
         Me.ReadPeak1PreampLabel.Location = New System.Drawing.Point(254, 47)
         Me.ReadPeak1PreampLabel.Text = "--"
-        Me.ReadPeak1PreampLabel.AutoSize = False
+        Me.ReadPeak1PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak1PreampLabel.Name = "ReadPeak1PreampLabel"
         '
         'Peak1AmpLabel
         '
-        Me.Peak1AmpLabel.AutoSize = True
         Me.Peak1AmpLabel.Location = New System.Drawing.Point(304, 47)
         Me.Peak1AmpLabel.Text = "--"
-        Me.Peak1AmpLabel.AutoSize = False
+        Me.Peak1AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.Peak1AmpLabel.Name = "Peak1AmpLabel"
         '
         'Limit1Label
         '
-        Me.Limit1Label.AutoSize = True
         Me.Limit1Label.Location = New System.Drawing.Point(356, 47)
         Me.Limit1Label.Text = "--"
-        Me.Limit1Label.AutoSize = False
+        Me.Limit1Label.Size = New System.Drawing.Size(46, 15)
         Me.Limit1Label.Name = "Limit1Label"
         '
         'Over1Label
         '
-        Me.Over1Label.AutoSize = True
         Me.Over1Label.Location = New System.Drawing.Point(404, 47)
         Me.Over1Label.Text = "--"
-        Me.Over1Label.AutoSize = False
+        Me.Over1Label.Size = New System.Drawing.Size(46, 15)
         Me.Over1Label.Name = "Over1Label"
         '
         'Warning1Label
         '
-        Me.Warning1Label.AutoSize = True
         Me.Warning1Label.Location = New System.Drawing.Point(452, 47)
         Me.Warning1Label.Text = "--"
-        Me.Warning1Label.AutoSize = False
+        Me.Warning1Label.Size = New System.Drawing.Size(46, 15)
         Me.Warning1Label.Name = "Warning1Label"
         '
         'Fail1Label
         '
-        Me.Fail1Label.AutoSize = True
         Me.Fail1Label.Location = New System.Drawing.Point(492, 47)
         Me.Fail1Label.Text = "--"
-        Me.Fail1Label.AutoSize = False
+        Me.Fail1Label.Size = New System.Drawing.Size(46, 15)
         Me.Fail1Label.Name = "Fail1Label"
         '
         'Label56
@@ -3076,82 +3066,72 @@ Partial Class ReadTraceForm
         '
         'Peak2FreqLabel
         '
-        Me.Peak2FreqLabel.AutoSize = True
         Me.Peak2FreqLabel.Location = New System.Drawing.Point(32, 66)
         Me.Peak2FreqLabel.Text = "--"
-        Me.Peak2FreqLabel.AutoSize = False
+        Me.Peak2FreqLabel.Size = New System.Drawing.Size(70, 15)
         Me.Peak2FreqLabel.Name = "Peak2FreqLabel"
         '
         'ReadPeak2AmpLabel
         '
-        Me.ReadPeak2AmpLabel.AutoSize = True
         Me.ReadPeak2AmpLabel.Location = New System.Drawing.Point(106, 66)
         Me.ReadPeak2AmpLabel.Text = "--"
-        Me.ReadPeak2AmpLabel.AutoSize = False
+        Me.ReadPeak2AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak2AmpLabel.Name = "ReadPeak2AmpLabel"
         '
         'ReadPeak2ProbeLabel
         '
-        Me.ReadPeak2ProbeLabel.AutoSize = True
         Me.ReadPeak2ProbeLabel.Location = New System.Drawing.Point(158, 66)
         Me.ReadPeak2ProbeLabel.Text = "--"
-        Me.ReadPeak2ProbeLabel.AutoSize = False
+        Me.ReadPeak2ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak2ProbeLabel.Name = "ReadPeak2ProbeLabel"
         '
         'ReadPeak2CableLabel
         '
-        Me.ReadPeak2CableLabel.AutoSize = True
         Me.ReadPeak2CableLabel.Location = New System.Drawing.Point(206, 66)
         Me.ReadPeak2CableLabel.Text = "--"
-        Me.ReadPeak2CableLabel.AutoSize = False
+        Me.ReadPeak2CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak2CableLabel.Name = "ReadPeak2CableLabel"
         '
         'ReadPeak2PreampLabel
         '
-        Me.ReadPeak2PreampLabel.AutoSize = True
         Me.ReadPeak2PreampLabel.Location = New System.Drawing.Point(254, 66)
         Me.ReadPeak2PreampLabel.Text = "--"
-        Me.ReadPeak2PreampLabel.AutoSize = False
+        Me.ReadPeak2PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak2PreampLabel.Name = "ReadPeak2PreampLabel"
         '
         'Peak2AmpLabel
         '
-        Me.Peak2AmpLabel.AutoSize = True
         Me.Peak2AmpLabel.Location = New System.Drawing.Point(304, 66)
         Me.Peak2AmpLabel.Text = "--"
-        Me.Peak2AmpLabel.AutoSize = False
+        Me.Peak2AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.Peak2AmpLabel.Name = "Peak2AmpLabel"
         '
         'Limit2Label
         '
-        Me.Limit2Label.AutoSize = True
         Me.Limit2Label.Location = New System.Drawing.Point(356, 66)
         Me.Limit2Label.Text = "--"
-        Me.Limit2Label.AutoSize = False
+        Me.Limit2Label.Size = New System.Drawing.Size(46, 15)
         Me.Limit2Label.Name = "Limit2Label"
         '
         'Over2Label
         '
-        Me.Over2Label.AutoSize = True
         Me.Over2Label.Location = New System.Drawing.Point(404, 66)
         Me.Over2Label.Text = "--"
-        Me.Over2Label.AutoSize = False
+        Me.Over2Label.Size = New System.Drawing.Size(46, 15)
         Me.Over2Label.Name = "Over2Label"
         '
         'Warning2Label
         '
-        Me.Warning2Label.AutoSize = True
         Me.Warning2Label.Location = New System.Drawing.Point(452, 66)
         Me.Warning2Label.Text = "--"
-        Me.Warning2Label.AutoSize = False
+        Me.Warning2Label.Size = New System.Drawing.Size(46, 15)
         Me.Warning2Label.Name = "Warning2Label"
         '
         'Fail2Label
         '
-        Me.Fail2Label.AutoSize = True
         Me.Fail2Label.Location = New System.Drawing.Point(492, 66)
         Me.Fail2Label.Text = "--"
-        Me.Fail2Label.AutoSize = False
+        Me.Fail2Label.Size = New System.Drawing.Size(46, 15)
         Me.Fail2Label.Name = "Fail2Label"
         '
         'Label57
@@ -3163,82 +3143,72 @@ Partial Class ReadTraceForm
         '
         'Peak3FreqLabel
         '
-        Me.Peak3FreqLabel.AutoSize = True
         Me.Peak3FreqLabel.Location = New System.Drawing.Point(32, 85)
         Me.Peak3FreqLabel.Text = "--"
-        Me.Peak3FreqLabel.AutoSize = False
+        Me.Peak3FreqLabel.Size = New System.Drawing.Size(70, 15)
         Me.Peak3FreqLabel.Name = "Peak3FreqLabel"
         '
         'ReadPeak3AmpLabel
         '
-        Me.ReadPeak3AmpLabel.AutoSize = True
         Me.ReadPeak3AmpLabel.Location = New System.Drawing.Point(106, 85)
         Me.ReadPeak3AmpLabel.Text = "--"
-        Me.ReadPeak3AmpLabel.AutoSize = False
+        Me.ReadPeak3AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak3AmpLabel.Name = "ReadPeak3AmpLabel"
         '
         'ReadPeak3ProbeLabel
         '
-        Me.ReadPeak3ProbeLabel.AutoSize = True
         Me.ReadPeak3ProbeLabel.Location = New System.Drawing.Point(158, 85)
         Me.ReadPeak3ProbeLabel.Text = "--"
-        Me.ReadPeak3ProbeLabel.AutoSize = False
+        Me.ReadPeak3ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak3ProbeLabel.Name = "ReadPeak3ProbeLabel"
         '
         'ReadPeak3CableLabel
         '
-        Me.ReadPeak3CableLabel.AutoSize = True
         Me.ReadPeak3CableLabel.Location = New System.Drawing.Point(206, 85)
         Me.ReadPeak3CableLabel.Text = "--"
-        Me.ReadPeak3CableLabel.AutoSize = False
+        Me.ReadPeak3CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak3CableLabel.Name = "ReadPeak3CableLabel"
         '
         'ReadPeak3PreampLabel
         '
-        Me.ReadPeak3PreampLabel.AutoSize = True
         Me.ReadPeak3PreampLabel.Location = New System.Drawing.Point(254, 85)
         Me.ReadPeak3PreampLabel.Text = "--"
-        Me.ReadPeak3PreampLabel.AutoSize = False
+        Me.ReadPeak3PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak3PreampLabel.Name = "ReadPeak3PreampLabel"
         '
         'Peak3AmpLabel
         '
-        Me.Peak3AmpLabel.AutoSize = True
         Me.Peak3AmpLabel.Location = New System.Drawing.Point(304, 85)
         Me.Peak3AmpLabel.Text = "--"
-        Me.Peak3AmpLabel.AutoSize = False
+        Me.Peak3AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.Peak3AmpLabel.Name = "Peak3AmpLabel"
         '
         'Limit3Label
         '
-        Me.Limit3Label.AutoSize = True
         Me.Limit3Label.Location = New System.Drawing.Point(356, 85)
         Me.Limit3Label.Text = "--"
-        Me.Limit3Label.AutoSize = False
+        Me.Limit3Label.Size = New System.Drawing.Size(46, 15)
         Me.Limit3Label.Name = "Limit3Label"
         '
         'Over3Label
         '
-        Me.Over3Label.AutoSize = True
         Me.Over3Label.Location = New System.Drawing.Point(404, 85)
         Me.Over3Label.Text = "--"
-        Me.Over3Label.AutoSize = False
+        Me.Over3Label.Size = New System.Drawing.Size(46, 15)
         Me.Over3Label.Name = "Over3Label"
         '
         'Warning3Label
         '
-        Me.Warning3Label.AutoSize = True
         Me.Warning3Label.Location = New System.Drawing.Point(452, 85)
         Me.Warning3Label.Text = "--"
-        Me.Warning3Label.AutoSize = False
+        Me.Warning3Label.Size = New System.Drawing.Size(46, 15)
         Me.Warning3Label.Name = "Warning3Label"
         '
         'Fail3Label
         '
-        Me.Fail3Label.AutoSize = True
         Me.Fail3Label.Location = New System.Drawing.Point(492, 85)
         Me.Fail3Label.Text = "--"
-        Me.Fail3Label.AutoSize = False
+        Me.Fail3Label.Size = New System.Drawing.Size(46, 15)
         Me.Fail3Label.Name = "Fail3Label"
         '
         'Label58
@@ -3250,82 +3220,72 @@ Partial Class ReadTraceForm
         '
         'Peak4FreqLabel
         '
-        Me.Peak4FreqLabel.AutoSize = True
         Me.Peak4FreqLabel.Location = New System.Drawing.Point(32, 104)
         Me.Peak4FreqLabel.Text = "--"
-        Me.Peak4FreqLabel.AutoSize = False
+        Me.Peak4FreqLabel.Size = New System.Drawing.Size(70, 15)
         Me.Peak4FreqLabel.Name = "Peak4FreqLabel"
         '
         'ReadPeak4AmpLabel
         '
-        Me.ReadPeak4AmpLabel.AutoSize = True
         Me.ReadPeak4AmpLabel.Location = New System.Drawing.Point(106, 104)
         Me.ReadPeak4AmpLabel.Text = "--"
-        Me.ReadPeak4AmpLabel.AutoSize = False
+        Me.ReadPeak4AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak4AmpLabel.Name = "ReadPeak4AmpLabel"
         '
         'ReadPeak4ProbeLabel
         '
-        Me.ReadPeak4ProbeLabel.AutoSize = True
         Me.ReadPeak4ProbeLabel.Location = New System.Drawing.Point(158, 104)
         Me.ReadPeak4ProbeLabel.Text = "--"
-        Me.ReadPeak4ProbeLabel.AutoSize = False
+        Me.ReadPeak4ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak4ProbeLabel.Name = "ReadPeak4ProbeLabel"
         '
         'ReadPeak4CableLabel
         '
-        Me.ReadPeak4CableLabel.AutoSize = True
         Me.ReadPeak4CableLabel.Location = New System.Drawing.Point(206, 104)
         Me.ReadPeak4CableLabel.Text = "--"
-        Me.ReadPeak4CableLabel.AutoSize = False
+        Me.ReadPeak4CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak4CableLabel.Name = "ReadPeak4CableLabel"
         '
         'ReadPeak4PreampLabel
         '
-        Me.ReadPeak4PreampLabel.AutoSize = True
         Me.ReadPeak4PreampLabel.Location = New System.Drawing.Point(254, 104)
         Me.ReadPeak4PreampLabel.Text = "--"
-        Me.ReadPeak4PreampLabel.AutoSize = False
+        Me.ReadPeak4PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak4PreampLabel.Name = "ReadPeak4PreampLabel"
         '
         'Peak4AmpLabel
         '
-        Me.Peak4AmpLabel.AutoSize = True
         Me.Peak4AmpLabel.Location = New System.Drawing.Point(304, 104)
         Me.Peak4AmpLabel.Text = "--"
-        Me.Peak4AmpLabel.AutoSize = False
+        Me.Peak4AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.Peak4AmpLabel.Name = "Peak4AmpLabel"
         '
         'Limit4Label
         '
-        Me.Limit4Label.AutoSize = True
         Me.Limit4Label.Location = New System.Drawing.Point(356, 104)
         Me.Limit4Label.Text = "--"
-        Me.Limit4Label.AutoSize = False
+        Me.Limit4Label.Size = New System.Drawing.Size(46, 15)
         Me.Limit4Label.Name = "Limit4Label"
         '
         'Over4Label
         '
-        Me.Over4Label.AutoSize = True
         Me.Over4Label.Location = New System.Drawing.Point(404, 104)
         Me.Over4Label.Text = "--"
-        Me.Over4Label.AutoSize = False
+        Me.Over4Label.Size = New System.Drawing.Size(46, 15)
         Me.Over4Label.Name = "Over4Label"
         '
         'Warning4Label
         '
-        Me.Warning4Label.AutoSize = True
         Me.Warning4Label.Location = New System.Drawing.Point(452, 104)
         Me.Warning4Label.Text = "--"
-        Me.Warning4Label.AutoSize = False
+        Me.Warning4Label.Size = New System.Drawing.Size(46, 15)
         Me.Warning4Label.Name = "Warning4Label"
         '
         'Fail4Label
         '
-        Me.Fail4Label.AutoSize = True
         Me.Fail4Label.Location = New System.Drawing.Point(492, 104)
         Me.Fail4Label.Text = "--"
-        Me.Fail4Label.AutoSize = False
+        Me.Fail4Label.Size = New System.Drawing.Size(46, 15)
         Me.Fail4Label.Name = "Fail4Label"
         '
         'Label59
@@ -3337,82 +3297,72 @@ Partial Class ReadTraceForm
         '
         'Peak5FreqLabel
         '
-        Me.Peak5FreqLabel.AutoSize = True
         Me.Peak5FreqLabel.Location = New System.Drawing.Point(32, 123)
         Me.Peak5FreqLabel.Text = "--"
-        Me.Peak5FreqLabel.AutoSize = False
+        Me.Peak5FreqLabel.Size = New System.Drawing.Size(70, 15)
         Me.Peak5FreqLabel.Name = "Peak5FreqLabel"
         '
         'ReadPeak5AmpLabel
         '
-        Me.ReadPeak5AmpLabel.AutoSize = True
         Me.ReadPeak5AmpLabel.Location = New System.Drawing.Point(106, 123)
         Me.ReadPeak5AmpLabel.Text = "--"
-        Me.ReadPeak5AmpLabel.AutoSize = False
+        Me.ReadPeak5AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak5AmpLabel.Name = "ReadPeak5AmpLabel"
         '
         'ReadPeak5ProbeLabel
         '
-        Me.ReadPeak5ProbeLabel.AutoSize = True
         Me.ReadPeak5ProbeLabel.Location = New System.Drawing.Point(158, 123)
         Me.ReadPeak5ProbeLabel.Text = "--"
-        Me.ReadPeak5ProbeLabel.AutoSize = False
+        Me.ReadPeak5ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak5ProbeLabel.Name = "ReadPeak5ProbeLabel"
         '
         'ReadPeak5CableLabel
         '
-        Me.ReadPeak5CableLabel.AutoSize = True
         Me.ReadPeak5CableLabel.Location = New System.Drawing.Point(206, 123)
         Me.ReadPeak5CableLabel.Text = "--"
-        Me.ReadPeak5CableLabel.AutoSize = False
+        Me.ReadPeak5CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak5CableLabel.Name = "ReadPeak5CableLabel"
         '
         'ReadPeak5PreampLabel
         '
-        Me.ReadPeak5PreampLabel.AutoSize = True
         Me.ReadPeak5PreampLabel.Location = New System.Drawing.Point(254, 123)
         Me.ReadPeak5PreampLabel.Text = "--"
-        Me.ReadPeak5PreampLabel.AutoSize = False
+        Me.ReadPeak5PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak5PreampLabel.Name = "ReadPeak5PreampLabel"
         '
         'Peak5AmpLabel
         '
-        Me.Peak5AmpLabel.AutoSize = True
         Me.Peak5AmpLabel.Location = New System.Drawing.Point(304, 123)
         Me.Peak5AmpLabel.Text = "--"
-        Me.Peak5AmpLabel.AutoSize = False
+        Me.Peak5AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.Peak5AmpLabel.Name = "Peak5AmpLabel"
         '
         'Limit5Label
         '
-        Me.Limit5Label.AutoSize = True
         Me.Limit5Label.Location = New System.Drawing.Point(356, 123)
         Me.Limit5Label.Text = "--"
-        Me.Limit5Label.AutoSize = False
+        Me.Limit5Label.Size = New System.Drawing.Size(46, 15)
         Me.Limit5Label.Name = "Limit5Label"
         '
         'Over5Label
         '
-        Me.Over5Label.AutoSize = True
         Me.Over5Label.Location = New System.Drawing.Point(404, 123)
         Me.Over5Label.Text = "--"
-        Me.Over5Label.AutoSize = False
+        Me.Over5Label.Size = New System.Drawing.Size(46, 15)
         Me.Over5Label.Name = "Over5Label"
         '
         'Warning5Label
         '
-        Me.Warning5Label.AutoSize = True
         Me.Warning5Label.Location = New System.Drawing.Point(452, 123)
         Me.Warning5Label.Text = "--"
-        Me.Warning5Label.AutoSize = False
+        Me.Warning5Label.Size = New System.Drawing.Size(46, 15)
         Me.Warning5Label.Name = "Warning5Label"
         '
         'Fail5Label
         '
-        Me.Fail5Label.AutoSize = True
         Me.Fail5Label.Location = New System.Drawing.Point(492, 123)
         Me.Fail5Label.Text = "--"
-        Me.Fail5Label.AutoSize = False
+        Me.Fail5Label.Size = New System.Drawing.Size(46, 15)
         Me.Fail5Label.Name = "Fail5Label"
         '
         'Label60
@@ -3424,82 +3374,72 @@ Partial Class ReadTraceForm
         '
         'Peak6FreqLabel
         '
-        Me.Peak6FreqLabel.AutoSize = True
         Me.Peak6FreqLabel.Location = New System.Drawing.Point(32, 142)
         Me.Peak6FreqLabel.Text = "--"
-        Me.Peak6FreqLabel.AutoSize = False
+        Me.Peak6FreqLabel.Size = New System.Drawing.Size(70, 15)
         Me.Peak6FreqLabel.Name = "Peak6FreqLabel"
         '
         'ReadPeak6AmpLabel
         '
-        Me.ReadPeak6AmpLabel.AutoSize = True
         Me.ReadPeak6AmpLabel.Location = New System.Drawing.Point(106, 142)
         Me.ReadPeak6AmpLabel.Text = "--"
-        Me.ReadPeak6AmpLabel.AutoSize = False
+        Me.ReadPeak6AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak6AmpLabel.Name = "ReadPeak6AmpLabel"
         '
         'ReadPeak6ProbeLabel
         '
-        Me.ReadPeak6ProbeLabel.AutoSize = True
         Me.ReadPeak6ProbeLabel.Location = New System.Drawing.Point(158, 142)
         Me.ReadPeak6ProbeLabel.Text = "--"
-        Me.ReadPeak6ProbeLabel.AutoSize = False
+        Me.ReadPeak6ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak6ProbeLabel.Name = "ReadPeak6ProbeLabel"
         '
         'ReadPeak6CableLabel
         '
-        Me.ReadPeak6CableLabel.AutoSize = True
         Me.ReadPeak6CableLabel.Location = New System.Drawing.Point(206, 142)
         Me.ReadPeak6CableLabel.Text = "--"
-        Me.ReadPeak6CableLabel.AutoSize = False
+        Me.ReadPeak6CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak6CableLabel.Name = "ReadPeak6CableLabel"
         '
         'ReadPeak6PreampLabel
         '
-        Me.ReadPeak6PreampLabel.AutoSize = True
         Me.ReadPeak6PreampLabel.Location = New System.Drawing.Point(254, 142)
         Me.ReadPeak6PreampLabel.Text = "--"
-        Me.ReadPeak6PreampLabel.AutoSize = False
+        Me.ReadPeak6PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak6PreampLabel.Name = "ReadPeak6PreampLabel"
         '
         'Peak6AmpLabel
         '
-        Me.Peak6AmpLabel.AutoSize = True
         Me.Peak6AmpLabel.Location = New System.Drawing.Point(304, 142)
         Me.Peak6AmpLabel.Text = "--"
-        Me.Peak6AmpLabel.AutoSize = False
+        Me.Peak6AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.Peak6AmpLabel.Name = "Peak6AmpLabel"
         '
         'Limit6Label
         '
-        Me.Limit6Label.AutoSize = True
         Me.Limit6Label.Location = New System.Drawing.Point(356, 142)
         Me.Limit6Label.Text = "--"
-        Me.Limit6Label.AutoSize = False
+        Me.Limit6Label.Size = New System.Drawing.Size(46, 15)
         Me.Limit6Label.Name = "Limit6Label"
         '
         'Over6Label
         '
-        Me.Over6Label.AutoSize = True
         Me.Over6Label.Location = New System.Drawing.Point(404, 142)
         Me.Over6Label.Text = "--"
-        Me.Over6Label.AutoSize = False
+        Me.Over6Label.Size = New System.Drawing.Size(46, 15)
         Me.Over6Label.Name = "Over6Label"
         '
         'Warning6Label
         '
-        Me.Warning6Label.AutoSize = True
         Me.Warning6Label.Location = New System.Drawing.Point(452, 142)
         Me.Warning6Label.Text = "--"
-        Me.Warning6Label.AutoSize = False
+        Me.Warning6Label.Size = New System.Drawing.Size(46, 15)
         Me.Warning6Label.Name = "Warning6Label"
         '
         'Fail6Label
         '
-        Me.Fail6Label.AutoSize = True
         Me.Fail6Label.Location = New System.Drawing.Point(492, 142)
         Me.Fail6Label.Text = "--"
-        Me.Fail6Label.AutoSize = False
+        Me.Fail6Label.Size = New System.Drawing.Size(46, 15)
         Me.Fail6Label.Name = "Fail6Label"
         '
         'Label61
@@ -3511,82 +3451,72 @@ Partial Class ReadTraceForm
         '
         'Peak7FreqLabel
         '
-        Me.Peak7FreqLabel.AutoSize = True
         Me.Peak7FreqLabel.Location = New System.Drawing.Point(32, 161)
         Me.Peak7FreqLabel.Text = "--"
-        Me.Peak7FreqLabel.AutoSize = False
+        Me.Peak7FreqLabel.Size = New System.Drawing.Size(70, 15)
         Me.Peak7FreqLabel.Name = "Peak7FreqLabel"
         '
         'ReadPeak7AmpLabel
         '
-        Me.ReadPeak7AmpLabel.AutoSize = True
         Me.ReadPeak7AmpLabel.Location = New System.Drawing.Point(106, 161)
         Me.ReadPeak7AmpLabel.Text = "--"
-        Me.ReadPeak7AmpLabel.AutoSize = False
+        Me.ReadPeak7AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak7AmpLabel.Name = "ReadPeak7AmpLabel"
         '
         'ReadPeak7ProbeLabel
         '
-        Me.ReadPeak7ProbeLabel.AutoSize = True
         Me.ReadPeak7ProbeLabel.Location = New System.Drawing.Point(158, 161)
         Me.ReadPeak7ProbeLabel.Text = "--"
-        Me.ReadPeak7ProbeLabel.AutoSize = False
+        Me.ReadPeak7ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak7ProbeLabel.Name = "ReadPeak7ProbeLabel"
         '
         'ReadPeak7CableLabel
         '
-        Me.ReadPeak7CableLabel.AutoSize = True
         Me.ReadPeak7CableLabel.Location = New System.Drawing.Point(206, 161)
         Me.ReadPeak7CableLabel.Text = "--"
-        Me.ReadPeak7CableLabel.AutoSize = False
+        Me.ReadPeak7CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak7CableLabel.Name = "ReadPeak7CableLabel"
         '
         'ReadPeak7PreampLabel
         '
-        Me.ReadPeak7PreampLabel.AutoSize = True
         Me.ReadPeak7PreampLabel.Location = New System.Drawing.Point(254, 161)
         Me.ReadPeak7PreampLabel.Text = "--"
-        Me.ReadPeak7PreampLabel.AutoSize = False
+        Me.ReadPeak7PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak7PreampLabel.Name = "ReadPeak7PreampLabel"
         '
         'Peak7AmpLabel
         '
-        Me.Peak7AmpLabel.AutoSize = True
         Me.Peak7AmpLabel.Location = New System.Drawing.Point(304, 161)
         Me.Peak7AmpLabel.Text = "--"
-        Me.Peak7AmpLabel.AutoSize = False
+        Me.Peak7AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.Peak7AmpLabel.Name = "Peak7AmpLabel"
         '
         'Limit7Label
         '
-        Me.Limit7Label.AutoSize = True
         Me.Limit7Label.Location = New System.Drawing.Point(356, 161)
         Me.Limit7Label.Text = "--"
-        Me.Limit7Label.AutoSize = False
+        Me.Limit7Label.Size = New System.Drawing.Size(46, 15)
         Me.Limit7Label.Name = "Limit7Label"
         '
         'Over7Label
         '
-        Me.Over7Label.AutoSize = True
         Me.Over7Label.Location = New System.Drawing.Point(404, 161)
         Me.Over7Label.Text = "--"
-        Me.Over7Label.AutoSize = False
+        Me.Over7Label.Size = New System.Drawing.Size(46, 15)
         Me.Over7Label.Name = "Over7Label"
         '
         'Warning7Label
         '
-        Me.Warning7Label.AutoSize = True
         Me.Warning7Label.Location = New System.Drawing.Point(452, 161)
         Me.Warning7Label.Text = "--"
-        Me.Warning7Label.AutoSize = False
+        Me.Warning7Label.Size = New System.Drawing.Size(46, 15)
         Me.Warning7Label.Name = "Warning7Label"
         '
         'Fail7Label
         '
-        Me.Fail7Label.AutoSize = True
         Me.Fail7Label.Location = New System.Drawing.Point(492, 161)
         Me.Fail7Label.Text = "--"
-        Me.Fail7Label.AutoSize = False
+        Me.Fail7Label.Size = New System.Drawing.Size(46, 15)
         Me.Fail7Label.Name = "Fail7Label"
         '
         'Label62
@@ -3598,82 +3528,72 @@ Partial Class ReadTraceForm
         '
         'Peak8FreqLabel
         '
-        Me.Peak8FreqLabel.AutoSize = True
         Me.Peak8FreqLabel.Location = New System.Drawing.Point(32, 180)
         Me.Peak8FreqLabel.Text = "--"
-        Me.Peak8FreqLabel.AutoSize = False
+        Me.Peak8FreqLabel.Size = New System.Drawing.Size(70, 15)
         Me.Peak8FreqLabel.Name = "Peak8FreqLabel"
         '
         'ReadPeak8AmpLabel
         '
-        Me.ReadPeak8AmpLabel.AutoSize = True
         Me.ReadPeak8AmpLabel.Location = New System.Drawing.Point(106, 180)
         Me.ReadPeak8AmpLabel.Text = "--"
-        Me.ReadPeak8AmpLabel.AutoSize = False
+        Me.ReadPeak8AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak8AmpLabel.Name = "ReadPeak8AmpLabel"
         '
         'ReadPeak8ProbeLabel
         '
-        Me.ReadPeak8ProbeLabel.AutoSize = True
         Me.ReadPeak8ProbeLabel.Location = New System.Drawing.Point(158, 180)
         Me.ReadPeak8ProbeLabel.Text = "--"
-        Me.ReadPeak8ProbeLabel.AutoSize = False
+        Me.ReadPeak8ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak8ProbeLabel.Name = "ReadPeak8ProbeLabel"
         '
         'ReadPeak8CableLabel
         '
-        Me.ReadPeak8CableLabel.AutoSize = True
         Me.ReadPeak8CableLabel.Location = New System.Drawing.Point(206, 180)
         Me.ReadPeak8CableLabel.Text = "--"
-        Me.ReadPeak8CableLabel.AutoSize = False
+        Me.ReadPeak8CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak8CableLabel.Name = "ReadPeak8CableLabel"
         '
         'ReadPeak8PreampLabel
         '
-        Me.ReadPeak8PreampLabel.AutoSize = True
         Me.ReadPeak8PreampLabel.Location = New System.Drawing.Point(254, 180)
         Me.ReadPeak8PreampLabel.Text = "--"
-        Me.ReadPeak8PreampLabel.AutoSize = False
+        Me.ReadPeak8PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak8PreampLabel.Name = "ReadPeak8PreampLabel"
         '
         'Peak8AmpLabel
         '
-        Me.Peak8AmpLabel.AutoSize = True
         Me.Peak8AmpLabel.Location = New System.Drawing.Point(304, 180)
         Me.Peak8AmpLabel.Text = "--"
-        Me.Peak8AmpLabel.AutoSize = False
+        Me.Peak8AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.Peak8AmpLabel.Name = "Peak8AmpLabel"
         '
         'Limit8Label
         '
-        Me.Limit8Label.AutoSize = True
         Me.Limit8Label.Location = New System.Drawing.Point(356, 180)
         Me.Limit8Label.Text = "--"
-        Me.Limit8Label.AutoSize = False
+        Me.Limit8Label.Size = New System.Drawing.Size(46, 15)
         Me.Limit8Label.Name = "Limit8Label"
         '
         'Over8Label
         '
-        Me.Over8Label.AutoSize = True
         Me.Over8Label.Location = New System.Drawing.Point(404, 180)
         Me.Over8Label.Text = "--"
-        Me.Over8Label.AutoSize = False
+        Me.Over8Label.Size = New System.Drawing.Size(46, 15)
         Me.Over8Label.Name = "Over8Label"
         '
         'Warning8Label
         '
-        Me.Warning8Label.AutoSize = True
         Me.Warning8Label.Location = New System.Drawing.Point(452, 180)
         Me.Warning8Label.Text = "--"
-        Me.Warning8Label.AutoSize = False
+        Me.Warning8Label.Size = New System.Drawing.Size(46, 15)
         Me.Warning8Label.Name = "Warning8Label"
         '
         'Fail8Label
         '
-        Me.Fail8Label.AutoSize = True
         Me.Fail8Label.Location = New System.Drawing.Point(492, 180)
         Me.Fail8Label.Text = "--"
-        Me.Fail8Label.AutoSize = False
+        Me.Fail8Label.Size = New System.Drawing.Size(46, 15)
         Me.Fail8Label.Name = "Fail8Label"
         '
         'Label63
@@ -3685,82 +3605,72 @@ Partial Class ReadTraceForm
         '
         'Peak9FreqLabel
         '
-        Me.Peak9FreqLabel.AutoSize = True
         Me.Peak9FreqLabel.Location = New System.Drawing.Point(32, 199)
         Me.Peak9FreqLabel.Text = "--"
-        Me.Peak9FreqLabel.AutoSize = False
+        Me.Peak9FreqLabel.Size = New System.Drawing.Size(70, 15)
         Me.Peak9FreqLabel.Name = "Peak9FreqLabel"
         '
         'ReadPeak9AmpLabel
         '
-        Me.ReadPeak9AmpLabel.AutoSize = True
         Me.ReadPeak9AmpLabel.Location = New System.Drawing.Point(106, 199)
         Me.ReadPeak9AmpLabel.Text = "--"
-        Me.ReadPeak9AmpLabel.AutoSize = False
+        Me.ReadPeak9AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak9AmpLabel.Name = "ReadPeak9AmpLabel"
         '
         'ReadPeak9ProbeLabel
         '
-        Me.ReadPeak9ProbeLabel.AutoSize = True
         Me.ReadPeak9ProbeLabel.Location = New System.Drawing.Point(158, 199)
         Me.ReadPeak9ProbeLabel.Text = "--"
-        Me.ReadPeak9ProbeLabel.AutoSize = False
+        Me.ReadPeak9ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak9ProbeLabel.Name = "ReadPeak9ProbeLabel"
         '
         'ReadPeak9CableLabel
         '
-        Me.ReadPeak9CableLabel.AutoSize = True
         Me.ReadPeak9CableLabel.Location = New System.Drawing.Point(206, 199)
         Me.ReadPeak9CableLabel.Text = "--"
-        Me.ReadPeak9CableLabel.AutoSize = False
+        Me.ReadPeak9CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak9CableLabel.Name = "ReadPeak9CableLabel"
         '
         'ReadPeak9PreampLabel
         '
-        Me.ReadPeak9PreampLabel.AutoSize = True
         Me.ReadPeak9PreampLabel.Location = New System.Drawing.Point(254, 199)
         Me.ReadPeak9PreampLabel.Text = "--"
-        Me.ReadPeak9PreampLabel.AutoSize = False
+        Me.ReadPeak9PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak9PreampLabel.Name = "ReadPeak9PreampLabel"
         '
         'Peak9AmpLabel
         '
-        Me.Peak9AmpLabel.AutoSize = True
         Me.Peak9AmpLabel.Location = New System.Drawing.Point(304, 199)
         Me.Peak9AmpLabel.Text = "--"
-        Me.Peak9AmpLabel.AutoSize = False
+        Me.Peak9AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.Peak9AmpLabel.Name = "Peak9AmpLabel"
         '
         'Limit9Label
         '
-        Me.Limit9Label.AutoSize = True
         Me.Limit9Label.Location = New System.Drawing.Point(356, 199)
         Me.Limit9Label.Text = "--"
-        Me.Limit9Label.AutoSize = False
+        Me.Limit9Label.Size = New System.Drawing.Size(46, 15)
         Me.Limit9Label.Name = "Limit9Label"
         '
         'Over9Label
         '
-        Me.Over9Label.AutoSize = True
         Me.Over9Label.Location = New System.Drawing.Point(404, 199)
         Me.Over9Label.Text = "--"
-        Me.Over9Label.AutoSize = False
+        Me.Over9Label.Size = New System.Drawing.Size(46, 15)
         Me.Over9Label.Name = "Over9Label"
         '
         'Warning9Label
         '
-        Me.Warning9Label.AutoSize = True
         Me.Warning9Label.Location = New System.Drawing.Point(452, 199)
         Me.Warning9Label.Text = "--"
-        Me.Warning9Label.AutoSize = False
+        Me.Warning9Label.Size = New System.Drawing.Size(46, 15)
         Me.Warning9Label.Name = "Warning9Label"
         '
         'Fail9Label
         '
-        Me.Fail9Label.AutoSize = True
         Me.Fail9Label.Location = New System.Drawing.Point(492, 199)
         Me.Fail9Label.Text = "--"
-        Me.Fail9Label.AutoSize = False
+        Me.Fail9Label.Size = New System.Drawing.Size(46, 15)
         Me.Fail9Label.Name = "Fail9Label"
         '
         'Label64
@@ -3772,82 +3682,72 @@ Partial Class ReadTraceForm
         '
         'Peak10FreqLabel
         '
-        Me.Peak10FreqLabel.AutoSize = True
         Me.Peak10FreqLabel.Location = New System.Drawing.Point(32, 218)
         Me.Peak10FreqLabel.Text = "--"
-        Me.Peak10FreqLabel.AutoSize = False
+        Me.Peak10FreqLabel.Size = New System.Drawing.Size(70, 15)
         Me.Peak10FreqLabel.Name = "Peak10FreqLabel"
         '
         'ReadPeak10AmpLabel
         '
-        Me.ReadPeak10AmpLabel.AutoSize = True
         Me.ReadPeak10AmpLabel.Location = New System.Drawing.Point(106, 218)
         Me.ReadPeak10AmpLabel.Text = "--"
-        Me.ReadPeak10AmpLabel.AutoSize = False
+        Me.ReadPeak10AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak10AmpLabel.Name = "ReadPeak10AmpLabel"
         '
         'ReadPeak10ProbeLabel
         '
-        Me.ReadPeak10ProbeLabel.AutoSize = True
         Me.ReadPeak10ProbeLabel.Location = New System.Drawing.Point(158, 218)
         Me.ReadPeak10ProbeLabel.Text = "--"
-        Me.ReadPeak10ProbeLabel.AutoSize = False
+        Me.ReadPeak10ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak10ProbeLabel.Name = "ReadPeak10ProbeLabel"
         '
         'ReadPeak10CableLabel
         '
-        Me.ReadPeak10CableLabel.AutoSize = True
         Me.ReadPeak10CableLabel.Location = New System.Drawing.Point(206, 218)
         Me.ReadPeak10CableLabel.Text = "--"
-        Me.ReadPeak10CableLabel.AutoSize = False
+        Me.ReadPeak10CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak10CableLabel.Name = "ReadPeak10CableLabel"
         '
         'ReadPeak10PreampLabel
         '
-        Me.ReadPeak10PreampLabel.AutoSize = True
         Me.ReadPeak10PreampLabel.Location = New System.Drawing.Point(254, 218)
         Me.ReadPeak10PreampLabel.Text = "--"
-        Me.ReadPeak10PreampLabel.AutoSize = False
+        Me.ReadPeak10PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak10PreampLabel.Name = "ReadPeak10PreampLabel"
         '
         'Peak10AmpLabel
         '
-        Me.Peak10AmpLabel.AutoSize = True
         Me.Peak10AmpLabel.Location = New System.Drawing.Point(304, 218)
         Me.Peak10AmpLabel.Text = "--"
-        Me.Peak10AmpLabel.AutoSize = False
+        Me.Peak10AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.Peak10AmpLabel.Name = "Peak10AmpLabel"
         '
         'Limit10Label
         '
-        Me.Limit10Label.AutoSize = True
         Me.Limit10Label.Location = New System.Drawing.Point(356, 218)
         Me.Limit10Label.Text = "--"
-        Me.Limit10Label.AutoSize = False
+        Me.Limit10Label.Size = New System.Drawing.Size(46, 15)
         Me.Limit10Label.Name = "Limit10Label"
         '
         'Over10Label
         '
-        Me.Over10Label.AutoSize = True
         Me.Over10Label.Location = New System.Drawing.Point(404, 218)
         Me.Over10Label.Text = "--"
-        Me.Over10Label.AutoSize = False
+        Me.Over10Label.Size = New System.Drawing.Size(46, 15)
         Me.Over10Label.Name = "Over10Label"
         '
         'Warning10Label
         '
-        Me.Warning10Label.AutoSize = True
         Me.Warning10Label.Location = New System.Drawing.Point(452, 218)
         Me.Warning10Label.Text = "--"
-        Me.Warning10Label.AutoSize = False
+        Me.Warning10Label.Size = New System.Drawing.Size(46, 15)
         Me.Warning10Label.Name = "Warning10Label"
         '
         'Fail10Label
         '
-        Me.Fail10Label.AutoSize = True
         Me.Fail10Label.Location = New System.Drawing.Point(492, 218)
         Me.Fail10Label.Text = "--"
-        Me.Fail10Label.AutoSize = False
+        Me.Fail10Label.Size = New System.Drawing.Size(46, 15)
         Me.Fail10Label.Name = "Fail10Label"
         '
         'Label65
@@ -3859,82 +3759,72 @@ Partial Class ReadTraceForm
         '
         'Peak11FreqLabel
         '
-        Me.Peak11FreqLabel.AutoSize = True
         Me.Peak11FreqLabel.Location = New System.Drawing.Point(32, 237)
         Me.Peak11FreqLabel.Text = "--"
-        Me.Peak11FreqLabel.AutoSize = False
+        Me.Peak11FreqLabel.Size = New System.Drawing.Size(70, 15)
         Me.Peak11FreqLabel.Name = "Peak11FreqLabel"
         '
         'ReadPeak11AmpLabel
         '
-        Me.ReadPeak11AmpLabel.AutoSize = True
         Me.ReadPeak11AmpLabel.Location = New System.Drawing.Point(106, 237)
         Me.ReadPeak11AmpLabel.Text = "--"
-        Me.ReadPeak11AmpLabel.AutoSize = False
+        Me.ReadPeak11AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak11AmpLabel.Name = "ReadPeak11AmpLabel"
         '
         'ReadPeak11ProbeLabel
         '
-        Me.ReadPeak11ProbeLabel.AutoSize = True
         Me.ReadPeak11ProbeLabel.Location = New System.Drawing.Point(158, 237)
         Me.ReadPeak11ProbeLabel.Text = "--"
-        Me.ReadPeak11ProbeLabel.AutoSize = False
+        Me.ReadPeak11ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak11ProbeLabel.Name = "ReadPeak11ProbeLabel"
         '
         'ReadPeak11CableLabel
         '
-        Me.ReadPeak11CableLabel.AutoSize = True
         Me.ReadPeak11CableLabel.Location = New System.Drawing.Point(206, 237)
         Me.ReadPeak11CableLabel.Text = "--"
-        Me.ReadPeak11CableLabel.AutoSize = False
+        Me.ReadPeak11CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak11CableLabel.Name = "ReadPeak11CableLabel"
         '
         'ReadPeak11PreampLabel
         '
-        Me.ReadPeak11PreampLabel.AutoSize = True
         Me.ReadPeak11PreampLabel.Location = New System.Drawing.Point(254, 237)
         Me.ReadPeak11PreampLabel.Text = "--"
-        Me.ReadPeak11PreampLabel.AutoSize = False
+        Me.ReadPeak11PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak11PreampLabel.Name = "ReadPeak11PreampLabel"
         '
         'Peak11AmpLabel
         '
-        Me.Peak11AmpLabel.AutoSize = True
         Me.Peak11AmpLabel.Location = New System.Drawing.Point(304, 237)
         Me.Peak11AmpLabel.Text = "--"
-        Me.Peak11AmpLabel.AutoSize = False
+        Me.Peak11AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.Peak11AmpLabel.Name = "Peak11AmpLabel"
         '
         'Limit11Label
         '
-        Me.Limit11Label.AutoSize = True
         Me.Limit11Label.Location = New System.Drawing.Point(356, 237)
         Me.Limit11Label.Text = "--"
-        Me.Limit11Label.AutoSize = False
+        Me.Limit11Label.Size = New System.Drawing.Size(46, 15)
         Me.Limit11Label.Name = "Limit11Label"
         '
         'Over11Label
         '
-        Me.Over11Label.AutoSize = True
         Me.Over11Label.Location = New System.Drawing.Point(404, 237)
         Me.Over11Label.Text = "--"
-        Me.Over11Label.AutoSize = False
+        Me.Over11Label.Size = New System.Drawing.Size(46, 15)
         Me.Over11Label.Name = "Over11Label"
         '
         'Warning11Label
         '
-        Me.Warning11Label.AutoSize = True
         Me.Warning11Label.Location = New System.Drawing.Point(452, 237)
         Me.Warning11Label.Text = "--"
-        Me.Warning11Label.AutoSize = False
+        Me.Warning11Label.Size = New System.Drawing.Size(46, 15)
         Me.Warning11Label.Name = "Warning11Label"
         '
         'Fail11Label
         '
-        Me.Fail11Label.AutoSize = True
         Me.Fail11Label.Location = New System.Drawing.Point(492, 237)
         Me.Fail11Label.Text = "--"
-        Me.Fail11Label.AutoSize = False
+        Me.Fail11Label.Size = New System.Drawing.Size(46, 15)
         Me.Fail11Label.Name = "Fail11Label"
         '
         'Label66
@@ -3946,82 +3836,72 @@ Partial Class ReadTraceForm
         '
         'Peak12FreqLabel
         '
-        Me.Peak12FreqLabel.AutoSize = True
         Me.Peak12FreqLabel.Location = New System.Drawing.Point(32, 256)
         Me.Peak12FreqLabel.Text = "--"
-        Me.Peak12FreqLabel.AutoSize = False
+        Me.Peak12FreqLabel.Size = New System.Drawing.Size(70, 15)
         Me.Peak12FreqLabel.Name = "Peak12FreqLabel"
         '
         'ReadPeak12AmpLabel
         '
-        Me.ReadPeak12AmpLabel.AutoSize = True
         Me.ReadPeak12AmpLabel.Location = New System.Drawing.Point(106, 256)
         Me.ReadPeak12AmpLabel.Text = "--"
-        Me.ReadPeak12AmpLabel.AutoSize = False
+        Me.ReadPeak12AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak12AmpLabel.Name = "ReadPeak12AmpLabel"
         '
         'ReadPeak12ProbeLabel
         '
-        Me.ReadPeak12ProbeLabel.AutoSize = True
         Me.ReadPeak12ProbeLabel.Location = New System.Drawing.Point(158, 256)
         Me.ReadPeak12ProbeLabel.Text = "--"
-        Me.ReadPeak12ProbeLabel.AutoSize = False
+        Me.ReadPeak12ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak12ProbeLabel.Name = "ReadPeak12ProbeLabel"
         '
         'ReadPeak12CableLabel
         '
-        Me.ReadPeak12CableLabel.AutoSize = True
         Me.ReadPeak12CableLabel.Location = New System.Drawing.Point(206, 256)
         Me.ReadPeak12CableLabel.Text = "--"
-        Me.ReadPeak12CableLabel.AutoSize = False
+        Me.ReadPeak12CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak12CableLabel.Name = "ReadPeak12CableLabel"
         '
         'ReadPeak12PreampLabel
         '
-        Me.ReadPeak12PreampLabel.AutoSize = True
         Me.ReadPeak12PreampLabel.Location = New System.Drawing.Point(254, 256)
         Me.ReadPeak12PreampLabel.Text = "--"
-        Me.ReadPeak12PreampLabel.AutoSize = False
+        Me.ReadPeak12PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak12PreampLabel.Name = "ReadPeak12PreampLabel"
         '
         'Peak12AmpLabel
         '
-        Me.Peak12AmpLabel.AutoSize = True
         Me.Peak12AmpLabel.Location = New System.Drawing.Point(304, 256)
         Me.Peak12AmpLabel.Text = "--"
-        Me.Peak12AmpLabel.AutoSize = False
+        Me.Peak12AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.Peak12AmpLabel.Name = "Peak12AmpLabel"
         '
         'Limit12Label
         '
-        Me.Limit12Label.AutoSize = True
         Me.Limit12Label.Location = New System.Drawing.Point(356, 256)
         Me.Limit12Label.Text = "--"
-        Me.Limit12Label.AutoSize = False
+        Me.Limit12Label.Size = New System.Drawing.Size(46, 15)
         Me.Limit12Label.Name = "Limit12Label"
         '
         'Over12Label
         '
-        Me.Over12Label.AutoSize = True
         Me.Over12Label.Location = New System.Drawing.Point(404, 256)
         Me.Over12Label.Text = "--"
-        Me.Over12Label.AutoSize = False
+        Me.Over12Label.Size = New System.Drawing.Size(46, 15)
         Me.Over12Label.Name = "Over12Label"
         '
         'Warning12Label
         '
-        Me.Warning12Label.AutoSize = True
         Me.Warning12Label.Location = New System.Drawing.Point(452, 256)
         Me.Warning12Label.Text = "--"
-        Me.Warning12Label.AutoSize = False
+        Me.Warning12Label.Size = New System.Drawing.Size(46, 15)
         Me.Warning12Label.Name = "Warning12Label"
         '
         'Fail12Label
         '
-        Me.Fail12Label.AutoSize = True
         Me.Fail12Label.Location = New System.Drawing.Point(492, 256)
         Me.Fail12Label.Text = "--"
-        Me.Fail12Label.AutoSize = False
+        Me.Fail12Label.Size = New System.Drawing.Size(46, 15)
         Me.Fail12Label.Name = "Fail12Label"
         '
         'Label67
@@ -4033,82 +3913,72 @@ Partial Class ReadTraceForm
         '
         'Peak13FreqLabel
         '
-        Me.Peak13FreqLabel.AutoSize = True
         Me.Peak13FreqLabel.Location = New System.Drawing.Point(32, 275)
         Me.Peak13FreqLabel.Text = "--"
-        Me.Peak13FreqLabel.AutoSize = False
+        Me.Peak13FreqLabel.Size = New System.Drawing.Size(70, 15)
         Me.Peak13FreqLabel.Name = "Peak13FreqLabel"
         '
         'ReadPeak13AmpLabel
         '
-        Me.ReadPeak13AmpLabel.AutoSize = True
         Me.ReadPeak13AmpLabel.Location = New System.Drawing.Point(106, 275)
         Me.ReadPeak13AmpLabel.Text = "--"
-        Me.ReadPeak13AmpLabel.AutoSize = False
+        Me.ReadPeak13AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak13AmpLabel.Name = "ReadPeak13AmpLabel"
         '
         'ReadPeak13ProbeLabel
         '
-        Me.ReadPeak13ProbeLabel.AutoSize = True
         Me.ReadPeak13ProbeLabel.Location = New System.Drawing.Point(158, 275)
         Me.ReadPeak13ProbeLabel.Text = "--"
-        Me.ReadPeak13ProbeLabel.AutoSize = False
+        Me.ReadPeak13ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak13ProbeLabel.Name = "ReadPeak13ProbeLabel"
         '
         'ReadPeak13CableLabel
         '
-        Me.ReadPeak13CableLabel.AutoSize = True
         Me.ReadPeak13CableLabel.Location = New System.Drawing.Point(206, 275)
         Me.ReadPeak13CableLabel.Text = "--"
-        Me.ReadPeak13CableLabel.AutoSize = False
+        Me.ReadPeak13CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak13CableLabel.Name = "ReadPeak13CableLabel"
         '
         'ReadPeak13PreampLabel
         '
-        Me.ReadPeak13PreampLabel.AutoSize = True
         Me.ReadPeak13PreampLabel.Location = New System.Drawing.Point(254, 275)
         Me.ReadPeak13PreampLabel.Text = "--"
-        Me.ReadPeak13PreampLabel.AutoSize = False
+        Me.ReadPeak13PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak13PreampLabel.Name = "ReadPeak13PreampLabel"
         '
         'Peak13AmpLabel
         '
-        Me.Peak13AmpLabel.AutoSize = True
         Me.Peak13AmpLabel.Location = New System.Drawing.Point(304, 275)
         Me.Peak13AmpLabel.Text = "--"
-        Me.Peak13AmpLabel.AutoSize = False
+        Me.Peak13AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.Peak13AmpLabel.Name = "Peak13AmpLabel"
         '
         'Limit13Label
         '
-        Me.Limit13Label.AutoSize = True
         Me.Limit13Label.Location = New System.Drawing.Point(356, 275)
         Me.Limit13Label.Text = "--"
-        Me.Limit13Label.AutoSize = False
+        Me.Limit13Label.Size = New System.Drawing.Size(46, 15)
         Me.Limit13Label.Name = "Limit13Label"
         '
         'Over13Label
         '
-        Me.Over13Label.AutoSize = True
         Me.Over13Label.Location = New System.Drawing.Point(404, 275)
         Me.Over13Label.Text = "--"
-        Me.Over13Label.AutoSize = False
+        Me.Over13Label.Size = New System.Drawing.Size(46, 15)
         Me.Over13Label.Name = "Over13Label"
         '
         'Warning13Label
         '
-        Me.Warning13Label.AutoSize = True
         Me.Warning13Label.Location = New System.Drawing.Point(452, 275)
         Me.Warning13Label.Text = "--"
-        Me.Warning13Label.AutoSize = False
+        Me.Warning13Label.Size = New System.Drawing.Size(46, 15)
         Me.Warning13Label.Name = "Warning13Label"
         '
         'Fail13Label
         '
-        Me.Fail13Label.AutoSize = True
         Me.Fail13Label.Location = New System.Drawing.Point(492, 275)
         Me.Fail13Label.Text = "--"
-        Me.Fail13Label.AutoSize = False
+        Me.Fail13Label.Size = New System.Drawing.Size(46, 15)
         Me.Fail13Label.Name = "Fail13Label"
         '
         'Label68
@@ -4120,82 +3990,72 @@ Partial Class ReadTraceForm
         '
         'Peak14FreqLabel
         '
-        Me.Peak14FreqLabel.AutoSize = True
         Me.Peak14FreqLabel.Location = New System.Drawing.Point(32, 294)
         Me.Peak14FreqLabel.Text = "--"
-        Me.Peak14FreqLabel.AutoSize = False
+        Me.Peak14FreqLabel.Size = New System.Drawing.Size(70, 15)
         Me.Peak14FreqLabel.Name = "Peak14FreqLabel"
         '
         'ReadPeak14AmpLabel
         '
-        Me.ReadPeak14AmpLabel.AutoSize = True
         Me.ReadPeak14AmpLabel.Location = New System.Drawing.Point(106, 294)
         Me.ReadPeak14AmpLabel.Text = "--"
-        Me.ReadPeak14AmpLabel.AutoSize = False
+        Me.ReadPeak14AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak14AmpLabel.Name = "ReadPeak14AmpLabel"
         '
         'ReadPeak14ProbeLabel
         '
-        Me.ReadPeak14ProbeLabel.AutoSize = True
         Me.ReadPeak14ProbeLabel.Location = New System.Drawing.Point(158, 294)
         Me.ReadPeak14ProbeLabel.Text = "--"
-        Me.ReadPeak14ProbeLabel.AutoSize = False
+        Me.ReadPeak14ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak14ProbeLabel.Name = "ReadPeak14ProbeLabel"
         '
         'ReadPeak14CableLabel
         '
-        Me.ReadPeak14CableLabel.AutoSize = True
         Me.ReadPeak14CableLabel.Location = New System.Drawing.Point(206, 294)
         Me.ReadPeak14CableLabel.Text = "--"
-        Me.ReadPeak14CableLabel.AutoSize = False
+        Me.ReadPeak14CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak14CableLabel.Name = "ReadPeak14CableLabel"
         '
         'ReadPeak14PreampLabel
         '
-        Me.ReadPeak14PreampLabel.AutoSize = True
         Me.ReadPeak14PreampLabel.Location = New System.Drawing.Point(254, 294)
         Me.ReadPeak14PreampLabel.Text = "--"
-        Me.ReadPeak14PreampLabel.AutoSize = False
+        Me.ReadPeak14PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak14PreampLabel.Name = "ReadPeak14PreampLabel"
         '
         'Peak14AmpLabel
         '
-        Me.Peak14AmpLabel.AutoSize = True
         Me.Peak14AmpLabel.Location = New System.Drawing.Point(304, 294)
         Me.Peak14AmpLabel.Text = "--"
-        Me.Peak14AmpLabel.AutoSize = False
+        Me.Peak14AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.Peak14AmpLabel.Name = "Peak14AmpLabel"
         '
         'Limit14Label
         '
-        Me.Limit14Label.AutoSize = True
         Me.Limit14Label.Location = New System.Drawing.Point(356, 294)
         Me.Limit14Label.Text = "--"
-        Me.Limit14Label.AutoSize = False
+        Me.Limit14Label.Size = New System.Drawing.Size(46, 15)
         Me.Limit14Label.Name = "Limit14Label"
         '
         'Over14Label
         '
-        Me.Over14Label.AutoSize = True
         Me.Over14Label.Location = New System.Drawing.Point(404, 294)
         Me.Over14Label.Text = "--"
-        Me.Over14Label.AutoSize = False
+        Me.Over14Label.Size = New System.Drawing.Size(46, 15)
         Me.Over14Label.Name = "Over14Label"
         '
         'Warning14Label
         '
-        Me.Warning14Label.AutoSize = True
         Me.Warning14Label.Location = New System.Drawing.Point(452, 294)
         Me.Warning14Label.Text = "--"
-        Me.Warning14Label.AutoSize = False
+        Me.Warning14Label.Size = New System.Drawing.Size(46, 15)
         Me.Warning14Label.Name = "Warning14Label"
         '
         'Fail14Label
         '
-        Me.Fail14Label.AutoSize = True
         Me.Fail14Label.Location = New System.Drawing.Point(492, 294)
         Me.Fail14Label.Text = "--"
-        Me.Fail14Label.AutoSize = False
+        Me.Fail14Label.Size = New System.Drawing.Size(46, 15)
         Me.Fail14Label.Name = "Fail14Label"
         '
         'Label69
@@ -4207,82 +4067,72 @@ Partial Class ReadTraceForm
         '
         'Peak15FreqLabel
         '
-        Me.Peak15FreqLabel.AutoSize = True
         Me.Peak15FreqLabel.Location = New System.Drawing.Point(32, 313)
         Me.Peak15FreqLabel.Text = "--"
-        Me.Peak15FreqLabel.AutoSize = False
+        Me.Peak15FreqLabel.Size = New System.Drawing.Size(70, 15)
         Me.Peak15FreqLabel.Name = "Peak15FreqLabel"
         '
         'ReadPeak15AmpLabel
         '
-        Me.ReadPeak15AmpLabel.AutoSize = True
         Me.ReadPeak15AmpLabel.Location = New System.Drawing.Point(106, 313)
         Me.ReadPeak15AmpLabel.Text = "--"
-        Me.ReadPeak15AmpLabel.AutoSize = False
+        Me.ReadPeak15AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak15AmpLabel.Name = "ReadPeak15AmpLabel"
         '
         'ReadPeak15ProbeLabel
         '
-        Me.ReadPeak15ProbeLabel.AutoSize = True
         Me.ReadPeak15ProbeLabel.Location = New System.Drawing.Point(158, 313)
         Me.ReadPeak15ProbeLabel.Text = "--"
-        Me.ReadPeak15ProbeLabel.AutoSize = False
+        Me.ReadPeak15ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak15ProbeLabel.Name = "ReadPeak15ProbeLabel"
         '
         'ReadPeak15CableLabel
         '
-        Me.ReadPeak15CableLabel.AutoSize = True
         Me.ReadPeak15CableLabel.Location = New System.Drawing.Point(206, 313)
         Me.ReadPeak15CableLabel.Text = "--"
-        Me.ReadPeak15CableLabel.AutoSize = False
+        Me.ReadPeak15CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak15CableLabel.Name = "ReadPeak15CableLabel"
         '
         'ReadPeak15PreampLabel
         '
-        Me.ReadPeak15PreampLabel.AutoSize = True
         Me.ReadPeak15PreampLabel.Location = New System.Drawing.Point(254, 313)
         Me.ReadPeak15PreampLabel.Text = "--"
-        Me.ReadPeak15PreampLabel.AutoSize = False
+        Me.ReadPeak15PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak15PreampLabel.Name = "ReadPeak15PreampLabel"
         '
         'Peak15AmpLabel
         '
-        Me.Peak15AmpLabel.AutoSize = True
         Me.Peak15AmpLabel.Location = New System.Drawing.Point(304, 313)
         Me.Peak15AmpLabel.Text = "--"
-        Me.Peak15AmpLabel.AutoSize = False
+        Me.Peak15AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.Peak15AmpLabel.Name = "Peak15AmpLabel"
         '
         'Limit15Label
         '
-        Me.Limit15Label.AutoSize = True
         Me.Limit15Label.Location = New System.Drawing.Point(356, 313)
         Me.Limit15Label.Text = "--"
-        Me.Limit15Label.AutoSize = False
+        Me.Limit15Label.Size = New System.Drawing.Size(46, 15)
         Me.Limit15Label.Name = "Limit15Label"
         '
         'Over15Label
         '
-        Me.Over15Label.AutoSize = True
         Me.Over15Label.Location = New System.Drawing.Point(404, 313)
         Me.Over15Label.Text = "--"
-        Me.Over15Label.AutoSize = False
+        Me.Over15Label.Size = New System.Drawing.Size(46, 15)
         Me.Over15Label.Name = "Over15Label"
         '
         'Warning15Label
         '
-        Me.Warning15Label.AutoSize = True
         Me.Warning15Label.Location = New System.Drawing.Point(452, 313)
         Me.Warning15Label.Text = "--"
-        Me.Warning15Label.AutoSize = False
+        Me.Warning15Label.Size = New System.Drawing.Size(46, 15)
         Me.Warning15Label.Name = "Warning15Label"
         '
         'Fail15Label
         '
-        Me.Fail15Label.AutoSize = True
         Me.Fail15Label.Location = New System.Drawing.Point(492, 313)
         Me.Fail15Label.Text = "--"
-        Me.Fail15Label.AutoSize = False
+        Me.Fail15Label.Size = New System.Drawing.Size(46, 15)
         Me.Fail15Label.Name = "Fail15Label"
         '
         'Label70
@@ -4294,82 +4144,72 @@ Partial Class ReadTraceForm
         '
         'Peak16FreqLabel
         '
-        Me.Peak16FreqLabel.AutoSize = True
         Me.Peak16FreqLabel.Location = New System.Drawing.Point(32, 332)
         Me.Peak16FreqLabel.Text = "--"
-        Me.Peak16FreqLabel.AutoSize = False
+        Me.Peak16FreqLabel.Size = New System.Drawing.Size(70, 15)
         Me.Peak16FreqLabel.Name = "Peak16FreqLabel"
         '
         'ReadPeak16AmpLabel
         '
-        Me.ReadPeak16AmpLabel.AutoSize = True
         Me.ReadPeak16AmpLabel.Location = New System.Drawing.Point(106, 332)
         Me.ReadPeak16AmpLabel.Text = "--"
-        Me.ReadPeak16AmpLabel.AutoSize = False
+        Me.ReadPeak16AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak16AmpLabel.Name = "ReadPeak16AmpLabel"
         '
         'ReadPeak16ProbeLabel
         '
-        Me.ReadPeak16ProbeLabel.AutoSize = True
         Me.ReadPeak16ProbeLabel.Location = New System.Drawing.Point(158, 332)
         Me.ReadPeak16ProbeLabel.Text = "--"
-        Me.ReadPeak16ProbeLabel.AutoSize = False
+        Me.ReadPeak16ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak16ProbeLabel.Name = "ReadPeak16ProbeLabel"
         '
         'ReadPeak16CableLabel
         '
-        Me.ReadPeak16CableLabel.AutoSize = True
         Me.ReadPeak16CableLabel.Location = New System.Drawing.Point(206, 332)
         Me.ReadPeak16CableLabel.Text = "--"
-        Me.ReadPeak16CableLabel.AutoSize = False
+        Me.ReadPeak16CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak16CableLabel.Name = "ReadPeak16CableLabel"
         '
         'ReadPeak16PreampLabel
         '
-        Me.ReadPeak16PreampLabel.AutoSize = True
         Me.ReadPeak16PreampLabel.Location = New System.Drawing.Point(254, 332)
         Me.ReadPeak16PreampLabel.Text = "--"
-        Me.ReadPeak16PreampLabel.AutoSize = False
+        Me.ReadPeak16PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak16PreampLabel.Name = "ReadPeak16PreampLabel"
         '
         'Peak16AmpLabel
         '
-        Me.Peak16AmpLabel.AutoSize = True
         Me.Peak16AmpLabel.Location = New System.Drawing.Point(304, 332)
         Me.Peak16AmpLabel.Text = "--"
-        Me.Peak16AmpLabel.AutoSize = False
+        Me.Peak16AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.Peak16AmpLabel.Name = "Peak16AmpLabel"
         '
         'Limit16Label
         '
-        Me.Limit16Label.AutoSize = True
         Me.Limit16Label.Location = New System.Drawing.Point(356, 332)
         Me.Limit16Label.Text = "--"
-        Me.Limit16Label.AutoSize = False
+        Me.Limit16Label.Size = New System.Drawing.Size(46, 15)
         Me.Limit16Label.Name = "Limit16Label"
         '
         'Over16Label
         '
-        Me.Over16Label.AutoSize = True
         Me.Over16Label.Location = New System.Drawing.Point(404, 332)
         Me.Over16Label.Text = "--"
-        Me.Over16Label.AutoSize = False
+        Me.Over16Label.Size = New System.Drawing.Size(46, 15)
         Me.Over16Label.Name = "Over16Label"
         '
         'Warning16Label
         '
-        Me.Warning16Label.AutoSize = True
         Me.Warning16Label.Location = New System.Drawing.Point(452, 332)
         Me.Warning16Label.Text = "--"
-        Me.Warning16Label.AutoSize = False
+        Me.Warning16Label.Size = New System.Drawing.Size(46, 15)
         Me.Warning16Label.Name = "Warning16Label"
         '
         'Fail16Label
         '
-        Me.Fail16Label.AutoSize = True
         Me.Fail16Label.Location = New System.Drawing.Point(492, 332)
         Me.Fail16Label.Text = "--"
-        Me.Fail16Label.AutoSize = False
+        Me.Fail16Label.Size = New System.Drawing.Size(46, 15)
         Me.Fail16Label.Name = "Fail16Label"
         '
         'Label71
@@ -4381,82 +4221,72 @@ Partial Class ReadTraceForm
         '
         'Peak17FreqLabel
         '
-        Me.Peak17FreqLabel.AutoSize = True
         Me.Peak17FreqLabel.Location = New System.Drawing.Point(32, 351)
         Me.Peak17FreqLabel.Text = "--"
-        Me.Peak17FreqLabel.AutoSize = False
+        Me.Peak17FreqLabel.Size = New System.Drawing.Size(70, 15)
         Me.Peak17FreqLabel.Name = "Peak17FreqLabel"
         '
         'ReadPeak17AmpLabel
         '
-        Me.ReadPeak17AmpLabel.AutoSize = True
         Me.ReadPeak17AmpLabel.Location = New System.Drawing.Point(106, 351)
         Me.ReadPeak17AmpLabel.Text = "--"
-        Me.ReadPeak17AmpLabel.AutoSize = False
+        Me.ReadPeak17AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak17AmpLabel.Name = "ReadPeak17AmpLabel"
         '
         'ReadPeak17ProbeLabel
         '
-        Me.ReadPeak17ProbeLabel.AutoSize = True
         Me.ReadPeak17ProbeLabel.Location = New System.Drawing.Point(158, 351)
         Me.ReadPeak17ProbeLabel.Text = "--"
-        Me.ReadPeak17ProbeLabel.AutoSize = False
+        Me.ReadPeak17ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak17ProbeLabel.Name = "ReadPeak17ProbeLabel"
         '
         'ReadPeak17CableLabel
         '
-        Me.ReadPeak17CableLabel.AutoSize = True
         Me.ReadPeak17CableLabel.Location = New System.Drawing.Point(206, 351)
         Me.ReadPeak17CableLabel.Text = "--"
-        Me.ReadPeak17CableLabel.AutoSize = False
+        Me.ReadPeak17CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak17CableLabel.Name = "ReadPeak17CableLabel"
         '
         'ReadPeak17PreampLabel
         '
-        Me.ReadPeak17PreampLabel.AutoSize = True
         Me.ReadPeak17PreampLabel.Location = New System.Drawing.Point(254, 351)
         Me.ReadPeak17PreampLabel.Text = "--"
-        Me.ReadPeak17PreampLabel.AutoSize = False
+        Me.ReadPeak17PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak17PreampLabel.Name = "ReadPeak17PreampLabel"
         '
         'Peak17AmpLabel
         '
-        Me.Peak17AmpLabel.AutoSize = True
         Me.Peak17AmpLabel.Location = New System.Drawing.Point(304, 351)
         Me.Peak17AmpLabel.Text = "--"
-        Me.Peak17AmpLabel.AutoSize = False
+        Me.Peak17AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.Peak17AmpLabel.Name = "Peak17AmpLabel"
         '
         'Limit17Label
         '
-        Me.Limit17Label.AutoSize = True
         Me.Limit17Label.Location = New System.Drawing.Point(356, 351)
         Me.Limit17Label.Text = "--"
-        Me.Limit17Label.AutoSize = False
+        Me.Limit17Label.Size = New System.Drawing.Size(46, 15)
         Me.Limit17Label.Name = "Limit17Label"
         '
         'Over17Label
         '
-        Me.Over17Label.AutoSize = True
         Me.Over17Label.Location = New System.Drawing.Point(404, 351)
         Me.Over17Label.Text = "--"
-        Me.Over17Label.AutoSize = False
+        Me.Over17Label.Size = New System.Drawing.Size(46, 15)
         Me.Over17Label.Name = "Over17Label"
         '
         'Warning17Label
         '
-        Me.Warning17Label.AutoSize = True
         Me.Warning17Label.Location = New System.Drawing.Point(452, 351)
         Me.Warning17Label.Text = "--"
-        Me.Warning17Label.AutoSize = False
+        Me.Warning17Label.Size = New System.Drawing.Size(46, 15)
         Me.Warning17Label.Name = "Warning17Label"
         '
         'Fail17Label
         '
-        Me.Fail17Label.AutoSize = True
         Me.Fail17Label.Location = New System.Drawing.Point(492, 351)
         Me.Fail17Label.Text = "--"
-        Me.Fail17Label.AutoSize = False
+        Me.Fail17Label.Size = New System.Drawing.Size(46, 15)
         Me.Fail17Label.Name = "Fail17Label"
         '
         'Label72
@@ -4468,82 +4298,72 @@ Partial Class ReadTraceForm
         '
         'Peak18FreqLabel
         '
-        Me.Peak18FreqLabel.AutoSize = True
         Me.Peak18FreqLabel.Location = New System.Drawing.Point(32, 370)
         Me.Peak18FreqLabel.Text = "--"
-        Me.Peak18FreqLabel.AutoSize = False
+        Me.Peak18FreqLabel.Size = New System.Drawing.Size(70, 15)
         Me.Peak18FreqLabel.Name = "Peak18FreqLabel"
         '
         'ReadPeak18AmpLabel
         '
-        Me.ReadPeak18AmpLabel.AutoSize = True
         Me.ReadPeak18AmpLabel.Location = New System.Drawing.Point(106, 370)
         Me.ReadPeak18AmpLabel.Text = "--"
-        Me.ReadPeak18AmpLabel.AutoSize = False
+        Me.ReadPeak18AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak18AmpLabel.Name = "ReadPeak18AmpLabel"
         '
         'ReadPeak18ProbeLabel
         '
-        Me.ReadPeak18ProbeLabel.AutoSize = True
         Me.ReadPeak18ProbeLabel.Location = New System.Drawing.Point(158, 370)
         Me.ReadPeak18ProbeLabel.Text = "--"
-        Me.ReadPeak18ProbeLabel.AutoSize = False
+        Me.ReadPeak18ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak18ProbeLabel.Name = "ReadPeak18ProbeLabel"
         '
         'ReadPeak18CableLabel
         '
-        Me.ReadPeak18CableLabel.AutoSize = True
         Me.ReadPeak18CableLabel.Location = New System.Drawing.Point(206, 370)
         Me.ReadPeak18CableLabel.Text = "--"
-        Me.ReadPeak18CableLabel.AutoSize = False
+        Me.ReadPeak18CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak18CableLabel.Name = "ReadPeak18CableLabel"
         '
         'ReadPeak18PreampLabel
         '
-        Me.ReadPeak18PreampLabel.AutoSize = True
         Me.ReadPeak18PreampLabel.Location = New System.Drawing.Point(254, 370)
         Me.ReadPeak18PreampLabel.Text = "--"
-        Me.ReadPeak18PreampLabel.AutoSize = False
+        Me.ReadPeak18PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak18PreampLabel.Name = "ReadPeak18PreampLabel"
         '
         'Peak18AmpLabel
         '
-        Me.Peak18AmpLabel.AutoSize = True
         Me.Peak18AmpLabel.Location = New System.Drawing.Point(304, 370)
         Me.Peak18AmpLabel.Text = "--"
-        Me.Peak18AmpLabel.AutoSize = False
+        Me.Peak18AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.Peak18AmpLabel.Name = "Peak18AmpLabel"
         '
         'Limit18Label
         '
-        Me.Limit18Label.AutoSize = True
         Me.Limit18Label.Location = New System.Drawing.Point(356, 370)
         Me.Limit18Label.Text = "--"
-        Me.Limit18Label.AutoSize = False
+        Me.Limit18Label.Size = New System.Drawing.Size(46, 15)
         Me.Limit18Label.Name = "Limit18Label"
         '
         'Over18Label
         '
-        Me.Over18Label.AutoSize = True
         Me.Over18Label.Location = New System.Drawing.Point(404, 370)
         Me.Over18Label.Text = "--"
-        Me.Over18Label.AutoSize = False
+        Me.Over18Label.Size = New System.Drawing.Size(46, 15)
         Me.Over18Label.Name = "Over18Label"
         '
         'Warning18Label
         '
-        Me.Warning18Label.AutoSize = True
         Me.Warning18Label.Location = New System.Drawing.Point(452, 370)
         Me.Warning18Label.Text = "--"
-        Me.Warning18Label.AutoSize = False
+        Me.Warning18Label.Size = New System.Drawing.Size(46, 15)
         Me.Warning18Label.Name = "Warning18Label"
         '
         'Fail18Label
         '
-        Me.Fail18Label.AutoSize = True
         Me.Fail18Label.Location = New System.Drawing.Point(492, 370)
         Me.Fail18Label.Text = "--"
-        Me.Fail18Label.AutoSize = False
+        Me.Fail18Label.Size = New System.Drawing.Size(46, 15)
         Me.Fail18Label.Name = "Fail18Label"
         '
         'Label73
@@ -4555,82 +4375,72 @@ Partial Class ReadTraceForm
         '
         'Peak19FreqLabel
         '
-        Me.Peak19FreqLabel.AutoSize = True
         Me.Peak19FreqLabel.Location = New System.Drawing.Point(32, 389)
         Me.Peak19FreqLabel.Text = "--"
-        Me.Peak19FreqLabel.AutoSize = False
+        Me.Peak19FreqLabel.Size = New System.Drawing.Size(70, 15)
         Me.Peak19FreqLabel.Name = "Peak19FreqLabel"
         '
         'ReadPeak19AmpLabel
         '
-        Me.ReadPeak19AmpLabel.AutoSize = True
         Me.ReadPeak19AmpLabel.Location = New System.Drawing.Point(106, 389)
         Me.ReadPeak19AmpLabel.Text = "--"
-        Me.ReadPeak19AmpLabel.AutoSize = False
+        Me.ReadPeak19AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak19AmpLabel.Name = "ReadPeak19AmpLabel"
         '
         'ReadPeak19ProbeLabel
         '
-        Me.ReadPeak19ProbeLabel.AutoSize = True
         Me.ReadPeak19ProbeLabel.Location = New System.Drawing.Point(158, 389)
         Me.ReadPeak19ProbeLabel.Text = "--"
-        Me.ReadPeak19ProbeLabel.AutoSize = False
+        Me.ReadPeak19ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak19ProbeLabel.Name = "ReadPeak19ProbeLabel"
         '
         'ReadPeak19CableLabel
         '
-        Me.ReadPeak19CableLabel.AutoSize = True
         Me.ReadPeak19CableLabel.Location = New System.Drawing.Point(206, 389)
         Me.ReadPeak19CableLabel.Text = "--"
-        Me.ReadPeak19CableLabel.AutoSize = False
+        Me.ReadPeak19CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak19CableLabel.Name = "ReadPeak19CableLabel"
         '
         'ReadPeak19PreampLabel
         '
-        Me.ReadPeak19PreampLabel.AutoSize = True
         Me.ReadPeak19PreampLabel.Location = New System.Drawing.Point(254, 389)
         Me.ReadPeak19PreampLabel.Text = "--"
-        Me.ReadPeak19PreampLabel.AutoSize = False
+        Me.ReadPeak19PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak19PreampLabel.Name = "ReadPeak19PreampLabel"
         '
         'Peak19AmpLabel
         '
-        Me.Peak19AmpLabel.AutoSize = True
         Me.Peak19AmpLabel.Location = New System.Drawing.Point(304, 389)
         Me.Peak19AmpLabel.Text = "--"
-        Me.Peak19AmpLabel.AutoSize = False
+        Me.Peak19AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.Peak19AmpLabel.Name = "Peak19AmpLabel"
         '
         'Limit19Label
         '
-        Me.Limit19Label.AutoSize = True
         Me.Limit19Label.Location = New System.Drawing.Point(356, 389)
         Me.Limit19Label.Text = "--"
-        Me.Limit19Label.AutoSize = False
+        Me.Limit19Label.Size = New System.Drawing.Size(46, 15)
         Me.Limit19Label.Name = "Limit19Label"
         '
         'Over19Label
         '
-        Me.Over19Label.AutoSize = True
         Me.Over19Label.Location = New System.Drawing.Point(404, 389)
         Me.Over19Label.Text = "--"
-        Me.Over19Label.AutoSize = False
+        Me.Over19Label.Size = New System.Drawing.Size(46, 15)
         Me.Over19Label.Name = "Over19Label"
         '
         'Warning19Label
         '
-        Me.Warning19Label.AutoSize = True
         Me.Warning19Label.Location = New System.Drawing.Point(452, 389)
         Me.Warning19Label.Text = "--"
-        Me.Warning19Label.AutoSize = False
+        Me.Warning19Label.Size = New System.Drawing.Size(46, 15)
         Me.Warning19Label.Name = "Warning19Label"
         '
         'Fail19Label
         '
-        Me.Fail19Label.AutoSize = True
         Me.Fail19Label.Location = New System.Drawing.Point(492, 389)
         Me.Fail19Label.Text = "--"
-        Me.Fail19Label.AutoSize = False
+        Me.Fail19Label.Size = New System.Drawing.Size(46, 15)
         Me.Fail19Label.Name = "Fail19Label"
         '
         'Label74
@@ -4642,82 +4452,72 @@ Partial Class ReadTraceForm
         '
         'Peak20FreqLabel
         '
-        Me.Peak20FreqLabel.AutoSize = True
         Me.Peak20FreqLabel.Location = New System.Drawing.Point(32, 408)
         Me.Peak20FreqLabel.Text = "--"
-        Me.Peak20FreqLabel.AutoSize = False
+        Me.Peak20FreqLabel.Size = New System.Drawing.Size(70, 15)
         Me.Peak20FreqLabel.Name = "Peak20FreqLabel"
         '
         'ReadPeak20AmpLabel
         '
-        Me.ReadPeak20AmpLabel.AutoSize = True
         Me.ReadPeak20AmpLabel.Location = New System.Drawing.Point(106, 408)
         Me.ReadPeak20AmpLabel.Text = "--"
-        Me.ReadPeak20AmpLabel.AutoSize = False
+        Me.ReadPeak20AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak20AmpLabel.Name = "ReadPeak20AmpLabel"
         '
         'ReadPeak20ProbeLabel
         '
-        Me.ReadPeak20ProbeLabel.AutoSize = True
         Me.ReadPeak20ProbeLabel.Location = New System.Drawing.Point(158, 408)
         Me.ReadPeak20ProbeLabel.Text = "--"
-        Me.ReadPeak20ProbeLabel.AutoSize = False
+        Me.ReadPeak20ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak20ProbeLabel.Name = "ReadPeak20ProbeLabel"
         '
         'ReadPeak20CableLabel
         '
-        Me.ReadPeak20CableLabel.AutoSize = True
         Me.ReadPeak20CableLabel.Location = New System.Drawing.Point(206, 408)
         Me.ReadPeak20CableLabel.Text = "--"
-        Me.ReadPeak20CableLabel.AutoSize = False
+        Me.ReadPeak20CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak20CableLabel.Name = "ReadPeak20CableLabel"
         '
         'ReadPeak20PreampLabel
         '
-        Me.ReadPeak20PreampLabel.AutoSize = True
         Me.ReadPeak20PreampLabel.Location = New System.Drawing.Point(254, 408)
         Me.ReadPeak20PreampLabel.Text = "--"
-        Me.ReadPeak20PreampLabel.AutoSize = False
+        Me.ReadPeak20PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.ReadPeak20PreampLabel.Name = "ReadPeak20PreampLabel"
         '
         'Peak20AmpLabel
         '
-        Me.Peak20AmpLabel.AutoSize = True
         Me.Peak20AmpLabel.Location = New System.Drawing.Point(304, 408)
         Me.Peak20AmpLabel.Text = "--"
-        Me.Peak20AmpLabel.AutoSize = False
+        Me.Peak20AmpLabel.Size = New System.Drawing.Size(46, 15)
         Me.Peak20AmpLabel.Name = "Peak20AmpLabel"
         '
         'Limit20Label
         '
-        Me.Limit20Label.AutoSize = True
         Me.Limit20Label.Location = New System.Drawing.Point(356, 408)
         Me.Limit20Label.Text = "--"
-        Me.Limit20Label.AutoSize = False
+        Me.Limit20Label.Size = New System.Drawing.Size(46, 15)
         Me.Limit20Label.Name = "Limit20Label"
         '
         'Over20Label
         '
-        Me.Over20Label.AutoSize = True
         Me.Over20Label.Location = New System.Drawing.Point(404, 408)
         Me.Over20Label.Text = "--"
-        Me.Over20Label.AutoSize = False
+        Me.Over20Label.Size = New System.Drawing.Size(46, 15)
         Me.Over20Label.Name = "Over20Label"
         '
         'Warning20Label
         '
-        Me.Warning20Label.AutoSize = True
         Me.Warning20Label.Location = New System.Drawing.Point(452, 408)
         Me.Warning20Label.Text = "--"
-        Me.Warning20Label.AutoSize = False
+        Me.Warning20Label.Size = New System.Drawing.Size(46, 15)
         Me.Warning20Label.Name = "Warning20Label"
         '
         'Fail20Label
         '
-        Me.Fail20Label.AutoSize = True
         Me.Fail20Label.Location = New System.Drawing.Point(492, 408)
         Me.Fail20Label.Text = "--"
-        Me.Fail20Label.AutoSize = False
+        Me.Fail20Label.Size = New System.Drawing.Size(46, 15)
         Me.Fail20Label.Name = "Fail20Label"
         '
         'PeakTableSortGroupBox
@@ -5083,74 +4883,65 @@ Partial Class ReadTraceForm
         '
         'EditReadAmp1Label
         '
-        Me.EditReadAmp1Label.AutoSize = True
         Me.EditReadAmp1Label.Location = New System.Drawing.Point(106, 47)
         Me.EditReadAmp1Label.Text = "--"
-        Me.EditReadAmp1Label.AutoSize = False
+        Me.EditReadAmp1Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadAmp1Label.Name = "EditReadAmp1Label"
         '
         'EditReadPeak1ProbeLabel
         '
-        Me.EditReadPeak1ProbeLabel.AutoSize = True
         Me.EditReadPeak1ProbeLabel.Location = New System.Drawing.Point(158, 47)
         Me.EditReadPeak1ProbeLabel.Text = "--"
-        Me.EditReadPeak1ProbeLabel.AutoSize = False
+        Me.EditReadPeak1ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak1ProbeLabel.Name = "EditReadPeak1ProbeLabel"
         '
         'EditReadPeak1CableLabel
         '
-        Me.EditReadPeak1CableLabel.AutoSize = True
         Me.EditReadPeak1CableLabel.Location = New System.Drawing.Point(206, 47)
         Me.EditReadPeak1CableLabel.Text = "--"
-        Me.EditReadPeak1CableLabel.AutoSize = False
+        Me.EditReadPeak1CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak1CableLabel.Name = "EditReadPeak1CableLabel"
         '
         'EditReadPeak1PreampLabel
         '
-        Me.EditReadPeak1PreampLabel.AutoSize = True
         Me.EditReadPeak1PreampLabel.Location = New System.Drawing.Point(254, 47)
         Me.EditReadPeak1PreampLabel.Text = "--"
-        Me.EditReadPeak1PreampLabel.AutoSize = False
+        Me.EditReadPeak1PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak1PreampLabel.Name = "EditReadPeak1PreampLabel"
         '
         'EditReadLevel1Label
         '
-        Me.EditReadLevel1Label.AutoSize = True
         Me.EditReadLevel1Label.Location = New System.Drawing.Point(304, 47)
         Me.EditReadLevel1Label.Text = "--"
-        Me.EditReadLevel1Label.AutoSize = False
+        Me.EditReadLevel1Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadLevel1Label.Name = "EditReadLevel1Label"
         '
         'EditLimit1Label
         '
-        Me.EditLimit1Label.AutoSize = True
         Me.EditLimit1Label.Location = New System.Drawing.Point(356, 47)
         Me.EditLimit1Label.Text = "--"
-        Me.EditLimit1Label.AutoSize = False
+        Me.EditLimit1Label.Size = New System.Drawing.Size(46, 15)
         Me.EditLimit1Label.Name = "EditLimit1Label"
         '
         'EditOver1Label
         '
-        Me.EditOver1Label.AutoSize = True
         Me.EditOver1Label.Location = New System.Drawing.Point(404, 47)
         Me.EditOver1Label.Text = "--"
-        Me.EditOver1Label.AutoSize = False
+        Me.EditOver1Label.Size = New System.Drawing.Size(46, 15)
         Me.EditOver1Label.Name = "EditOver1Label"
         '
         'EditWarning1Label
         '
-        Me.EditWarning1Label.AutoSize = True
         Me.EditWarning1Label.Location = New System.Drawing.Point(452, 47)
         Me.EditWarning1Label.Text = "--"
-        Me.EditWarning1Label.AutoSize = False
+        Me.EditWarning1Label.Size = New System.Drawing.Size(46, 15)
         Me.EditWarning1Label.Name = "EditWarning1Label"
         '
         'EditFail1Label
         '
-        Me.EditFail1Label.AutoSize = True
         Me.EditFail1Label.Location = New System.Drawing.Point(492, 47)
         Me.EditFail1Label.Text = "--"
-        Me.EditFail1Label.AutoSize = False
+        Me.EditFail1Label.Size = New System.Drawing.Size(46, 15)
         Me.EditFail1Label.Name = "EditFail1Label"
         '
         'Label361
@@ -5171,74 +4962,65 @@ Partial Class ReadTraceForm
         '
         'EditReadAmp2Label
         '
-        Me.EditReadAmp2Label.AutoSize = True
         Me.EditReadAmp2Label.Location = New System.Drawing.Point(106, 66)
         Me.EditReadAmp2Label.Text = "--"
-        Me.EditReadAmp2Label.AutoSize = False
+        Me.EditReadAmp2Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadAmp2Label.Name = "EditReadAmp2Label"
         '
         'EditReadPeak2ProbeLabel
         '
-        Me.EditReadPeak2ProbeLabel.AutoSize = True
         Me.EditReadPeak2ProbeLabel.Location = New System.Drawing.Point(158, 66)
         Me.EditReadPeak2ProbeLabel.Text = "--"
-        Me.EditReadPeak2ProbeLabel.AutoSize = False
+        Me.EditReadPeak2ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak2ProbeLabel.Name = "EditReadPeak2ProbeLabel"
         '
         'EditReadPeak2CableLabel
         '
-        Me.EditReadPeak2CableLabel.AutoSize = True
         Me.EditReadPeak2CableLabel.Location = New System.Drawing.Point(206, 66)
         Me.EditReadPeak2CableLabel.Text = "--"
-        Me.EditReadPeak2CableLabel.AutoSize = False
+        Me.EditReadPeak2CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak2CableLabel.Name = "EditReadPeak2CableLabel"
         '
         'EditReadPeak2PreampLabel
         '
-        Me.EditReadPeak2PreampLabel.AutoSize = True
         Me.EditReadPeak2PreampLabel.Location = New System.Drawing.Point(254, 66)
         Me.EditReadPeak2PreampLabel.Text = "--"
-        Me.EditReadPeak2PreampLabel.AutoSize = False
+        Me.EditReadPeak2PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak2PreampLabel.Name = "EditReadPeak2PreampLabel"
         '
         'EditReadLevel2Label
         '
-        Me.EditReadLevel2Label.AutoSize = True
         Me.EditReadLevel2Label.Location = New System.Drawing.Point(304, 66)
         Me.EditReadLevel2Label.Text = "--"
-        Me.EditReadLevel2Label.AutoSize = False
+        Me.EditReadLevel2Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadLevel2Label.Name = "EditReadLevel2Label"
         '
         'EditLimit2Label
         '
-        Me.EditLimit2Label.AutoSize = True
         Me.EditLimit2Label.Location = New System.Drawing.Point(356, 66)
         Me.EditLimit2Label.Text = "--"
-        Me.EditLimit2Label.AutoSize = False
+        Me.EditLimit2Label.Size = New System.Drawing.Size(46, 15)
         Me.EditLimit2Label.Name = "EditLimit2Label"
         '
         'EditOver2Label
         '
-        Me.EditOver2Label.AutoSize = True
         Me.EditOver2Label.Location = New System.Drawing.Point(404, 66)
         Me.EditOver2Label.Text = "--"
-        Me.EditOver2Label.AutoSize = False
+        Me.EditOver2Label.Size = New System.Drawing.Size(46, 15)
         Me.EditOver2Label.Name = "EditOver2Label"
         '
         'EditWarning2Label
         '
-        Me.EditWarning2Label.AutoSize = True
         Me.EditWarning2Label.Location = New System.Drawing.Point(452, 66)
         Me.EditWarning2Label.Text = "--"
-        Me.EditWarning2Label.AutoSize = False
+        Me.EditWarning2Label.Size = New System.Drawing.Size(46, 15)
         Me.EditWarning2Label.Name = "EditWarning2Label"
         '
         'EditFail2Label
         '
-        Me.EditFail2Label.AutoSize = True
         Me.EditFail2Label.Location = New System.Drawing.Point(492, 66)
         Me.EditFail2Label.Text = "--"
-        Me.EditFail2Label.AutoSize = False
+        Me.EditFail2Label.Size = New System.Drawing.Size(46, 15)
         Me.EditFail2Label.Name = "EditFail2Label"
         '
         'Label362
@@ -5259,74 +5041,65 @@ Partial Class ReadTraceForm
         '
         'EditReadAmp3Label
         '
-        Me.EditReadAmp3Label.AutoSize = True
         Me.EditReadAmp3Label.Location = New System.Drawing.Point(106, 85)
         Me.EditReadAmp3Label.Text = "--"
-        Me.EditReadAmp3Label.AutoSize = False
+        Me.EditReadAmp3Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadAmp3Label.Name = "EditReadAmp3Label"
         '
         'EditReadPeak3ProbeLabel
         '
-        Me.EditReadPeak3ProbeLabel.AutoSize = True
         Me.EditReadPeak3ProbeLabel.Location = New System.Drawing.Point(158, 85)
         Me.EditReadPeak3ProbeLabel.Text = "--"
-        Me.EditReadPeak3ProbeLabel.AutoSize = False
+        Me.EditReadPeak3ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak3ProbeLabel.Name = "EditReadPeak3ProbeLabel"
         '
         'EditReadPeak3CableLabel
         '
-        Me.EditReadPeak3CableLabel.AutoSize = True
         Me.EditReadPeak3CableLabel.Location = New System.Drawing.Point(206, 85)
         Me.EditReadPeak3CableLabel.Text = "--"
-        Me.EditReadPeak3CableLabel.AutoSize = False
+        Me.EditReadPeak3CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak3CableLabel.Name = "EditReadPeak3CableLabel"
         '
         'EditReadPeak3PreampLabel
         '
-        Me.EditReadPeak3PreampLabel.AutoSize = True
         Me.EditReadPeak3PreampLabel.Location = New System.Drawing.Point(254, 85)
         Me.EditReadPeak3PreampLabel.Text = "--"
-        Me.EditReadPeak3PreampLabel.AutoSize = False
+        Me.EditReadPeak3PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak3PreampLabel.Name = "EditReadPeak3PreampLabel"
         '
         'EditReadLevel3Label
         '
-        Me.EditReadLevel3Label.AutoSize = True
         Me.EditReadLevel3Label.Location = New System.Drawing.Point(304, 85)
         Me.EditReadLevel3Label.Text = "--"
-        Me.EditReadLevel3Label.AutoSize = False
+        Me.EditReadLevel3Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadLevel3Label.Name = "EditReadLevel3Label"
         '
         'EditLimit3Label
         '
-        Me.EditLimit3Label.AutoSize = True
         Me.EditLimit3Label.Location = New System.Drawing.Point(356, 85)
         Me.EditLimit3Label.Text = "--"
-        Me.EditLimit3Label.AutoSize = False
+        Me.EditLimit3Label.Size = New System.Drawing.Size(46, 15)
         Me.EditLimit3Label.Name = "EditLimit3Label"
         '
         'EditOver3Label
         '
-        Me.EditOver3Label.AutoSize = True
         Me.EditOver3Label.Location = New System.Drawing.Point(404, 85)
         Me.EditOver3Label.Text = "--"
-        Me.EditOver3Label.AutoSize = False
+        Me.EditOver3Label.Size = New System.Drawing.Size(46, 15)
         Me.EditOver3Label.Name = "EditOver3Label"
         '
         'EditWarning3Label
         '
-        Me.EditWarning3Label.AutoSize = True
         Me.EditWarning3Label.Location = New System.Drawing.Point(452, 85)
         Me.EditWarning3Label.Text = "--"
-        Me.EditWarning3Label.AutoSize = False
+        Me.EditWarning3Label.Size = New System.Drawing.Size(46, 15)
         Me.EditWarning3Label.Name = "EditWarning3Label"
         '
         'EditFail3Label
         '
-        Me.EditFail3Label.AutoSize = True
         Me.EditFail3Label.Location = New System.Drawing.Point(492, 85)
         Me.EditFail3Label.Text = "--"
-        Me.EditFail3Label.AutoSize = False
+        Me.EditFail3Label.Size = New System.Drawing.Size(46, 15)
         Me.EditFail3Label.Name = "EditFail3Label"
         '
         'Label363
@@ -5347,74 +5120,65 @@ Partial Class ReadTraceForm
         '
         'EditReadAmp4Label
         '
-        Me.EditReadAmp4Label.AutoSize = True
         Me.EditReadAmp4Label.Location = New System.Drawing.Point(106, 104)
         Me.EditReadAmp4Label.Text = "--"
-        Me.EditReadAmp4Label.AutoSize = False
+        Me.EditReadAmp4Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadAmp4Label.Name = "EditReadAmp4Label"
         '
         'EditReadPeak4ProbeLabel
         '
-        Me.EditReadPeak4ProbeLabel.AutoSize = True
         Me.EditReadPeak4ProbeLabel.Location = New System.Drawing.Point(158, 104)
         Me.EditReadPeak4ProbeLabel.Text = "--"
-        Me.EditReadPeak4ProbeLabel.AutoSize = False
+        Me.EditReadPeak4ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak4ProbeLabel.Name = "EditReadPeak4ProbeLabel"
         '
         'EditReadPeak4CableLabel
         '
-        Me.EditReadPeak4CableLabel.AutoSize = True
         Me.EditReadPeak4CableLabel.Location = New System.Drawing.Point(206, 104)
         Me.EditReadPeak4CableLabel.Text = "--"
-        Me.EditReadPeak4CableLabel.AutoSize = False
+        Me.EditReadPeak4CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak4CableLabel.Name = "EditReadPeak4CableLabel"
         '
         'EditReadPeak4PreampLabel
         '
-        Me.EditReadPeak4PreampLabel.AutoSize = True
         Me.EditReadPeak4PreampLabel.Location = New System.Drawing.Point(254, 104)
         Me.EditReadPeak4PreampLabel.Text = "--"
-        Me.EditReadPeak4PreampLabel.AutoSize = False
+        Me.EditReadPeak4PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak4PreampLabel.Name = "EditReadPeak4PreampLabel"
         '
         'EditReadLevel4Label
         '
-        Me.EditReadLevel4Label.AutoSize = True
         Me.EditReadLevel4Label.Location = New System.Drawing.Point(304, 104)
         Me.EditReadLevel4Label.Text = "--"
-        Me.EditReadLevel4Label.AutoSize = False
+        Me.EditReadLevel4Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadLevel4Label.Name = "EditReadLevel4Label"
         '
         'EditLimit4Label
         '
-        Me.EditLimit4Label.AutoSize = True
         Me.EditLimit4Label.Location = New System.Drawing.Point(356, 104)
         Me.EditLimit4Label.Text = "--"
-        Me.EditLimit4Label.AutoSize = False
+        Me.EditLimit4Label.Size = New System.Drawing.Size(46, 15)
         Me.EditLimit4Label.Name = "EditLimit4Label"
         '
         'EditOver4Label
         '
-        Me.EditOver4Label.AutoSize = True
         Me.EditOver4Label.Location = New System.Drawing.Point(404, 104)
         Me.EditOver4Label.Text = "--"
-        Me.EditOver4Label.AutoSize = False
+        Me.EditOver4Label.Size = New System.Drawing.Size(46, 15)
         Me.EditOver4Label.Name = "EditOver4Label"
         '
         'EditWarning4Label
         '
-        Me.EditWarning4Label.AutoSize = True
         Me.EditWarning4Label.Location = New System.Drawing.Point(452, 104)
         Me.EditWarning4Label.Text = "--"
-        Me.EditWarning4Label.AutoSize = False
+        Me.EditWarning4Label.Size = New System.Drawing.Size(46, 15)
         Me.EditWarning4Label.Name = "EditWarning4Label"
         '
         'EditFail4Label
         '
-        Me.EditFail4Label.AutoSize = True
         Me.EditFail4Label.Location = New System.Drawing.Point(492, 104)
         Me.EditFail4Label.Text = "--"
-        Me.EditFail4Label.AutoSize = False
+        Me.EditFail4Label.Size = New System.Drawing.Size(46, 15)
         Me.EditFail4Label.Name = "EditFail4Label"
         '
         'Label364
@@ -5435,74 +5199,65 @@ Partial Class ReadTraceForm
         '
         'EditReadAmp5Label
         '
-        Me.EditReadAmp5Label.AutoSize = True
         Me.EditReadAmp5Label.Location = New System.Drawing.Point(106, 123)
         Me.EditReadAmp5Label.Text = "--"
-        Me.EditReadAmp5Label.AutoSize = False
+        Me.EditReadAmp5Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadAmp5Label.Name = "EditReadAmp5Label"
         '
         'EditReadPeak5ProbeLabel
         '
-        Me.EditReadPeak5ProbeLabel.AutoSize = True
         Me.EditReadPeak5ProbeLabel.Location = New System.Drawing.Point(158, 123)
         Me.EditReadPeak5ProbeLabel.Text = "--"
-        Me.EditReadPeak5ProbeLabel.AutoSize = False
+        Me.EditReadPeak5ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak5ProbeLabel.Name = "EditReadPeak5ProbeLabel"
         '
         'EditReadPeak5CableLabel
         '
-        Me.EditReadPeak5CableLabel.AutoSize = True
         Me.EditReadPeak5CableLabel.Location = New System.Drawing.Point(206, 123)
         Me.EditReadPeak5CableLabel.Text = "--"
-        Me.EditReadPeak5CableLabel.AutoSize = False
+        Me.EditReadPeak5CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak5CableLabel.Name = "EditReadPeak5CableLabel"
         '
         'EditReadPeak5PreampLabel
         '
-        Me.EditReadPeak5PreampLabel.AutoSize = True
         Me.EditReadPeak5PreampLabel.Location = New System.Drawing.Point(254, 123)
         Me.EditReadPeak5PreampLabel.Text = "--"
-        Me.EditReadPeak5PreampLabel.AutoSize = False
+        Me.EditReadPeak5PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak5PreampLabel.Name = "EditReadPeak5PreampLabel"
         '
         'EditReadLevel5Label
         '
-        Me.EditReadLevel5Label.AutoSize = True
         Me.EditReadLevel5Label.Location = New System.Drawing.Point(304, 123)
         Me.EditReadLevel5Label.Text = "--"
-        Me.EditReadLevel5Label.AutoSize = False
+        Me.EditReadLevel5Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadLevel5Label.Name = "EditReadLevel5Label"
         '
         'EditLimit5Label
         '
-        Me.EditLimit5Label.AutoSize = True
         Me.EditLimit5Label.Location = New System.Drawing.Point(356, 123)
         Me.EditLimit5Label.Text = "--"
-        Me.EditLimit5Label.AutoSize = False
+        Me.EditLimit5Label.Size = New System.Drawing.Size(46, 15)
         Me.EditLimit5Label.Name = "EditLimit5Label"
         '
         'EditOver5Label
         '
-        Me.EditOver5Label.AutoSize = True
         Me.EditOver5Label.Location = New System.Drawing.Point(404, 123)
         Me.EditOver5Label.Text = "--"
-        Me.EditOver5Label.AutoSize = False
+        Me.EditOver5Label.Size = New System.Drawing.Size(46, 15)
         Me.EditOver5Label.Name = "EditOver5Label"
         '
         'EditWarning5Label
         '
-        Me.EditWarning5Label.AutoSize = True
         Me.EditWarning5Label.Location = New System.Drawing.Point(452, 123)
         Me.EditWarning5Label.Text = "--"
-        Me.EditWarning5Label.AutoSize = False
+        Me.EditWarning5Label.Size = New System.Drawing.Size(46, 15)
         Me.EditWarning5Label.Name = "EditWarning5Label"
         '
         'EditFail5Label
         '
-        Me.EditFail5Label.AutoSize = True
         Me.EditFail5Label.Location = New System.Drawing.Point(492, 123)
         Me.EditFail5Label.Text = "--"
-        Me.EditFail5Label.AutoSize = False
+        Me.EditFail5Label.Size = New System.Drawing.Size(46, 15)
         Me.EditFail5Label.Name = "EditFail5Label"
         '
         'Label365
@@ -5523,74 +5278,65 @@ Partial Class ReadTraceForm
         '
         'EditReadAmp6Label
         '
-        Me.EditReadAmp6Label.AutoSize = True
         Me.EditReadAmp6Label.Location = New System.Drawing.Point(106, 142)
         Me.EditReadAmp6Label.Text = "--"
-        Me.EditReadAmp6Label.AutoSize = False
+        Me.EditReadAmp6Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadAmp6Label.Name = "EditReadAmp6Label"
         '
         'EditReadPeak6ProbeLabel
         '
-        Me.EditReadPeak6ProbeLabel.AutoSize = True
         Me.EditReadPeak6ProbeLabel.Location = New System.Drawing.Point(158, 142)
         Me.EditReadPeak6ProbeLabel.Text = "--"
-        Me.EditReadPeak6ProbeLabel.AutoSize = False
+        Me.EditReadPeak6ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak6ProbeLabel.Name = "EditReadPeak6ProbeLabel"
         '
         'EditReadPeak6CableLabel
         '
-        Me.EditReadPeak6CableLabel.AutoSize = True
         Me.EditReadPeak6CableLabel.Location = New System.Drawing.Point(206, 142)
         Me.EditReadPeak6CableLabel.Text = "--"
-        Me.EditReadPeak6CableLabel.AutoSize = False
+        Me.EditReadPeak6CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak6CableLabel.Name = "EditReadPeak6CableLabel"
         '
         'EditReadPeak6PreampLabel
         '
-        Me.EditReadPeak6PreampLabel.AutoSize = True
         Me.EditReadPeak6PreampLabel.Location = New System.Drawing.Point(254, 142)
         Me.EditReadPeak6PreampLabel.Text = "--"
-        Me.EditReadPeak6PreampLabel.AutoSize = False
+        Me.EditReadPeak6PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak6PreampLabel.Name = "EditReadPeak6PreampLabel"
         '
         'EditReadLevel6Label
         '
-        Me.EditReadLevel6Label.AutoSize = True
         Me.EditReadLevel6Label.Location = New System.Drawing.Point(304, 142)
         Me.EditReadLevel6Label.Text = "--"
-        Me.EditReadLevel6Label.AutoSize = False
+        Me.EditReadLevel6Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadLevel6Label.Name = "EditReadLevel6Label"
         '
         'EditLimit6Label
         '
-        Me.EditLimit6Label.AutoSize = True
         Me.EditLimit6Label.Location = New System.Drawing.Point(356, 142)
         Me.EditLimit6Label.Text = "--"
-        Me.EditLimit6Label.AutoSize = False
+        Me.EditLimit6Label.Size = New System.Drawing.Size(46, 15)
         Me.EditLimit6Label.Name = "EditLimit6Label"
         '
         'EditOver6Label
         '
-        Me.EditOver6Label.AutoSize = True
         Me.EditOver6Label.Location = New System.Drawing.Point(404, 142)
         Me.EditOver6Label.Text = "--"
-        Me.EditOver6Label.AutoSize = False
+        Me.EditOver6Label.Size = New System.Drawing.Size(46, 15)
         Me.EditOver6Label.Name = "EditOver6Label"
         '
         'EditWarning6Label
         '
-        Me.EditWarning6Label.AutoSize = True
         Me.EditWarning6Label.Location = New System.Drawing.Point(452, 142)
         Me.EditWarning6Label.Text = "--"
-        Me.EditWarning6Label.AutoSize = False
+        Me.EditWarning6Label.Size = New System.Drawing.Size(46, 15)
         Me.EditWarning6Label.Name = "EditWarning6Label"
         '
         'EditFail6Label
         '
-        Me.EditFail6Label.AutoSize = True
         Me.EditFail6Label.Location = New System.Drawing.Point(492, 142)
         Me.EditFail6Label.Text = "--"
-        Me.EditFail6Label.AutoSize = False
+        Me.EditFail6Label.Size = New System.Drawing.Size(46, 15)
         Me.EditFail6Label.Name = "EditFail6Label"
         '
         'Label366
@@ -5611,74 +5357,65 @@ Partial Class ReadTraceForm
         '
         'EditReadAmp7Label
         '
-        Me.EditReadAmp7Label.AutoSize = True
         Me.EditReadAmp7Label.Location = New System.Drawing.Point(106, 161)
         Me.EditReadAmp7Label.Text = "--"
-        Me.EditReadAmp7Label.AutoSize = False
+        Me.EditReadAmp7Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadAmp7Label.Name = "EditReadAmp7Label"
         '
         'EditReadPeak7ProbeLabel
         '
-        Me.EditReadPeak7ProbeLabel.AutoSize = True
         Me.EditReadPeak7ProbeLabel.Location = New System.Drawing.Point(158, 161)
         Me.EditReadPeak7ProbeLabel.Text = "--"
-        Me.EditReadPeak7ProbeLabel.AutoSize = False
+        Me.EditReadPeak7ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak7ProbeLabel.Name = "EditReadPeak7ProbeLabel"
         '
         'EditReadPeak7CableLabel
         '
-        Me.EditReadPeak7CableLabel.AutoSize = True
         Me.EditReadPeak7CableLabel.Location = New System.Drawing.Point(206, 161)
         Me.EditReadPeak7CableLabel.Text = "--"
-        Me.EditReadPeak7CableLabel.AutoSize = False
+        Me.EditReadPeak7CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak7CableLabel.Name = "EditReadPeak7CableLabel"
         '
         'EditReadPeak7PreampLabel
         '
-        Me.EditReadPeak7PreampLabel.AutoSize = True
         Me.EditReadPeak7PreampLabel.Location = New System.Drawing.Point(254, 161)
         Me.EditReadPeak7PreampLabel.Text = "--"
-        Me.EditReadPeak7PreampLabel.AutoSize = False
+        Me.EditReadPeak7PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak7PreampLabel.Name = "EditReadPeak7PreampLabel"
         '
         'EditReadLevel7Label
         '
-        Me.EditReadLevel7Label.AutoSize = True
         Me.EditReadLevel7Label.Location = New System.Drawing.Point(304, 161)
         Me.EditReadLevel7Label.Text = "--"
-        Me.EditReadLevel7Label.AutoSize = False
+        Me.EditReadLevel7Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadLevel7Label.Name = "EditReadLevel7Label"
         '
         'EditLimit7Label
         '
-        Me.EditLimit7Label.AutoSize = True
         Me.EditLimit7Label.Location = New System.Drawing.Point(356, 161)
         Me.EditLimit7Label.Text = "--"
-        Me.EditLimit7Label.AutoSize = False
+        Me.EditLimit7Label.Size = New System.Drawing.Size(46, 15)
         Me.EditLimit7Label.Name = "EditLimit7Label"
         '
         'EditOver7Label
         '
-        Me.EditOver7Label.AutoSize = True
         Me.EditOver7Label.Location = New System.Drawing.Point(404, 161)
         Me.EditOver7Label.Text = "--"
-        Me.EditOver7Label.AutoSize = False
+        Me.EditOver7Label.Size = New System.Drawing.Size(46, 15)
         Me.EditOver7Label.Name = "EditOver7Label"
         '
         'EditWarning7Label
         '
-        Me.EditWarning7Label.AutoSize = True
         Me.EditWarning7Label.Location = New System.Drawing.Point(452, 161)
         Me.EditWarning7Label.Text = "--"
-        Me.EditWarning7Label.AutoSize = False
+        Me.EditWarning7Label.Size = New System.Drawing.Size(46, 15)
         Me.EditWarning7Label.Name = "EditWarning7Label"
         '
         'EditFail7Label
         '
-        Me.EditFail7Label.AutoSize = True
         Me.EditFail7Label.Location = New System.Drawing.Point(492, 161)
         Me.EditFail7Label.Text = "--"
-        Me.EditFail7Label.AutoSize = False
+        Me.EditFail7Label.Size = New System.Drawing.Size(46, 15)
         Me.EditFail7Label.Name = "EditFail7Label"
         '
         'Label367
@@ -5699,74 +5436,65 @@ Partial Class ReadTraceForm
         '
         'EditReadAmp8Label
         '
-        Me.EditReadAmp8Label.AutoSize = True
         Me.EditReadAmp8Label.Location = New System.Drawing.Point(106, 180)
         Me.EditReadAmp8Label.Text = "--"
-        Me.EditReadAmp8Label.AutoSize = False
+        Me.EditReadAmp8Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadAmp8Label.Name = "EditReadAmp8Label"
         '
         'EditReadPeak8ProbeLabel
         '
-        Me.EditReadPeak8ProbeLabel.AutoSize = True
         Me.EditReadPeak8ProbeLabel.Location = New System.Drawing.Point(158, 180)
         Me.EditReadPeak8ProbeLabel.Text = "--"
-        Me.EditReadPeak8ProbeLabel.AutoSize = False
+        Me.EditReadPeak8ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak8ProbeLabel.Name = "EditReadPeak8ProbeLabel"
         '
         'EditReadPeak8CableLabel
         '
-        Me.EditReadPeak8CableLabel.AutoSize = True
         Me.EditReadPeak8CableLabel.Location = New System.Drawing.Point(206, 180)
         Me.EditReadPeak8CableLabel.Text = "--"
-        Me.EditReadPeak8CableLabel.AutoSize = False
+        Me.EditReadPeak8CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak8CableLabel.Name = "EditReadPeak8CableLabel"
         '
         'EditReadPeak8PreampLabel
         '
-        Me.EditReadPeak8PreampLabel.AutoSize = True
         Me.EditReadPeak8PreampLabel.Location = New System.Drawing.Point(254, 180)
         Me.EditReadPeak8PreampLabel.Text = "--"
-        Me.EditReadPeak8PreampLabel.AutoSize = False
+        Me.EditReadPeak8PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak8PreampLabel.Name = "EditReadPeak8PreampLabel"
         '
         'EditReadLevel8Label
         '
-        Me.EditReadLevel8Label.AutoSize = True
         Me.EditReadLevel8Label.Location = New System.Drawing.Point(304, 180)
         Me.EditReadLevel8Label.Text = "--"
-        Me.EditReadLevel8Label.AutoSize = False
+        Me.EditReadLevel8Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadLevel8Label.Name = "EditReadLevel8Label"
         '
         'EditLimit8Label
         '
-        Me.EditLimit8Label.AutoSize = True
         Me.EditLimit8Label.Location = New System.Drawing.Point(356, 180)
         Me.EditLimit8Label.Text = "--"
-        Me.EditLimit8Label.AutoSize = False
+        Me.EditLimit8Label.Size = New System.Drawing.Size(46, 15)
         Me.EditLimit8Label.Name = "EditLimit8Label"
         '
         'EditOver8Label
         '
-        Me.EditOver8Label.AutoSize = True
         Me.EditOver8Label.Location = New System.Drawing.Point(404, 180)
         Me.EditOver8Label.Text = "--"
-        Me.EditOver8Label.AutoSize = False
+        Me.EditOver8Label.Size = New System.Drawing.Size(46, 15)
         Me.EditOver8Label.Name = "EditOver8Label"
         '
         'EditWarning8Label
         '
-        Me.EditWarning8Label.AutoSize = True
         Me.EditWarning8Label.Location = New System.Drawing.Point(452, 180)
         Me.EditWarning8Label.Text = "--"
-        Me.EditWarning8Label.AutoSize = False
+        Me.EditWarning8Label.Size = New System.Drawing.Size(46, 15)
         Me.EditWarning8Label.Name = "EditWarning8Label"
         '
         'EditFail8Label
         '
-        Me.EditFail8Label.AutoSize = True
         Me.EditFail8Label.Location = New System.Drawing.Point(492, 180)
         Me.EditFail8Label.Text = "--"
-        Me.EditFail8Label.AutoSize = False
+        Me.EditFail8Label.Size = New System.Drawing.Size(46, 15)
         Me.EditFail8Label.Name = "EditFail8Label"
         '
         'Label368
@@ -5787,74 +5515,65 @@ Partial Class ReadTraceForm
         '
         'EditReadAmp9Label
         '
-        Me.EditReadAmp9Label.AutoSize = True
         Me.EditReadAmp9Label.Location = New System.Drawing.Point(106, 199)
         Me.EditReadAmp9Label.Text = "--"
-        Me.EditReadAmp9Label.AutoSize = False
+        Me.EditReadAmp9Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadAmp9Label.Name = "EditReadAmp9Label"
         '
         'EditReadPeak9ProbeLabel
         '
-        Me.EditReadPeak9ProbeLabel.AutoSize = True
         Me.EditReadPeak9ProbeLabel.Location = New System.Drawing.Point(158, 199)
         Me.EditReadPeak9ProbeLabel.Text = "--"
-        Me.EditReadPeak9ProbeLabel.AutoSize = False
+        Me.EditReadPeak9ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak9ProbeLabel.Name = "EditReadPeak9ProbeLabel"
         '
         'EditReadPeak9CableLabel
         '
-        Me.EditReadPeak9CableLabel.AutoSize = True
         Me.EditReadPeak9CableLabel.Location = New System.Drawing.Point(206, 199)
         Me.EditReadPeak9CableLabel.Text = "--"
-        Me.EditReadPeak9CableLabel.AutoSize = False
+        Me.EditReadPeak9CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak9CableLabel.Name = "EditReadPeak9CableLabel"
         '
         'EditReadPeak9PreampLabel
         '
-        Me.EditReadPeak9PreampLabel.AutoSize = True
         Me.EditReadPeak9PreampLabel.Location = New System.Drawing.Point(254, 199)
         Me.EditReadPeak9PreampLabel.Text = "--"
-        Me.EditReadPeak9PreampLabel.AutoSize = False
+        Me.EditReadPeak9PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak9PreampLabel.Name = "EditReadPeak9PreampLabel"
         '
         'EditReadLevel9Label
         '
-        Me.EditReadLevel9Label.AutoSize = True
         Me.EditReadLevel9Label.Location = New System.Drawing.Point(304, 199)
         Me.EditReadLevel9Label.Text = "--"
-        Me.EditReadLevel9Label.AutoSize = False
+        Me.EditReadLevel9Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadLevel9Label.Name = "EditReadLevel9Label"
         '
         'EditLimit9Label
         '
-        Me.EditLimit9Label.AutoSize = True
         Me.EditLimit9Label.Location = New System.Drawing.Point(356, 199)
         Me.EditLimit9Label.Text = "--"
-        Me.EditLimit9Label.AutoSize = False
+        Me.EditLimit9Label.Size = New System.Drawing.Size(46, 15)
         Me.EditLimit9Label.Name = "EditLimit9Label"
         '
         'EditOver9Label
         '
-        Me.EditOver9Label.AutoSize = True
         Me.EditOver9Label.Location = New System.Drawing.Point(404, 199)
         Me.EditOver9Label.Text = "--"
-        Me.EditOver9Label.AutoSize = False
+        Me.EditOver9Label.Size = New System.Drawing.Size(46, 15)
         Me.EditOver9Label.Name = "EditOver9Label"
         '
         'EditWarning9Label
         '
-        Me.EditWarning9Label.AutoSize = True
         Me.EditWarning9Label.Location = New System.Drawing.Point(452, 199)
         Me.EditWarning9Label.Text = "--"
-        Me.EditWarning9Label.AutoSize = False
+        Me.EditWarning9Label.Size = New System.Drawing.Size(46, 15)
         Me.EditWarning9Label.Name = "EditWarning9Label"
         '
         'EditFail9Label
         '
-        Me.EditFail9Label.AutoSize = True
         Me.EditFail9Label.Location = New System.Drawing.Point(492, 199)
         Me.EditFail9Label.Text = "--"
-        Me.EditFail9Label.AutoSize = False
+        Me.EditFail9Label.Size = New System.Drawing.Size(46, 15)
         Me.EditFail9Label.Name = "EditFail9Label"
         '
         'Label369
@@ -5875,74 +5594,65 @@ Partial Class ReadTraceForm
         '
         'EditReadAmp10Label
         '
-        Me.EditReadAmp10Label.AutoSize = True
         Me.EditReadAmp10Label.Location = New System.Drawing.Point(106, 218)
         Me.EditReadAmp10Label.Text = "--"
-        Me.EditReadAmp10Label.AutoSize = False
+        Me.EditReadAmp10Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadAmp10Label.Name = "EditReadAmp10Label"
         '
         'EditReadPeak10ProbeLabel
         '
-        Me.EditReadPeak10ProbeLabel.AutoSize = True
         Me.EditReadPeak10ProbeLabel.Location = New System.Drawing.Point(158, 218)
         Me.EditReadPeak10ProbeLabel.Text = "--"
-        Me.EditReadPeak10ProbeLabel.AutoSize = False
+        Me.EditReadPeak10ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak10ProbeLabel.Name = "EditReadPeak10ProbeLabel"
         '
         'EditReadPeak10CableLabel
         '
-        Me.EditReadPeak10CableLabel.AutoSize = True
         Me.EditReadPeak10CableLabel.Location = New System.Drawing.Point(206, 218)
         Me.EditReadPeak10CableLabel.Text = "--"
-        Me.EditReadPeak10CableLabel.AutoSize = False
+        Me.EditReadPeak10CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak10CableLabel.Name = "EditReadPeak10CableLabel"
         '
         'EditReadPeak10PreampLabel
         '
-        Me.EditReadPeak10PreampLabel.AutoSize = True
         Me.EditReadPeak10PreampLabel.Location = New System.Drawing.Point(254, 218)
         Me.EditReadPeak10PreampLabel.Text = "--"
-        Me.EditReadPeak10PreampLabel.AutoSize = False
+        Me.EditReadPeak10PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak10PreampLabel.Name = "EditReadPeak10PreampLabel"
         '
         'EditReadLevel10Label
         '
-        Me.EditReadLevel10Label.AutoSize = True
         Me.EditReadLevel10Label.Location = New System.Drawing.Point(304, 218)
         Me.EditReadLevel10Label.Text = "--"
-        Me.EditReadLevel10Label.AutoSize = False
+        Me.EditReadLevel10Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadLevel10Label.Name = "EditReadLevel10Label"
         '
         'EditLimit10Label
         '
-        Me.EditLimit10Label.AutoSize = True
         Me.EditLimit10Label.Location = New System.Drawing.Point(356, 218)
         Me.EditLimit10Label.Text = "--"
-        Me.EditLimit10Label.AutoSize = False
+        Me.EditLimit10Label.Size = New System.Drawing.Size(46, 15)
         Me.EditLimit10Label.Name = "EditLimit10Label"
         '
         'EditOver10Label
         '
-        Me.EditOver10Label.AutoSize = True
         Me.EditOver10Label.Location = New System.Drawing.Point(404, 218)
         Me.EditOver10Label.Text = "--"
-        Me.EditOver10Label.AutoSize = False
+        Me.EditOver10Label.Size = New System.Drawing.Size(46, 15)
         Me.EditOver10Label.Name = "EditOver10Label"
         '
         'EditWarning10Label
         '
-        Me.EditWarning10Label.AutoSize = True
         Me.EditWarning10Label.Location = New System.Drawing.Point(452, 218)
         Me.EditWarning10Label.Text = "--"
-        Me.EditWarning10Label.AutoSize = False
+        Me.EditWarning10Label.Size = New System.Drawing.Size(46, 15)
         Me.EditWarning10Label.Name = "EditWarning10Label"
         '
         'EditFail10Label
         '
-        Me.EditFail10Label.AutoSize = True
         Me.EditFail10Label.Location = New System.Drawing.Point(492, 218)
         Me.EditFail10Label.Text = "--"
-        Me.EditFail10Label.AutoSize = False
+        Me.EditFail10Label.Size = New System.Drawing.Size(46, 15)
         Me.EditFail10Label.Name = "EditFail10Label"
         '
         'Label370
@@ -5963,74 +5673,65 @@ Partial Class ReadTraceForm
         '
         'EditReadAmp11Label
         '
-        Me.EditReadAmp11Label.AutoSize = True
         Me.EditReadAmp11Label.Location = New System.Drawing.Point(106, 237)
         Me.EditReadAmp11Label.Text = "--"
-        Me.EditReadAmp11Label.AutoSize = False
+        Me.EditReadAmp11Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadAmp11Label.Name = "EditReadAmp11Label"
         '
         'EditReadPeak11ProbeLabel
         '
-        Me.EditReadPeak11ProbeLabel.AutoSize = True
         Me.EditReadPeak11ProbeLabel.Location = New System.Drawing.Point(158, 237)
         Me.EditReadPeak11ProbeLabel.Text = "--"
-        Me.EditReadPeak11ProbeLabel.AutoSize = False
+        Me.EditReadPeak11ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak11ProbeLabel.Name = "EditReadPeak11ProbeLabel"
         '
         'EditReadPeak11CableLabel
         '
-        Me.EditReadPeak11CableLabel.AutoSize = True
         Me.EditReadPeak11CableLabel.Location = New System.Drawing.Point(206, 237)
         Me.EditReadPeak11CableLabel.Text = "--"
-        Me.EditReadPeak11CableLabel.AutoSize = False
+        Me.EditReadPeak11CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak11CableLabel.Name = "EditReadPeak11CableLabel"
         '
         'EditReadPeak11PreampLabel
         '
-        Me.EditReadPeak11PreampLabel.AutoSize = True
         Me.EditReadPeak11PreampLabel.Location = New System.Drawing.Point(254, 237)
         Me.EditReadPeak11PreampLabel.Text = "--"
-        Me.EditReadPeak11PreampLabel.AutoSize = False
+        Me.EditReadPeak11PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak11PreampLabel.Name = "EditReadPeak11PreampLabel"
         '
         'EditReadLevel11Label
         '
-        Me.EditReadLevel11Label.AutoSize = True
         Me.EditReadLevel11Label.Location = New System.Drawing.Point(304, 237)
         Me.EditReadLevel11Label.Text = "--"
-        Me.EditReadLevel11Label.AutoSize = False
+        Me.EditReadLevel11Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadLevel11Label.Name = "EditReadLevel11Label"
         '
         'EditLimit11Label
         '
-        Me.EditLimit11Label.AutoSize = True
         Me.EditLimit11Label.Location = New System.Drawing.Point(356, 237)
         Me.EditLimit11Label.Text = "--"
-        Me.EditLimit11Label.AutoSize = False
+        Me.EditLimit11Label.Size = New System.Drawing.Size(46, 15)
         Me.EditLimit11Label.Name = "EditLimit11Label"
         '
         'EditOver11Label
         '
-        Me.EditOver11Label.AutoSize = True
         Me.EditOver11Label.Location = New System.Drawing.Point(404, 237)
         Me.EditOver11Label.Text = "--"
-        Me.EditOver11Label.AutoSize = False
+        Me.EditOver11Label.Size = New System.Drawing.Size(46, 15)
         Me.EditOver11Label.Name = "EditOver11Label"
         '
         'EditWarning11Label
         '
-        Me.EditWarning11Label.AutoSize = True
         Me.EditWarning11Label.Location = New System.Drawing.Point(452, 237)
         Me.EditWarning11Label.Text = "--"
-        Me.EditWarning11Label.AutoSize = False
+        Me.EditWarning11Label.Size = New System.Drawing.Size(46, 15)
         Me.EditWarning11Label.Name = "EditWarning11Label"
         '
         'EditFail11Label
         '
-        Me.EditFail11Label.AutoSize = True
         Me.EditFail11Label.Location = New System.Drawing.Point(492, 237)
         Me.EditFail11Label.Text = "--"
-        Me.EditFail11Label.AutoSize = False
+        Me.EditFail11Label.Size = New System.Drawing.Size(46, 15)
         Me.EditFail11Label.Name = "EditFail11Label"
         '
         'Label371
@@ -6051,74 +5752,65 @@ Partial Class ReadTraceForm
         '
         'EditReadAmp12Label
         '
-        Me.EditReadAmp12Label.AutoSize = True
         Me.EditReadAmp12Label.Location = New System.Drawing.Point(106, 256)
         Me.EditReadAmp12Label.Text = "--"
-        Me.EditReadAmp12Label.AutoSize = False
+        Me.EditReadAmp12Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadAmp12Label.Name = "EditReadAmp12Label"
         '
         'EditReadPeak12ProbeLabel
         '
-        Me.EditReadPeak12ProbeLabel.AutoSize = True
         Me.EditReadPeak12ProbeLabel.Location = New System.Drawing.Point(158, 256)
         Me.EditReadPeak12ProbeLabel.Text = "--"
-        Me.EditReadPeak12ProbeLabel.AutoSize = False
+        Me.EditReadPeak12ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak12ProbeLabel.Name = "EditReadPeak12ProbeLabel"
         '
         'EditReadPeak12CableLabel
         '
-        Me.EditReadPeak12CableLabel.AutoSize = True
         Me.EditReadPeak12CableLabel.Location = New System.Drawing.Point(206, 256)
         Me.EditReadPeak12CableLabel.Text = "--"
-        Me.EditReadPeak12CableLabel.AutoSize = False
+        Me.EditReadPeak12CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak12CableLabel.Name = "EditReadPeak12CableLabel"
         '
         'EditReadPeak12PreampLabel
         '
-        Me.EditReadPeak12PreampLabel.AutoSize = True
         Me.EditReadPeak12PreampLabel.Location = New System.Drawing.Point(254, 256)
         Me.EditReadPeak12PreampLabel.Text = "--"
-        Me.EditReadPeak12PreampLabel.AutoSize = False
+        Me.EditReadPeak12PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak12PreampLabel.Name = "EditReadPeak12PreampLabel"
         '
         'EditReadLevel12Label
         '
-        Me.EditReadLevel12Label.AutoSize = True
         Me.EditReadLevel12Label.Location = New System.Drawing.Point(304, 256)
         Me.EditReadLevel12Label.Text = "--"
-        Me.EditReadLevel12Label.AutoSize = False
+        Me.EditReadLevel12Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadLevel12Label.Name = "EditReadLevel12Label"
         '
         'EditLimit12Label
         '
-        Me.EditLimit12Label.AutoSize = True
         Me.EditLimit12Label.Location = New System.Drawing.Point(356, 256)
         Me.EditLimit12Label.Text = "--"
-        Me.EditLimit12Label.AutoSize = False
+        Me.EditLimit12Label.Size = New System.Drawing.Size(46, 15)
         Me.EditLimit12Label.Name = "EditLimit12Label"
         '
         'EditOver12Label
         '
-        Me.EditOver12Label.AutoSize = True
         Me.EditOver12Label.Location = New System.Drawing.Point(404, 256)
         Me.EditOver12Label.Text = "--"
-        Me.EditOver12Label.AutoSize = False
+        Me.EditOver12Label.Size = New System.Drawing.Size(46, 15)
         Me.EditOver12Label.Name = "EditOver12Label"
         '
         'EditWarning12Label
         '
-        Me.EditWarning12Label.AutoSize = True
         Me.EditWarning12Label.Location = New System.Drawing.Point(452, 256)
         Me.EditWarning12Label.Text = "--"
-        Me.EditWarning12Label.AutoSize = False
+        Me.EditWarning12Label.Size = New System.Drawing.Size(46, 15)
         Me.EditWarning12Label.Name = "EditWarning12Label"
         '
         'EditFail12Label
         '
-        Me.EditFail12Label.AutoSize = True
         Me.EditFail12Label.Location = New System.Drawing.Point(492, 256)
         Me.EditFail12Label.Text = "--"
-        Me.EditFail12Label.AutoSize = False
+        Me.EditFail12Label.Size = New System.Drawing.Size(46, 15)
         Me.EditFail12Label.Name = "EditFail12Label"
         '
         'Label372
@@ -6139,74 +5831,65 @@ Partial Class ReadTraceForm
         '
         'EditReadAmp13Label
         '
-        Me.EditReadAmp13Label.AutoSize = True
         Me.EditReadAmp13Label.Location = New System.Drawing.Point(106, 275)
         Me.EditReadAmp13Label.Text = "--"
-        Me.EditReadAmp13Label.AutoSize = False
+        Me.EditReadAmp13Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadAmp13Label.Name = "EditReadAmp13Label"
         '
         'EditReadPeak13ProbeLabel
         '
-        Me.EditReadPeak13ProbeLabel.AutoSize = True
         Me.EditReadPeak13ProbeLabel.Location = New System.Drawing.Point(158, 275)
         Me.EditReadPeak13ProbeLabel.Text = "--"
-        Me.EditReadPeak13ProbeLabel.AutoSize = False
+        Me.EditReadPeak13ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak13ProbeLabel.Name = "EditReadPeak13ProbeLabel"
         '
         'EditReadPeak13CableLabel
         '
-        Me.EditReadPeak13CableLabel.AutoSize = True
         Me.EditReadPeak13CableLabel.Location = New System.Drawing.Point(206, 275)
         Me.EditReadPeak13CableLabel.Text = "--"
-        Me.EditReadPeak13CableLabel.AutoSize = False
+        Me.EditReadPeak13CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak13CableLabel.Name = "EditReadPeak13CableLabel"
         '
         'EditReadPeak13PreampLabel
         '
-        Me.EditReadPeak13PreampLabel.AutoSize = True
         Me.EditReadPeak13PreampLabel.Location = New System.Drawing.Point(254, 275)
         Me.EditReadPeak13PreampLabel.Text = "--"
-        Me.EditReadPeak13PreampLabel.AutoSize = False
+        Me.EditReadPeak13PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak13PreampLabel.Name = "EditReadPeak13PreampLabel"
         '
         'EditReadLevel13Label
         '
-        Me.EditReadLevel13Label.AutoSize = True
         Me.EditReadLevel13Label.Location = New System.Drawing.Point(304, 275)
         Me.EditReadLevel13Label.Text = "--"
-        Me.EditReadLevel13Label.AutoSize = False
+        Me.EditReadLevel13Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadLevel13Label.Name = "EditReadLevel13Label"
         '
         'EditLimit13Label
         '
-        Me.EditLimit13Label.AutoSize = True
         Me.EditLimit13Label.Location = New System.Drawing.Point(356, 275)
         Me.EditLimit13Label.Text = "--"
-        Me.EditLimit13Label.AutoSize = False
+        Me.EditLimit13Label.Size = New System.Drawing.Size(46, 15)
         Me.EditLimit13Label.Name = "EditLimit13Label"
         '
         'EditOver13Label
         '
-        Me.EditOver13Label.AutoSize = True
         Me.EditOver13Label.Location = New System.Drawing.Point(404, 275)
         Me.EditOver13Label.Text = "--"
-        Me.EditOver13Label.AutoSize = False
+        Me.EditOver13Label.Size = New System.Drawing.Size(46, 15)
         Me.EditOver13Label.Name = "EditOver13Label"
         '
         'EditWarning13Label
         '
-        Me.EditWarning13Label.AutoSize = True
         Me.EditWarning13Label.Location = New System.Drawing.Point(452, 275)
         Me.EditWarning13Label.Text = "--"
-        Me.EditWarning13Label.AutoSize = False
+        Me.EditWarning13Label.Size = New System.Drawing.Size(46, 15)
         Me.EditWarning13Label.Name = "EditWarning13Label"
         '
         'EditFail13Label
         '
-        Me.EditFail13Label.AutoSize = True
         Me.EditFail13Label.Location = New System.Drawing.Point(492, 275)
         Me.EditFail13Label.Text = "--"
-        Me.EditFail13Label.AutoSize = False
+        Me.EditFail13Label.Size = New System.Drawing.Size(46, 15)
         Me.EditFail13Label.Name = "EditFail13Label"
         '
         'Label373
@@ -6227,74 +5910,65 @@ Partial Class ReadTraceForm
         '
         'EditReadAmp14Label
         '
-        Me.EditReadAmp14Label.AutoSize = True
         Me.EditReadAmp14Label.Location = New System.Drawing.Point(106, 294)
         Me.EditReadAmp14Label.Text = "--"
-        Me.EditReadAmp14Label.AutoSize = False
+        Me.EditReadAmp14Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadAmp14Label.Name = "EditReadAmp14Label"
         '
         'EditReadPeak14ProbeLabel
         '
-        Me.EditReadPeak14ProbeLabel.AutoSize = True
         Me.EditReadPeak14ProbeLabel.Location = New System.Drawing.Point(158, 294)
         Me.EditReadPeak14ProbeLabel.Text = "--"
-        Me.EditReadPeak14ProbeLabel.AutoSize = False
+        Me.EditReadPeak14ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak14ProbeLabel.Name = "EditReadPeak14ProbeLabel"
         '
         'EditReadPeak14CableLabel
         '
-        Me.EditReadPeak14CableLabel.AutoSize = True
         Me.EditReadPeak14CableLabel.Location = New System.Drawing.Point(206, 294)
         Me.EditReadPeak14CableLabel.Text = "--"
-        Me.EditReadPeak14CableLabel.AutoSize = False
+        Me.EditReadPeak14CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak14CableLabel.Name = "EditReadPeak14CableLabel"
         '
         'EditReadPeak14PreampLabel
         '
-        Me.EditReadPeak14PreampLabel.AutoSize = True
         Me.EditReadPeak14PreampLabel.Location = New System.Drawing.Point(254, 294)
         Me.EditReadPeak14PreampLabel.Text = "--"
-        Me.EditReadPeak14PreampLabel.AutoSize = False
+        Me.EditReadPeak14PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak14PreampLabel.Name = "EditReadPeak14PreampLabel"
         '
         'EditReadLevel14Label
         '
-        Me.EditReadLevel14Label.AutoSize = True
         Me.EditReadLevel14Label.Location = New System.Drawing.Point(304, 294)
         Me.EditReadLevel14Label.Text = "--"
-        Me.EditReadLevel14Label.AutoSize = False
+        Me.EditReadLevel14Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadLevel14Label.Name = "EditReadLevel14Label"
         '
         'EditLimit14Label
         '
-        Me.EditLimit14Label.AutoSize = True
         Me.EditLimit14Label.Location = New System.Drawing.Point(356, 294)
         Me.EditLimit14Label.Text = "--"
-        Me.EditLimit14Label.AutoSize = False
+        Me.EditLimit14Label.Size = New System.Drawing.Size(46, 15)
         Me.EditLimit14Label.Name = "EditLimit14Label"
         '
         'EditOver14Label
         '
-        Me.EditOver14Label.AutoSize = True
         Me.EditOver14Label.Location = New System.Drawing.Point(404, 294)
         Me.EditOver14Label.Text = "--"
-        Me.EditOver14Label.AutoSize = False
+        Me.EditOver14Label.Size = New System.Drawing.Size(46, 15)
         Me.EditOver14Label.Name = "EditOver14Label"
         '
         'EditWarning14Label
         '
-        Me.EditWarning14Label.AutoSize = True
         Me.EditWarning14Label.Location = New System.Drawing.Point(452, 294)
         Me.EditWarning14Label.Text = "--"
-        Me.EditWarning14Label.AutoSize = False
+        Me.EditWarning14Label.Size = New System.Drawing.Size(46, 15)
         Me.EditWarning14Label.Name = "EditWarning14Label"
         '
         'EditFail14Label
         '
-        Me.EditFail14Label.AutoSize = True
         Me.EditFail14Label.Location = New System.Drawing.Point(492, 294)
         Me.EditFail14Label.Text = "--"
-        Me.EditFail14Label.AutoSize = False
+        Me.EditFail14Label.Size = New System.Drawing.Size(46, 15)
         Me.EditFail14Label.Name = "EditFail14Label"
         '
         'Label374
@@ -6315,74 +5989,65 @@ Partial Class ReadTraceForm
         '
         'EditReadAmp15Label
         '
-        Me.EditReadAmp15Label.AutoSize = True
         Me.EditReadAmp15Label.Location = New System.Drawing.Point(106, 313)
         Me.EditReadAmp15Label.Text = "--"
-        Me.EditReadAmp15Label.AutoSize = False
+        Me.EditReadAmp15Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadAmp15Label.Name = "EditReadAmp15Label"
         '
         'EditReadPeak15ProbeLabel
         '
-        Me.EditReadPeak15ProbeLabel.AutoSize = True
         Me.EditReadPeak15ProbeLabel.Location = New System.Drawing.Point(158, 313)
         Me.EditReadPeak15ProbeLabel.Text = "--"
-        Me.EditReadPeak15ProbeLabel.AutoSize = False
+        Me.EditReadPeak15ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak15ProbeLabel.Name = "EditReadPeak15ProbeLabel"
         '
         'EditReadPeak15CableLabel
         '
-        Me.EditReadPeak15CableLabel.AutoSize = True
         Me.EditReadPeak15CableLabel.Location = New System.Drawing.Point(206, 313)
         Me.EditReadPeak15CableLabel.Text = "--"
-        Me.EditReadPeak15CableLabel.AutoSize = False
+        Me.EditReadPeak15CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak15CableLabel.Name = "EditReadPeak15CableLabel"
         '
         'EditReadPeak15PreampLabel
         '
-        Me.EditReadPeak15PreampLabel.AutoSize = True
         Me.EditReadPeak15PreampLabel.Location = New System.Drawing.Point(254, 313)
         Me.EditReadPeak15PreampLabel.Text = "--"
-        Me.EditReadPeak15PreampLabel.AutoSize = False
+        Me.EditReadPeak15PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak15PreampLabel.Name = "EditReadPeak15PreampLabel"
         '
         'EditReadLevel15Label
         '
-        Me.EditReadLevel15Label.AutoSize = True
         Me.EditReadLevel15Label.Location = New System.Drawing.Point(304, 313)
         Me.EditReadLevel15Label.Text = "--"
-        Me.EditReadLevel15Label.AutoSize = False
+        Me.EditReadLevel15Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadLevel15Label.Name = "EditReadLevel15Label"
         '
         'EditLimit15Label
         '
-        Me.EditLimit15Label.AutoSize = True
         Me.EditLimit15Label.Location = New System.Drawing.Point(356, 313)
         Me.EditLimit15Label.Text = "--"
-        Me.EditLimit15Label.AutoSize = False
+        Me.EditLimit15Label.Size = New System.Drawing.Size(46, 15)
         Me.EditLimit15Label.Name = "EditLimit15Label"
         '
         'EditOver15Label
         '
-        Me.EditOver15Label.AutoSize = True
         Me.EditOver15Label.Location = New System.Drawing.Point(404, 313)
         Me.EditOver15Label.Text = "--"
-        Me.EditOver15Label.AutoSize = False
+        Me.EditOver15Label.Size = New System.Drawing.Size(46, 15)
         Me.EditOver15Label.Name = "EditOver15Label"
         '
         'EditWarning15Label
         '
-        Me.EditWarning15Label.AutoSize = True
         Me.EditWarning15Label.Location = New System.Drawing.Point(452, 313)
         Me.EditWarning15Label.Text = "--"
-        Me.EditWarning15Label.AutoSize = False
+        Me.EditWarning15Label.Size = New System.Drawing.Size(46, 15)
         Me.EditWarning15Label.Name = "EditWarning15Label"
         '
         'EditFail15Label
         '
-        Me.EditFail15Label.AutoSize = True
         Me.EditFail15Label.Location = New System.Drawing.Point(492, 313)
         Me.EditFail15Label.Text = "--"
-        Me.EditFail15Label.AutoSize = False
+        Me.EditFail15Label.Size = New System.Drawing.Size(46, 15)
         Me.EditFail15Label.Name = "EditFail15Label"
         '
         'Label375
@@ -6403,74 +6068,65 @@ Partial Class ReadTraceForm
         '
         'EditReadAmp16Label
         '
-        Me.EditReadAmp16Label.AutoSize = True
         Me.EditReadAmp16Label.Location = New System.Drawing.Point(106, 332)
         Me.EditReadAmp16Label.Text = "--"
-        Me.EditReadAmp16Label.AutoSize = False
+        Me.EditReadAmp16Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadAmp16Label.Name = "EditReadAmp16Label"
         '
         'EditReadPeak16ProbeLabel
         '
-        Me.EditReadPeak16ProbeLabel.AutoSize = True
         Me.EditReadPeak16ProbeLabel.Location = New System.Drawing.Point(158, 332)
         Me.EditReadPeak16ProbeLabel.Text = "--"
-        Me.EditReadPeak16ProbeLabel.AutoSize = False
+        Me.EditReadPeak16ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak16ProbeLabel.Name = "EditReadPeak16ProbeLabel"
         '
         'EditReadPeak16CableLabel
         '
-        Me.EditReadPeak16CableLabel.AutoSize = True
         Me.EditReadPeak16CableLabel.Location = New System.Drawing.Point(206, 332)
         Me.EditReadPeak16CableLabel.Text = "--"
-        Me.EditReadPeak16CableLabel.AutoSize = False
+        Me.EditReadPeak16CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak16CableLabel.Name = "EditReadPeak16CableLabel"
         '
         'EditReadPeak16PreampLabel
         '
-        Me.EditReadPeak16PreampLabel.AutoSize = True
         Me.EditReadPeak16PreampLabel.Location = New System.Drawing.Point(254, 332)
         Me.EditReadPeak16PreampLabel.Text = "--"
-        Me.EditReadPeak16PreampLabel.AutoSize = False
+        Me.EditReadPeak16PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak16PreampLabel.Name = "EditReadPeak16PreampLabel"
         '
         'EditReadLevel16Label
         '
-        Me.EditReadLevel16Label.AutoSize = True
         Me.EditReadLevel16Label.Location = New System.Drawing.Point(304, 332)
         Me.EditReadLevel16Label.Text = "--"
-        Me.EditReadLevel16Label.AutoSize = False
+        Me.EditReadLevel16Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadLevel16Label.Name = "EditReadLevel16Label"
         '
         'EditLimit16Label
         '
-        Me.EditLimit16Label.AutoSize = True
         Me.EditLimit16Label.Location = New System.Drawing.Point(356, 332)
         Me.EditLimit16Label.Text = "--"
-        Me.EditLimit16Label.AutoSize = False
+        Me.EditLimit16Label.Size = New System.Drawing.Size(46, 15)
         Me.EditLimit16Label.Name = "EditLimit16Label"
         '
         'EditOver16Label
         '
-        Me.EditOver16Label.AutoSize = True
         Me.EditOver16Label.Location = New System.Drawing.Point(404, 332)
         Me.EditOver16Label.Text = "--"
-        Me.EditOver16Label.AutoSize = False
+        Me.EditOver16Label.Size = New System.Drawing.Size(46, 15)
         Me.EditOver16Label.Name = "EditOver16Label"
         '
         'EditWarning16Label
         '
-        Me.EditWarning16Label.AutoSize = True
         Me.EditWarning16Label.Location = New System.Drawing.Point(452, 332)
         Me.EditWarning16Label.Text = "--"
-        Me.EditWarning16Label.AutoSize = False
+        Me.EditWarning16Label.Size = New System.Drawing.Size(46, 15)
         Me.EditWarning16Label.Name = "EditWarning16Label"
         '
         'EditFail16Label
         '
-        Me.EditFail16Label.AutoSize = True
         Me.EditFail16Label.Location = New System.Drawing.Point(492, 332)
         Me.EditFail16Label.Text = "--"
-        Me.EditFail16Label.AutoSize = False
+        Me.EditFail16Label.Size = New System.Drawing.Size(46, 15)
         Me.EditFail16Label.Name = "EditFail16Label"
         '
         'Label376
@@ -6491,74 +6147,65 @@ Partial Class ReadTraceForm
         '
         'EditReadAmp17Label
         '
-        Me.EditReadAmp17Label.AutoSize = True
         Me.EditReadAmp17Label.Location = New System.Drawing.Point(106, 351)
         Me.EditReadAmp17Label.Text = "--"
-        Me.EditReadAmp17Label.AutoSize = False
+        Me.EditReadAmp17Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadAmp17Label.Name = "EditReadAmp17Label"
         '
         'EditReadPeak17ProbeLabel
         '
-        Me.EditReadPeak17ProbeLabel.AutoSize = True
         Me.EditReadPeak17ProbeLabel.Location = New System.Drawing.Point(158, 351)
         Me.EditReadPeak17ProbeLabel.Text = "--"
-        Me.EditReadPeak17ProbeLabel.AutoSize = False
+        Me.EditReadPeak17ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak17ProbeLabel.Name = "EditReadPeak17ProbeLabel"
         '
         'EditReadPeak17CableLabel
         '
-        Me.EditReadPeak17CableLabel.AutoSize = True
         Me.EditReadPeak17CableLabel.Location = New System.Drawing.Point(206, 351)
         Me.EditReadPeak17CableLabel.Text = "--"
-        Me.EditReadPeak17CableLabel.AutoSize = False
+        Me.EditReadPeak17CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak17CableLabel.Name = "EditReadPeak17CableLabel"
         '
         'EditReadPeak17PreampLabel
         '
-        Me.EditReadPeak17PreampLabel.AutoSize = True
         Me.EditReadPeak17PreampLabel.Location = New System.Drawing.Point(254, 351)
         Me.EditReadPeak17PreampLabel.Text = "--"
-        Me.EditReadPeak17PreampLabel.AutoSize = False
+        Me.EditReadPeak17PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak17PreampLabel.Name = "EditReadPeak17PreampLabel"
         '
         'EditReadLevel17Label
         '
-        Me.EditReadLevel17Label.AutoSize = True
         Me.EditReadLevel17Label.Location = New System.Drawing.Point(304, 351)
         Me.EditReadLevel17Label.Text = "--"
-        Me.EditReadLevel17Label.AutoSize = False
+        Me.EditReadLevel17Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadLevel17Label.Name = "EditReadLevel17Label"
         '
         'EditLimit17Label
         '
-        Me.EditLimit17Label.AutoSize = True
         Me.EditLimit17Label.Location = New System.Drawing.Point(356, 351)
         Me.EditLimit17Label.Text = "--"
-        Me.EditLimit17Label.AutoSize = False
+        Me.EditLimit17Label.Size = New System.Drawing.Size(46, 15)
         Me.EditLimit17Label.Name = "EditLimit17Label"
         '
         'EditOver17Label
         '
-        Me.EditOver17Label.AutoSize = True
         Me.EditOver17Label.Location = New System.Drawing.Point(404, 351)
         Me.EditOver17Label.Text = "--"
-        Me.EditOver17Label.AutoSize = False
+        Me.EditOver17Label.Size = New System.Drawing.Size(46, 15)
         Me.EditOver17Label.Name = "EditOver17Label"
         '
         'EditWarning17Label
         '
-        Me.EditWarning17Label.AutoSize = True
         Me.EditWarning17Label.Location = New System.Drawing.Point(452, 351)
         Me.EditWarning17Label.Text = "--"
-        Me.EditWarning17Label.AutoSize = False
+        Me.EditWarning17Label.Size = New System.Drawing.Size(46, 15)
         Me.EditWarning17Label.Name = "EditWarning17Label"
         '
         'EditFail17Label
         '
-        Me.EditFail17Label.AutoSize = True
         Me.EditFail17Label.Location = New System.Drawing.Point(492, 351)
         Me.EditFail17Label.Text = "--"
-        Me.EditFail17Label.AutoSize = False
+        Me.EditFail17Label.Size = New System.Drawing.Size(46, 15)
         Me.EditFail17Label.Name = "EditFail17Label"
         '
         'Label377
@@ -6579,74 +6226,65 @@ Partial Class ReadTraceForm
         '
         'EditReadAmp18Label
         '
-        Me.EditReadAmp18Label.AutoSize = True
         Me.EditReadAmp18Label.Location = New System.Drawing.Point(106, 370)
         Me.EditReadAmp18Label.Text = "--"
-        Me.EditReadAmp18Label.AutoSize = False
+        Me.EditReadAmp18Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadAmp18Label.Name = "EditReadAmp18Label"
         '
         'EditReadPeak18ProbeLabel
         '
-        Me.EditReadPeak18ProbeLabel.AutoSize = True
         Me.EditReadPeak18ProbeLabel.Location = New System.Drawing.Point(158, 370)
         Me.EditReadPeak18ProbeLabel.Text = "--"
-        Me.EditReadPeak18ProbeLabel.AutoSize = False
+        Me.EditReadPeak18ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak18ProbeLabel.Name = "EditReadPeak18ProbeLabel"
         '
         'EditReadPeak18CableLabel
         '
-        Me.EditReadPeak18CableLabel.AutoSize = True
         Me.EditReadPeak18CableLabel.Location = New System.Drawing.Point(206, 370)
         Me.EditReadPeak18CableLabel.Text = "--"
-        Me.EditReadPeak18CableLabel.AutoSize = False
+        Me.EditReadPeak18CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak18CableLabel.Name = "EditReadPeak18CableLabel"
         '
         'EditReadPeak18PreampLabel
         '
-        Me.EditReadPeak18PreampLabel.AutoSize = True
         Me.EditReadPeak18PreampLabel.Location = New System.Drawing.Point(254, 370)
         Me.EditReadPeak18PreampLabel.Text = "--"
-        Me.EditReadPeak18PreampLabel.AutoSize = False
+        Me.EditReadPeak18PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak18PreampLabel.Name = "EditReadPeak18PreampLabel"
         '
         'EditReadLevel18Label
         '
-        Me.EditReadLevel18Label.AutoSize = True
         Me.EditReadLevel18Label.Location = New System.Drawing.Point(304, 370)
         Me.EditReadLevel18Label.Text = "--"
-        Me.EditReadLevel18Label.AutoSize = False
+        Me.EditReadLevel18Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadLevel18Label.Name = "EditReadLevel18Label"
         '
         'EditLimit18Label
         '
-        Me.EditLimit18Label.AutoSize = True
         Me.EditLimit18Label.Location = New System.Drawing.Point(356, 370)
         Me.EditLimit18Label.Text = "--"
-        Me.EditLimit18Label.AutoSize = False
+        Me.EditLimit18Label.Size = New System.Drawing.Size(46, 15)
         Me.EditLimit18Label.Name = "EditLimit18Label"
         '
         'EditOver18Label
         '
-        Me.EditOver18Label.AutoSize = True
         Me.EditOver18Label.Location = New System.Drawing.Point(404, 370)
         Me.EditOver18Label.Text = "--"
-        Me.EditOver18Label.AutoSize = False
+        Me.EditOver18Label.Size = New System.Drawing.Size(46, 15)
         Me.EditOver18Label.Name = "EditOver18Label"
         '
         'EditWarning18Label
         '
-        Me.EditWarning18Label.AutoSize = True
         Me.EditWarning18Label.Location = New System.Drawing.Point(452, 370)
         Me.EditWarning18Label.Text = "--"
-        Me.EditWarning18Label.AutoSize = False
+        Me.EditWarning18Label.Size = New System.Drawing.Size(46, 15)
         Me.EditWarning18Label.Name = "EditWarning18Label"
         '
         'EditFail18Label
         '
-        Me.EditFail18Label.AutoSize = True
         Me.EditFail18Label.Location = New System.Drawing.Point(492, 370)
         Me.EditFail18Label.Text = "--"
-        Me.EditFail18Label.AutoSize = False
+        Me.EditFail18Label.Size = New System.Drawing.Size(46, 15)
         Me.EditFail18Label.Name = "EditFail18Label"
         '
         'Label378
@@ -6667,74 +6305,65 @@ Partial Class ReadTraceForm
         '
         'EditReadAmp19Label
         '
-        Me.EditReadAmp19Label.AutoSize = True
         Me.EditReadAmp19Label.Location = New System.Drawing.Point(106, 389)
         Me.EditReadAmp19Label.Text = "--"
-        Me.EditReadAmp19Label.AutoSize = False
+        Me.EditReadAmp19Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadAmp19Label.Name = "EditReadAmp19Label"
         '
         'EditReadPeak19ProbeLabel
         '
-        Me.EditReadPeak19ProbeLabel.AutoSize = True
         Me.EditReadPeak19ProbeLabel.Location = New System.Drawing.Point(158, 389)
         Me.EditReadPeak19ProbeLabel.Text = "--"
-        Me.EditReadPeak19ProbeLabel.AutoSize = False
+        Me.EditReadPeak19ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak19ProbeLabel.Name = "EditReadPeak19ProbeLabel"
         '
         'EditReadPeak19CableLabel
         '
-        Me.EditReadPeak19CableLabel.AutoSize = True
         Me.EditReadPeak19CableLabel.Location = New System.Drawing.Point(206, 389)
         Me.EditReadPeak19CableLabel.Text = "--"
-        Me.EditReadPeak19CableLabel.AutoSize = False
+        Me.EditReadPeak19CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak19CableLabel.Name = "EditReadPeak19CableLabel"
         '
         'EditReadPeak19PreampLabel
         '
-        Me.EditReadPeak19PreampLabel.AutoSize = True
         Me.EditReadPeak19PreampLabel.Location = New System.Drawing.Point(254, 389)
         Me.EditReadPeak19PreampLabel.Text = "--"
-        Me.EditReadPeak19PreampLabel.AutoSize = False
+        Me.EditReadPeak19PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak19PreampLabel.Name = "EditReadPeak19PreampLabel"
         '
         'EditReadLevel19Label
         '
-        Me.EditReadLevel19Label.AutoSize = True
         Me.EditReadLevel19Label.Location = New System.Drawing.Point(304, 389)
         Me.EditReadLevel19Label.Text = "--"
-        Me.EditReadLevel19Label.AutoSize = False
+        Me.EditReadLevel19Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadLevel19Label.Name = "EditReadLevel19Label"
         '
         'EditLimit19Label
         '
-        Me.EditLimit19Label.AutoSize = True
         Me.EditLimit19Label.Location = New System.Drawing.Point(356, 389)
         Me.EditLimit19Label.Text = "--"
-        Me.EditLimit19Label.AutoSize = False
+        Me.EditLimit19Label.Size = New System.Drawing.Size(46, 15)
         Me.EditLimit19Label.Name = "EditLimit19Label"
         '
         'EditOver19Label
         '
-        Me.EditOver19Label.AutoSize = True
         Me.EditOver19Label.Location = New System.Drawing.Point(404, 389)
         Me.EditOver19Label.Text = "--"
-        Me.EditOver19Label.AutoSize = False
+        Me.EditOver19Label.Size = New System.Drawing.Size(46, 15)
         Me.EditOver19Label.Name = "EditOver19Label"
         '
         'EditWarning19Label
         '
-        Me.EditWarning19Label.AutoSize = True
         Me.EditWarning19Label.Location = New System.Drawing.Point(452, 389)
         Me.EditWarning19Label.Text = "--"
-        Me.EditWarning19Label.AutoSize = False
+        Me.EditWarning19Label.Size = New System.Drawing.Size(46, 15)
         Me.EditWarning19Label.Name = "EditWarning19Label"
         '
         'EditFail19Label
         '
-        Me.EditFail19Label.AutoSize = True
         Me.EditFail19Label.Location = New System.Drawing.Point(492, 389)
         Me.EditFail19Label.Text = "--"
-        Me.EditFail19Label.AutoSize = False
+        Me.EditFail19Label.Size = New System.Drawing.Size(46, 15)
         Me.EditFail19Label.Name = "EditFail19Label"
         '
         'Label379
@@ -6755,74 +6384,65 @@ Partial Class ReadTraceForm
         '
         'EditReadAmp20Label
         '
-        Me.EditReadAmp20Label.AutoSize = True
         Me.EditReadAmp20Label.Location = New System.Drawing.Point(106, 408)
         Me.EditReadAmp20Label.Text = "--"
-        Me.EditReadAmp20Label.AutoSize = False
+        Me.EditReadAmp20Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadAmp20Label.Name = "EditReadAmp20Label"
         '
         'EditReadPeak20ProbeLabel
         '
-        Me.EditReadPeak20ProbeLabel.AutoSize = True
         Me.EditReadPeak20ProbeLabel.Location = New System.Drawing.Point(158, 408)
         Me.EditReadPeak20ProbeLabel.Text = "--"
-        Me.EditReadPeak20ProbeLabel.AutoSize = False
+        Me.EditReadPeak20ProbeLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak20ProbeLabel.Name = "EditReadPeak20ProbeLabel"
         '
         'EditReadPeak20CableLabel
         '
-        Me.EditReadPeak20CableLabel.AutoSize = True
         Me.EditReadPeak20CableLabel.Location = New System.Drawing.Point(206, 408)
         Me.EditReadPeak20CableLabel.Text = "--"
-        Me.EditReadPeak20CableLabel.AutoSize = False
+        Me.EditReadPeak20CableLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak20CableLabel.Name = "EditReadPeak20CableLabel"
         '
         'EditReadPeak20PreampLabel
         '
-        Me.EditReadPeak20PreampLabel.AutoSize = True
         Me.EditReadPeak20PreampLabel.Location = New System.Drawing.Point(254, 408)
         Me.EditReadPeak20PreampLabel.Text = "--"
-        Me.EditReadPeak20PreampLabel.AutoSize = False
+        Me.EditReadPeak20PreampLabel.Size = New System.Drawing.Size(46, 15)
         Me.EditReadPeak20PreampLabel.Name = "EditReadPeak20PreampLabel"
         '
         'EditReadLevel20Label
         '
-        Me.EditReadLevel20Label.AutoSize = True
         Me.EditReadLevel20Label.Location = New System.Drawing.Point(304, 408)
         Me.EditReadLevel20Label.Text = "--"
-        Me.EditReadLevel20Label.AutoSize = False
+        Me.EditReadLevel20Label.Size = New System.Drawing.Size(46, 15)
         Me.EditReadLevel20Label.Name = "EditReadLevel20Label"
         '
         'EditLimit20Label
         '
-        Me.EditLimit20Label.AutoSize = True
         Me.EditLimit20Label.Location = New System.Drawing.Point(356, 408)
         Me.EditLimit20Label.Text = "--"
-        Me.EditLimit20Label.AutoSize = False
+        Me.EditLimit20Label.Size = New System.Drawing.Size(46, 15)
         Me.EditLimit20Label.Name = "EditLimit20Label"
         '
         'EditOver20Label
         '
-        Me.EditOver20Label.AutoSize = True
         Me.EditOver20Label.Location = New System.Drawing.Point(404, 408)
         Me.EditOver20Label.Text = "--"
-        Me.EditOver20Label.AutoSize = False
+        Me.EditOver20Label.Size = New System.Drawing.Size(46, 15)
         Me.EditOver20Label.Name = "EditOver20Label"
         '
         'EditWarning20Label
         '
-        Me.EditWarning20Label.AutoSize = True
         Me.EditWarning20Label.Location = New System.Drawing.Point(452, 408)
         Me.EditWarning20Label.Text = "--"
-        Me.EditWarning20Label.AutoSize = False
+        Me.EditWarning20Label.Size = New System.Drawing.Size(46, 15)
         Me.EditWarning20Label.Name = "EditWarning20Label"
         '
         'EditFail20Label
         '
-        Me.EditFail20Label.AutoSize = True
         Me.EditFail20Label.Location = New System.Drawing.Point(492, 408)
         Me.EditFail20Label.Text = "--"
-        Me.EditFail20Label.AutoSize = False
+        Me.EditFail20Label.Size = New System.Drawing.Size(46, 15)
         Me.EditFail20Label.Name = "EditFail20Label"
         '
         'EditPeakSearchGroupBox

@@ -53,12 +53,12 @@ Public Class EmiLimitTests
                 Pick(R.FailMaskComboBox, "0")
                 R.MarginAddNumericUpDown.Value = 5
                 R.CheckBoxMarginAdd.Checked = True
-                Assert.Contains(LevelRow(55), DrawnAt(R, 1, Color.Magenta))
+                Assert.Contains(LevelRow(55), DrawnAt(R, 1, Color.Orange))
                 R.MarginAddNumericUpDown.Value = 10
-                Assert.Contains(LevelRow(50), DrawnAt(R, 1, Color.Magenta))
-                Assert.DoesNotContain(LevelRow(55), DrawnAt(R, 1, Color.Magenta))
+                Assert.Contains(LevelRow(50), DrawnAt(R, 1, Color.Orange))
+                Assert.DoesNotContain(LevelRow(55), DrawnAt(R, 1, Color.Orange))
                 R.CheckBoxMarginAdd.Checked = False
-                Assert.Empty(DrawnAt(R, 1, Color.Magenta))
+                Assert.Empty(DrawnAt(R, 1, Color.Orange))
             End Sub)
     End Sub
 
@@ -67,10 +67,10 @@ Public Class EmiLimitTests
         Run(Sub()
                 Pick(R.AdditionalComboBox, "user.csv")
                 R.AdditionalCheckBox.Checked = True
-                Assert.Contains(LevelRow(60), DrawnAt(R, 1, Color.Orange))
+                Assert.Contains(LevelRow(60), DrawnAt(R, 1, Color.Blue))
                 Assert.Equal("Additional: user.csv", R.AdditionalLabelLine.Text)
                 R.AdditionalCheckBox.Checked = False
-                Assert.Empty(DrawnAt(R, 1, Color.Orange))
+                Assert.Empty(DrawnAt(R, 1, Color.Blue))
             End Sub)
     End Sub
 

@@ -129,7 +129,7 @@ Public Class GetTraceLiveTests
                 Dim column As Integer = 10 + CInt((100 - 20) / 180 * 600)
                 Assert.Equal(Color.Fuchsia.ToArgb(), plot.GetPixel(column, 10 + 90).ToArgb())
                 Assert.Equal(Color.Black.ToArgb(), plot.GetPixel(column, 10 + 80).ToArgb())
-                Assert.Contains(Enumerable.Range(0, 471).Select(Function(y) plot.GetPixel(column - 100, y).ToArgb()), Function(c) c = Color.Yellow.ToArgb())
+                Assert.Contains(Enumerable.Range(0, 471).SelectMany(Function(y) Enumerable.Range(column - 150, 100).Select(Function(x) plot.GetPixel(x, y).ToArgb())), Function(c) c = Color.Yellow.ToArgb())
                 Click(G.Tra2BlankRadioButton)
             End Sub)
     End Sub

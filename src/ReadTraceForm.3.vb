@@ -245,7 +245,6 @@ Partial Public Class ReadTraceForm
                 Next
                 Peak_Table_Freq(index) = Band_Range(BandIndex) + BandSpan * Log_TraIndex(index) / 600
                 Peak_Table_Amp(index) = TraDataValue(BandIndex, Log_TraIndex(index))
-                LastTraDataFreqValue(index \ 6) = BandIndex
                 Draw_Point_Array_Cubic(index) = Peak_Table_Amp(index) + ProbeFactorTraValue(BandIndex, Log_TraIndex(index)) + CableLossTraValue(BandIndex, Log_TraIndex(index)) - PreampFactorTraValue(BandIndex, Log_TraIndex(index))
             End If
         Next

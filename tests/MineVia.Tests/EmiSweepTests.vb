@@ -68,6 +68,28 @@ Public Class EmiSweepTests
     End Sub
 
     <Fact>
+    Public Sub SweepIntervalWaitsBetweenPassesUntilUnchecked()
+        Run(Sub()
+                R.OpenIntervalCheckBox.Checked = True
+                R.StartToolStripButton.PerformClick()
+            End Sub)
+        Try
+            Assert.True(WaitFor(Function() R.Timer3.Enabled, 30000))
+            Run(Sub()
+                    Assert.False(R.Timer1.Enabled)
+                    R.OpenIntervalCheckBox.Checked = False
+                    Assert.False(R.Timer3.Enabled)
+                    Assert.True(R.Timer1.Enabled)
+                End Sub)
+        Finally
+            Run(Sub()
+                    R.OpenIntervalCheckBox.Checked = False
+                    R.StopToolStripButton.PerformClick()
+                End Sub)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ReferenceLevelAndScaleMoveTheScale()
         Run(Sub()
                 TypeInto(R.ReflevelTextBox, "90")

@@ -89,6 +89,21 @@ Public Class EmiLimitTests
     End Sub
 
     <Fact>
+    Public Sub AddButtonOpensTheLimitLineDialog()
+        Dim opened As Boolean = False
+        DialogAnswer = Sub(dialog)
+                           opened = opened Or TypeOf dialog Is LimitSetForm
+                           dialog.Close()
+                       End Sub
+        Try
+            Run(Sub() Click(R.AddLimitButton))
+        Finally
+            DialogAnswer = Nothing
+        End Try
+        Assert.True(opened)
+    End Sub
+
+    <Fact>
     Public Sub RemovedLimitFileIsNoLongerDrawn()
         Run(Sub()
                 R.OtherMenuItem.DropDownItems.Cast(Of ToolStripItem)().First(Function(item) item.Text = "user.csv").PerformClick()

@@ -24,7 +24,6 @@ Partial Public Class ReadTraceForm
         MainForm.ReShowList()
         Timer2.Enabled = True
         StartFormFlag = True
-        ReDrawLimit()
         ShowRelValue()
     End Sub
 
@@ -131,6 +130,9 @@ Partial Public Class ReadTraceForm
         'one band a tick: set it, read its 601 points and place them on the log axis
         Dim BandComboBox As ComboBox = Controls.Find("Band" & Chr(Asc("A") + flag_tra) & "ComboBox", True)(0)
         Dim TraceString() As String
+        Dim ProbeFactorTable As SortedList(Of Double, Double) = FactorTable(ProbeFactorDataGridView)
+        Dim CableLossTable As SortedList(Of Double, Double) = FactorTable(CableLossDataGridView)
+        Dim PreampFactorTable As SortedList(Of Double, Double) = FactorTable(PreampFactorDataGridView)
         Dim BandSpan As Double = Band_Range(flag_tra + 1) - Band_Range(flag_tra)
         Timer1.Enabled = False
         Try
@@ -168,9 +170,9 @@ Partial Public Class ReadTraceForm
                 End If
                 TraMaxDataValue(flag_tra, index) = TraDataValue(flag_tra, index)
                 Dim PointFreq As Double = Band_Range(flag_tra) + BandSpan * index / 600
-                ProbeFactorTraValue(flag_tra, index) = FactorValue(ProbeFactorDataGridView, PointFreq)
-                CableLossTraValue(flag_tra, index) = FactorValue(CableLossDataGridView, PointFreq)
-                PreampFactorTraValue(flag_tra, index) = FactorValue(PreampFactorDataGridView, PointFreq)
+                ProbeFactorTraValue(flag_tra, index) = FactorValue(ProbeFactorTable, PointFreq)
+                CableLossTraValue(flag_tra, index) = FactorValue(CableLossTable, PointFreq)
+                PreampFactorTraValue(flag_tra, index) = FactorValue(PreampFactorTable, PointFreq)
             Next
             RBWLabel.Text = FreqUnitChange(Val(SendCommand(":BAND?", True)))
             VBWLabel.Text = FreqUnitChange(Val(SendCommand(":BAND:VID?", True)))
@@ -346,12 +348,14 @@ Partial Public Class ReadTraceForm
     End Sub
 
     Private Sub ComboBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles COMComboBox.KeyPress, GPIBComboBox.KeyPress, TCPIPComboBox.KeyPress, USBComboBox.KeyPress, BauRateComboBox.KeyPress, VBWComboBox.KeyPress, DetectionComboBox.KeyPress, ModeNameComboBox.KeyPress, TemperatureUnitComboBox.KeyPress, ScaleComboBox.KeyPress, _
-                                              BandAComboBox.KeyPress, BandBComboBox.KeyPress, BandCComboBox.KeyPress, BandDComboBox.KeyPress, BandEComboBox.KeyPress, ThresholdNumericUpDown.KeyPress
+                                              BandAComboBox.KeyPress, BandBComboBox.KeyPress, BandCComboBox.KeyPress, BandDComboBox.KeyPress, BandEComboBox.KeyPress, ThresholdNumericUpDown.KeyPress, _
+                                              AdditionalComboBox.KeyPress, FailMaskComboBox.KeyPress, MarginAddNumericUpDown.KeyPress, EMIFolderTextBox.KeyPress
         e.Handled = True
     End Sub
 
     Private Sub ComboBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles COMComboBox.KeyDown, GPIBComboBox.KeyDown, TCPIPComboBox.KeyDown, USBComboBox.KeyDown, BauRateComboBox.KeyDown, VBWComboBox.KeyDown, DetectionComboBox.KeyDown, ModeNameComboBox.KeyDown, TemperatureUnitComboBox.KeyDown, ScaleComboBox.KeyDown, _
-                                              BandAComboBox.KeyDown, BandBComboBox.KeyDown, BandCComboBox.KeyDown, BandDComboBox.KeyDown, BandEComboBox.KeyDown, ThresholdNumericUpDown.KeyDown
+                                              BandAComboBox.KeyDown, BandBComboBox.KeyDown, BandCComboBox.KeyDown, BandDComboBox.KeyDown, BandEComboBox.KeyDown, ThresholdNumericUpDown.KeyDown, _
+                                              AdditionalComboBox.KeyDown, FailMaskComboBox.KeyDown, MarginAddNumericUpDown.KeyDown
         ' Up and Down still step through the items. All other keys are swallowed.
         If e.KeyValue <> Keys.Down And e.KeyValue <> Keys.Up Then
             e.Handled = True

@@ -74,8 +74,7 @@ Partial Public Class ReadTraceForm
             PeakList.Sort()
         End If
         For index = 1 To PEAK_COUNTER
-            Dim RowLabels() As String = {"ReadPeak" & index & "AmpLabel", "ReadPeak" & index & "ProbeLabel", "ReadPeak" & index & "CableLabel", "ReadPeak" & index & "PreampLabel", _
-                                         "Peak" & index & "AmpLabel", "Limit" & index & "Label", "Over" & index & "Label", "Warning" & index & "Label", "Fail" & index & "Label"}
+            Dim RowLabels() As String = PeakRowLabels(index).Skip(1).ToArray()
             If index <= PeakList.Count Then
                 Controls.Find("Peak" & index & "FreqLabel", True)(0).Text = Peak_Table_Freq(PeakList(index - 1)).ToString("0.000")
                 ShowPeakRow(RowLabels, Peak_Table_Freq(PeakList(index - 1)))
@@ -86,6 +85,14 @@ Partial Public Class ReadTraceForm
         Next
         ReDrawMarker()
         Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' The label names of one peak table row, from the frequency to the fail mark.
+    ''' </summary>
+    Public Function PeakRowLabels(ByVal index As Integer) As String()
+        Return {"Peak" & index & "FreqLabel", "ReadPeak" & index & "AmpLabel", "ReadPeak" & index & "ProbeLabel", "ReadPeak" & index & "CableLabel", "ReadPeak" & index & "PreampLabel", _
+                "Peak" & index & "AmpLabel", "Limit" & index & "Label", "Over" & index & "Label", "Warning" & index & "Label", "Fail" & index & "Label"}
     End Function
 
     ''' <summary>

@@ -88,15 +88,9 @@ Partial Public Class ReadTraceForm
         End If
     End Sub
 
-    Private Sub MaskComboBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles AdditionalComboBox.KeyPress, FailMaskComboBox.KeyPress, MarginAddNumericUpDown.KeyPress, EMIFolderTextBox.KeyPress
-        'selection only; the EMI folder is chosen with its button
+    Private Sub EMIFolderTextBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles EMIFolderTextBox.KeyDown
+        'the EMI folder is chosen with its button
         e.Handled = True
-    End Sub
-
-    Private Sub MaskComboBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles AdditionalComboBox.KeyDown, FailMaskComboBox.KeyDown, MarginAddNumericUpDown.KeyDown, EMIFolderTextBox.KeyDown
-        If e.KeyValue <> Keys.Down And e.KeyValue <> Keys.Up Or sender Is EMIFolderTextBox Then
-            e.Handled = True
-        End If
     End Sub
 
     Private Sub FailMaskComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FailMaskComboBox.SelectedIndexChanged

@@ -64,20 +64,27 @@ Partial Public Class ReadTraceForm
     End Function
 
     ''' <summary>
-    ''' The table's value at a frequency (MHz), straight between the rows around it and held
-    ''' beyond the first and last row; 0 for an empty table. The preamp gain counts only with
-    ''' Preamp auto.
+    ''' The numeric rows of a table by frequency (MHz); the preamp table counts only with Preamp
+    ''' auto.
     ''' </summary>
-    Public Function FactorValue(ByVal FactorDataGridView As DataGridView, ByVal FreqValue As Double) As Double
+    Public Function FactorTable(ByVal FactorDataGridView As DataGridView) As SortedList(Of Double, Double)
         Dim FactorPoint As New SortedList(Of Double, Double)
         If FactorDataGridView Is PreampFactorDataGridView And Not PreampAutoCheckBox.Checked Then
-            Return 0
+            Return FactorPoint
         End If
         For Each FactorRow As DataGridViewRow In FactorDataGridView.Rows
             If IsNumeric(FactorRow.Cells(0).Value) AndAlso IsNumeric(FactorRow.Cells(1).Value) Then
                 FactorPoint(Val(FactorRow.Cells(0).Value)) = Val(FactorRow.Cells(1).Value)
             End If
         Next
+        Return FactorPoint
+    End Function
+
+    ''' <summary>
+    ''' The table's value at a frequency (MHz), straight between the rows around it and held
+    ''' beyond the first and last row; 0 for an empty table.
+    ''' </summary>
+    Public Function FactorValue(ByVal FactorPoint As SortedList(Of Double, Double), ByVal FreqValue As Double) As Double
         If FactorPoint.Count = 0 Then
             Return 0
         End If

@@ -43,8 +43,7 @@ Partial Public Class ReadTraceForm
     ''' </summary>
     Public Function PeakRowText(ByVal index As Integer) As String()
         Dim RowText As New List(Of String) From {index.ToString}
-        For Each ColumnName As String In {"Peak" & index & "FreqLabel", "ReadPeak" & index & "AmpLabel", "ReadPeak" & index & "ProbeLabel", "ReadPeak" & index & "CableLabel", "ReadPeak" & index & "PreampLabel", _
-                                          "Peak" & index & "AmpLabel", "Limit" & index & "Label", "Over" & index & "Label", "Warning" & index & "Label", "Fail" & index & "Label"}
+        For Each ColumnName As String In PeakRowLabels(index)
             RowText.Add(Controls.Find(ColumnName, True)(0).Text)
         Next
         Return RowText.ToArray()

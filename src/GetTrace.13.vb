@@ -80,7 +80,7 @@ Partial Public Class GetTrace
                             Case "PeakExcursionValue"
                                 PeakExcursionTextBox.Text = GetString(1)
                             Case "PeakTrack"
-                                If GetString(1) = "True" Then
+                                If GetString(1) = "Ture" OrElse GetString(1) = "True" Then
                                     PeakTrackCheckBox.Checked = True
                                 Else
                                     PeakTrackCheckBox.Checked = False
@@ -332,12 +332,13 @@ Partial Public Class GetTrace
                             End Select
 
                             ' 601 points with 600 steps cover the span from start to stop
-                            ' inclusive. For example, a start of 100 and a span of 300 give a step
-                            ' of 0.5, and point 600 falls at 400. TraDataValue must hold indexes 0
-                            ' to 600 for each of traces 0 to 3.
+                            ' inclusive. For example, a start of 100 MHz and a span of 300 MHz give
+                            ' a step of 0.5 MHz, and point 600 falls at 400 MHz. The values are
+                            ' kept in Hz and written in MHz. TraDataValue must hold indexes 0 to
+                            ' 600 for each of traces 0 to 3.
                             TFreqStep = FreqSpanValue / 600
                             For DataCounter = 0 To 600
-                                TFreq = TFreqStep * DataCounter + FreqStartValue
+                                TFreq = (TFreqStep * DataCounter + FreqStartValue) / 1000000
                                 SaveFile.WriteLine(TFreq.ToString & "," & TraDataValue(Counter, DataCounter).ToString & ",")
 
                             Next

@@ -243,9 +243,9 @@ Partial Public Class GetTrace
                     SendCommand(":DET SAMP", False, False)
                 Case "RMS"
                     SendCommand(":DET AVER", False, False)
-                Case "Qusai"
+                Case "Quasi-Peak"
                     SendCommand(":DET QPE", False, False)
-                Case "Eaverage"
+                Case "EAVG"
                     SendCommand(":DET EAV", False, False)
             End Select
 

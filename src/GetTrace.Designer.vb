@@ -1161,7 +1161,7 @@ Partial Class GetTrace
         '
         Me.Mkr1PictureBox.Location = New System.Drawing.Point(640, 320)
         Me.Mkr1PictureBox.Size = New System.Drawing.Size(18, 18)
-        Me.Mkr1PictureBox.Image = New System.Drawing.Bitmap(18, 18)
+        Me.Mkr1PictureBox.Image = My.Resources.MarkerPoint
         Me.Mkr1PictureBox.Visible = False
         Me.Mkr1PictureBox.Name = "Mkr1PictureBox"
         '
@@ -1169,7 +1169,7 @@ Partial Class GetTrace
         '
         Me.DMkr1PictureBox.Location = New System.Drawing.Point(660, 320)
         Me.DMkr1PictureBox.Size = New System.Drawing.Size(18, 18)
-        Me.DMkr1PictureBox.Image = New System.Drawing.Bitmap(18, 18)
+        Me.DMkr1PictureBox.Image = My.Resources.DeltaMarkerPoint
         Me.DMkr1PictureBox.Visible = False
         Me.DMkr1PictureBox.Name = "DMkr1PictureBox"
         '
@@ -1177,7 +1177,7 @@ Partial Class GetTrace
         '
         Me.Mkr2PictureBox.Location = New System.Drawing.Point(640, 340)
         Me.Mkr2PictureBox.Size = New System.Drawing.Size(18, 18)
-        Me.Mkr2PictureBox.Image = New System.Drawing.Bitmap(18, 18)
+        Me.Mkr2PictureBox.Image = My.Resources.MarkerPoint
         Me.Mkr2PictureBox.Visible = False
         Me.Mkr2PictureBox.Name = "Mkr2PictureBox"
         '
@@ -1185,7 +1185,7 @@ Partial Class GetTrace
         '
         Me.DMkr2PictureBox.Location = New System.Drawing.Point(660, 340)
         Me.DMkr2PictureBox.Size = New System.Drawing.Size(18, 18)
-        Me.DMkr2PictureBox.Image = New System.Drawing.Bitmap(18, 18)
+        Me.DMkr2PictureBox.Image = My.Resources.DeltaMarkerPoint
         Me.DMkr2PictureBox.Visible = False
         Me.DMkr2PictureBox.Name = "DMkr2PictureBox"
         '
@@ -1193,7 +1193,7 @@ Partial Class GetTrace
         '
         Me.Mkr3PictureBox.Location = New System.Drawing.Point(640, 360)
         Me.Mkr3PictureBox.Size = New System.Drawing.Size(18, 18)
-        Me.Mkr3PictureBox.Image = New System.Drawing.Bitmap(18, 18)
+        Me.Mkr3PictureBox.Image = My.Resources.MarkerPoint
         Me.Mkr3PictureBox.Visible = False
         Me.Mkr3PictureBox.Name = "Mkr3PictureBox"
         '
@@ -1201,7 +1201,7 @@ Partial Class GetTrace
         '
         Me.DMkr3PictureBox.Location = New System.Drawing.Point(660, 360)
         Me.DMkr3PictureBox.Size = New System.Drawing.Size(18, 18)
-        Me.DMkr3PictureBox.Image = New System.Drawing.Bitmap(18, 18)
+        Me.DMkr3PictureBox.Image = My.Resources.DeltaMarkerPoint
         Me.DMkr3PictureBox.Visible = False
         Me.DMkr3PictureBox.Name = "DMkr3PictureBox"
         '
@@ -1209,7 +1209,7 @@ Partial Class GetTrace
         '
         Me.Mkr4PictureBox.Location = New System.Drawing.Point(640, 380)
         Me.Mkr4PictureBox.Size = New System.Drawing.Size(18, 18)
-        Me.Mkr4PictureBox.Image = New System.Drawing.Bitmap(18, 18)
+        Me.Mkr4PictureBox.Image = My.Resources.MarkerPoint
         Me.Mkr4PictureBox.Visible = False
         Me.Mkr4PictureBox.Name = "Mkr4PictureBox"
         '
@@ -1217,7 +1217,7 @@ Partial Class GetTrace
         '
         Me.DMkr4PictureBox.Location = New System.Drawing.Point(660, 380)
         Me.DMkr4PictureBox.Size = New System.Drawing.Size(18, 18)
-        Me.DMkr4PictureBox.Image = New System.Drawing.Bitmap(18, 18)
+        Me.DMkr4PictureBox.Image = My.Resources.DeltaMarkerPoint
         Me.DMkr4PictureBox.Visible = False
         Me.DMkr4PictureBox.Name = "DMkr4PictureBox"
         '
@@ -1225,7 +1225,7 @@ Partial Class GetTrace
         '
         Me.Mkr5PictureBox.Location = New System.Drawing.Point(640, 400)
         Me.Mkr5PictureBox.Size = New System.Drawing.Size(18, 18)
-        Me.Mkr5PictureBox.Image = New System.Drawing.Bitmap(18, 18)
+        Me.Mkr5PictureBox.Image = My.Resources.MarkerPoint
         Me.Mkr5PictureBox.Visible = False
         Me.Mkr5PictureBox.Name = "Mkr5PictureBox"
         '
@@ -1233,7 +1233,7 @@ Partial Class GetTrace
         '
         Me.DMkr5PictureBox.Location = New System.Drawing.Point(660, 400)
         Me.DMkr5PictureBox.Size = New System.Drawing.Size(18, 18)
-        Me.DMkr5PictureBox.Image = New System.Drawing.Bitmap(18, 18)
+        Me.DMkr5PictureBox.Image = My.Resources.DeltaMarkerPoint
         Me.DMkr5PictureBox.Visible = False
         Me.DMkr5PictureBox.Name = "DMkr5PictureBox"
         '
@@ -1241,7 +1241,7 @@ Partial Class GetTrace
         '
         Me.Mkr6PictureBox.Location = New System.Drawing.Point(640, 420)
         Me.Mkr6PictureBox.Size = New System.Drawing.Size(18, 18)
-        Me.Mkr6PictureBox.Image = New System.Drawing.Bitmap(18, 18)
+        Me.Mkr6PictureBox.Image = My.Resources.MarkerPoint
         Me.Mkr6PictureBox.Visible = False
         Me.Mkr6PictureBox.Name = "Mkr6PictureBox"
         '
@@ -1249,7 +1249,7 @@ Partial Class GetTrace
         '
         Me.DMkr6PictureBox.Location = New System.Drawing.Point(660, 420)
         Me.DMkr6PictureBox.Size = New System.Drawing.Size(18, 18)
-        Me.DMkr6PictureBox.Image = New System.Drawing.Bitmap(18, 18)
+        Me.DMkr6PictureBox.Image = My.Resources.DeltaMarkerPoint
         Me.DMkr6PictureBox.Visible = False
         Me.DMkr6PictureBox.Name = "DMkr6PictureBox"
         '
@@ -2283,7 +2283,6 @@ Partial Class GetTrace
         Me.Mkr1TacComboBox.TabIndex = 6
         Me.Mkr1TacComboBox.Items.AddRange(New Object() {"Auto", "Trace1", "Trace2", "Trace3", "Trace4"})
         Me.Mkr1TacComboBox.Text = "Auto"
-        Me.Mkr1TacComboBox.Enabled = False
         Me.Mkr1TacComboBox.Name = "Mkr1TacComboBox"
         '
         'Mkr2NorCheckBox
@@ -2345,7 +2344,6 @@ Partial Class GetTrace
         Me.Mkr2TacComboBox.TabIndex = 13
         Me.Mkr2TacComboBox.Items.AddRange(New Object() {"Auto", "Trace1", "Trace2", "Trace3", "Trace4"})
         Me.Mkr2TacComboBox.Text = "Auto"
-        Me.Mkr2TacComboBox.Enabled = False
         Me.Mkr2TacComboBox.Name = "Mkr2TacComboBox"
         '
         'Mkr3NorCheckBox
@@ -2407,7 +2405,6 @@ Partial Class GetTrace
         Me.Mkr3TacComboBox.TabIndex = 20
         Me.Mkr3TacComboBox.Items.AddRange(New Object() {"Auto", "Trace1", "Trace2", "Trace3", "Trace4"})
         Me.Mkr3TacComboBox.Text = "Auto"
-        Me.Mkr3TacComboBox.Enabled = False
         Me.Mkr3TacComboBox.Name = "Mkr3TacComboBox"
         '
         'Mkr4NorCheckBox
@@ -2469,7 +2466,6 @@ Partial Class GetTrace
         Me.Mkr4TacComboBox.TabIndex = 27
         Me.Mkr4TacComboBox.Items.AddRange(New Object() {"Auto", "Trace1", "Trace2", "Trace3", "Trace4"})
         Me.Mkr4TacComboBox.Text = "Auto"
-        Me.Mkr4TacComboBox.Enabled = False
         Me.Mkr4TacComboBox.Name = "Mkr4TacComboBox"
         '
         'Mkr5NorCheckBox
@@ -2531,7 +2527,6 @@ Partial Class GetTrace
         Me.Mkr5TacComboBox.TabIndex = 34
         Me.Mkr5TacComboBox.Items.AddRange(New Object() {"Auto", "Trace1", "Trace2", "Trace3", "Trace4"})
         Me.Mkr5TacComboBox.Text = "Auto"
-        Me.Mkr5TacComboBox.Enabled = False
         Me.Mkr5TacComboBox.Name = "Mkr5TacComboBox"
         '
         'Mkr6NorCheckBox
@@ -2593,7 +2588,6 @@ Partial Class GetTrace
         Me.Mkr6TacComboBox.TabIndex = 41
         Me.Mkr6TacComboBox.Items.AddRange(New Object() {"Auto", "Trace1", "Trace2", "Trace3", "Trace4"})
         Me.Mkr6TacComboBox.Text = "Auto"
-        Me.Mkr6TacComboBox.Enabled = False
         Me.Mkr6TacComboBox.Name = "Mkr6TacComboBox"
         '
         'GroupBox12

@@ -217,6 +217,18 @@ Namespace My.Resources
             End Get
         End Property
 
+        Friend ReadOnly Property DeltaMarkerPoint() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("DeltaMarkerPoint", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property MarkerPoint() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("MarkerPoint", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
         Friend ReadOnly Property Pause_icon() As System.Drawing.Bitmap
             Get
                 Return CType(ResourceManager.GetObject("Pause_icon", resourceCulture), System.Drawing.Bitmap)

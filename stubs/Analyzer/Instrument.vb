@@ -9,6 +9,8 @@ Public Class Instrument
     Public Shared ReadOnly Signals(,) As Double = {{1000000.0, -50}, {100000000.0, -20}, {433920000.0, -35}, {1000000000.0, -30}, {2400000000.0, -45}}
 
     Private Shared ReadOnly RbwSteps() As Double = {1, 3, 10, 30, 100, 200, 300, 1000, 3000, 9000, 10000, 30000, 100000, 120000, 300000, 1000000}
+    ' The EMI filter widths: outside the EMI filter state they are used only when asked for by name.
+    Private Shared ReadOnly EmiWidths() As Double = {200, 9000, 120000}
     Private Shared ReadOnly LongForms As New Dictionary(Of String, String) From {
         {"CALCULATE", "CALC"}, {"MARKER", "MARK"}, {"DELTA", "DELT"}, {"FREQUENCY", "FREQ"}, {"CENTER", "CENT"}, {"START", "STAR"},
         {"SWEEP", "SWE"}, {"BANDWIDTH", "BAND"}, {"VIDEO", "VID"}, {"AVERAGE", "AVER"}, {"COUNT", "COUN"}, {"STATE", "STAT"},
@@ -25,6 +27,7 @@ Public Class Instrument
     Private Pdiv As Double = 10
     Private Unit As String = "DBM"
     Private RbwAuto As Boolean = True
+    Private EmiFilter As Boolean
     Private Rbw As Double = 1000000
     Private VbwAuto As Boolean = True
     Private Vbw As Double = 1000000
@@ -190,7 +193,8 @@ Public Class Instrument
             Case "CALC:MARK:PEAK:THR" : ThresholdDbm = FromUnit(Value(arg))
             Case "CALC:MARK:PEAK:EXC" : Excursion = Value(arg)
             Case "CALC:MARK:PEAK:CTR:STAT" : TrackOn = arg = "ON"
-            Case "CALC:JITT:STAT", "EMIF:STAT"
+            Case "EMIF:STAT" : EmiFilter = arg = "ON"
+            Case "CALC:JITT:STAT"
             Case Else
                 Console.WriteLine("unknown command: " & key & " " & arg)
         End Select
@@ -261,13 +265,17 @@ Public Class Instrument
         Return v
     End Function
 
-    ''' <summary>The RBW in use: span/600 up to the next step when auto; a width below span/100000 is refused and raised.</summary>
+    ''' <summary>
+    ''' The RBW in use: span/600 up to the next step when auto; a width below span/100000 is refused
+    ''' and raised, to an EMI filter width only in the EMI filter state.
+    ''' </summary>
     Private Function EffectiveRbw() As Double
         Dim span As Double = StopFreq - StartFreq
         Dim wanted As Double = If(RbwAuto, If(span = 0, 1000000, span / 600), Rbw)
         Dim least As Double = span / 100000
         For Each s As Double In RbwSteps
-            If s >= least AndAlso (s >= wanted OrElse (Not RbwAuto AndAlso s = wanted)) Then Return s
+            Dim allowed As Boolean = EmiFilter OrElse (Not RbwAuto AndAlso s = wanted) OrElse Array.IndexOf(EmiWidths, s) < 0
+            If s >= least AndAlso s >= wanted AndAlso allowed Then Return s
         Next
         Return RbwSteps(RbwSteps.Length - 1)
     End Function

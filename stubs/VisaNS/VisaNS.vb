@@ -167,6 +167,8 @@ Namespace NationalInstruments.VisaNS
                 For i As Integer = 1 To length
                     reply.Add(NextByte())
                 Next
+                ' The terminator, whatever the last data byte was.
+                reply.Add(NextByte())
             End If
             While reply(reply.Count - 1) <> 10
                 reply.Add(NextByte())

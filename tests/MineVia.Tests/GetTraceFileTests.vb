@@ -128,20 +128,24 @@ Public Class GetTraceFileTests
                 Pick(G.RBWComboBox, "100kHz")
                 Pick(G.AvgTypeComboBox, "Power Average")
                 TypeInto(G.PeakExcursionTextBox, "9")
+                G.PeakTrackCheckBox.Checked = True
                 G.SettingSaveFileDialog.FileName = settings
                 G.SaveSettingToolStripButton.PerformClick()
                 TypeInto(G.StartFreqTextBox, "50")
                 Pick(G.RBWComboBox, "Auto")
                 Pick(G.AvgTypeComboBox, "LOG Power")
                 TypeInto(G.PeakExcursionTextBox, "6")
+                G.PeakTrackCheckBox.Checked = False
                 G.SettingOpenFileDialog.FileName = settings
                 G.RestoreSettingsToolStripButton.PerformClick()
                 Assert.Equal("20", G.StartFreqTextBox.Text)
                 Assert.Equal("100kHz", G.RBWComboBox.Text)
                 Assert.Equal("Power Average", G.AvgTypeComboBox.Text)
                 Assert.Equal("9", G.PeakExcursionTextBox.Text)
+                Assert.True(G.PeakTrackCheckBox.Checked)
                 Assert.Equal("20000000" & vbLf, Ask(":FREQ:STAR?"))
                 Assert.Equal("100000" & vbLf, Ask(":BAND?"))
+                G.PeakTrackCheckBox.Checked = False
                 Pick(G.RBWComboBox, "Auto")
             End Sub)
     End Sub
@@ -163,7 +167,10 @@ Public Class GetTraceFileTests
             End Sub)
         Dim lines() As String = File.ReadAllLines(csv)
         Assert.Equal("Start Freq:20MHz,", lines(4))
-        Assert.True(lines.Length > 601)
+        ' Trace 1's 601 rows run from 20 to 200 MHz.
+        Dim header As Integer = Array.IndexOf(lines, "Frequency(MHz),Amplitude(dBm),")
+        Assert.StartsWith("20,", lines(header + 1))
+        Assert.StartsWith("200,", lines(header + 601))
     End Sub
 
     <Fact>

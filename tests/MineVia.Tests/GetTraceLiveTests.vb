@@ -123,14 +123,35 @@ Public Class GetTraceLiveTests
                 Assert.StartsWith("-19.99", G.Mkr1AmpLabel.Text)
                 Assert.Equal("10MHz", G.DeltaMkr1FreqLabel.Text)
                 Assert.EndsWith("dB", G.DeltaMkr1AmpLabel.Text)
-                ' The 100 MHz signal at -20 dBm reaches 90 rows below the top; trace 2 (fuchsia) is
-                ' drawn over trace 1 (yellow), which shows in the noise.
+                ' The 100 MHz signal at -20 dBm reaches 90 rows below the top, under marker 1's
+                ' square (lime); the delta marker's square (red) is 10 MHz to the right. Trace 2
+                ' (fuchsia) is drawn over trace 1 (yellow); both show in the noise.
                 Dim plot As Bitmap = G.TracePictureBox.Image
                 Dim column As Integer = 10 + CInt((100 - 20) / 180 * 600)
-                Assert.Equal(Color.Fuchsia.ToArgb(), plot.GetPixel(column, 10 + 90).ToArgb())
+                Assert.Equal(Color.Lime.ToArgb(), plot.GetPixel(column, 10 + 90).ToArgb())
                 Assert.Equal(Color.Black.ToArgb(), plot.GetPixel(column, 10 + 80).ToArgb())
-                Assert.Contains(Enumerable.Range(0, 471).SelectMany(Function(y) Enumerable.Range(column - 150, 100).Select(Function(x) plot.GetPixel(x, y).ToArgb())), Function(c) c = Color.Yellow.ToArgb())
+                Assert.Contains(Enumerable.Range(0, 471).Select(Function(y) plot.GetPixel(column + 33, y).ToArgb()), Function(c) c = Color.Red.ToArgb())
+                Dim noise = Enumerable.Range(0, 471).SelectMany(Function(y) Enumerable.Range(column - 150, 100).Select(Function(x) plot.GetPixel(x, y).ToArgb())).ToList()
+                Assert.Contains(Color.Yellow.ToArgb(), noise)
+                Assert.Contains(Color.Fuchsia.ToArgb(), noise)
                 Click(G.Tra2BlankRadioButton)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TraceBlockEndingInALineFeedByteIsReadWhole()
+        ' At reference level -15.8 dBm the last point, the -20 dBm signal at 100 MHz, is sent as
+        ' 7690 = &H1E0A: the block's last data byte is a line feed.
+        Run(Sub()
+                ConnectGetTrace(G.USBRadioButton)
+                TypeInto(G.StartFreqTextBox, "20")
+                TypeInto(G.StopFreqTextBox, "100")
+                TypeEnter(G.AmpTextBox, "-15.8")
+            End Sub)
+        Capture()
+        Run(Sub()
+                Assert.Equal("100000000" & vbLf, Ask(":FREQ:STOP?"))
+                TypeEnter(G.AmpTextBox, "0")
             End Sub)
     End Sub
 
@@ -189,15 +210,16 @@ Public Class GetTraceLiveTests
         Run(Sub()
                 ConnectGetTrace(G.TCPIPRadioButton)
                 TypeInto(G.StartFreqTextBox, "0")
-                TypeInto(G.StopFreqTextBox, "3000")
+                TypeInto(G.StopFreqTextBox, "500")
                 Pick(G.RBWComboBox, "120kHz*")
                 Assert.Equal("120000" & vbLf, Ask(":BAND?"))
             End Sub)
-        ' 1 Hz is below what a 3 GHz span allows: the analyzer keeps 30 kHz and the list follows it.
-        Dim shown = Answering(Sub() Pick(G.RBWComboBox, "1Hz"))
+        ' 3 kHz is below what a 500 MHz span allows: the analyzer raises it to 10 kHz, not to the
+        ' 9 kHz EMI filter, and the list follows it.
+        Dim shown = Answering(Sub() Pick(G.RBWComboBox, "3kHz"))
         Assert.Equal({"Warning: Can not be changed RBW!!"}, shown)
         Run(Sub()
-                Assert.Equal("30kHz", G.RBWComboBox.Text)
+                Assert.Equal("10kHz", G.RBWComboBox.Text)
                 Pick(G.RBWComboBox, "Auto")
                 Pick(G.VBWComboBox, "10kHz")
                 Assert.Equal("10000" & vbLf, Ask(":BAND:VID?"))
@@ -232,12 +254,34 @@ Public Class GetTraceLiveTests
     End Sub
 
     <Fact>
+    Public Sub SendAndCaptureSetsQuasiPeakAndEavgDetectors()
+        Run(Sub()
+                ConnectGetTrace(G.USBRadioButton)
+                Click(G.Tra4CWRadioButton)
+                Pick(G.Trace1DetComboBox, "Quasi-Peak")
+                Pick(G.Trace4DetComboBox, "EAVG")
+                G.ToolStripButton2.PerformClick()
+            End Sub)
+        Assert.True(WaitFor(Function() G.PictureToolStripButton.Enabled AndAlso Not G.Timer1.Enabled))
+        Run(Sub()
+                Dim status(,) As Integer = G.GetType().GetField("TraStat", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(G)
+                Assert.Equal(5, status(0, 1))
+                Assert.Equal(6, status(3, 1))
+                Assert.Equal("EAVERAGE" & vbLf, Ask(":DET?"))
+                Pick(G.Trace4DetComboBox, "Auto")
+                Click(G.Tra4BlankRadioButton)
+                Pick(G.Trace1DetComboBox, "Auto")
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub MarkersAreCheckedAgainstStartAndStopOffline()
         Run(Sub()
                 TypeInto(G.StartFreqTextBox, "100")
                 TypeInto(G.StopFreqTextBox, "200")
                 G.Mkr2NorCheckBox.Checked = True
                 Assert.Equal("150", G.Mkr2NorTextBox.Text)
+                Assert.True(G.Mkr2TacComboBox.Enabled)
                 TypeInto(G.Mkr2NorTextBox, "250")
                 Assert.Equal("150", G.Mkr2NorTextBox.Text)
                 TypeInto(G.Mkr2NorTextBox, "120")

@@ -191,12 +191,41 @@ Partial Public Class GetTrace
         MainForm.MenuStrip1.Focus()
         SaveBitMap()
     End Sub
+    ''' <summary>
+    ''' Draws the left panel as the screen shows it. Under Mono, DrawToBitmap paints the panel
+    ''' without its child controls, so each visible child is painted over it at its offset, the
+    ''' ones at the back first.
+    ''' </summary>
+    Private Sub PanelToBitmap(ByVal Target As Bitmap, ByVal Bounds As Rectangle)
+        SplitContainer1.Panel1.DrawToBitmap(Target, Bounds)
+        Using g As Graphics = Graphics.FromImage(Target)
+            g.IntersectClip(Bounds)
+            PaintChildControls(SplitContainer1.Panel1, g)
+        End Using
+    End Sub
+
+    Private Sub PaintChildControls(ByVal Parent As Control, ByVal g As Graphics)
+        For i As Integer = Parent.Controls.Count - 1 To 0 Step -1
+            Dim Child As Control = Parent.Controls(i)
+            If Child.Visible Then
+                Dim State As Drawing2D.GraphicsState = g.Save()
+                g.TranslateTransform(Child.Left, Child.Top)
+                g.IntersectClip(New Rectangle(0, 0, Child.Width, Child.Height))
+                Dim e As New PaintEventArgs(g, New Rectangle(0, 0, Child.Width, Child.Height))
+                InvokePaintBackground(Child, e)
+                InvokePaint(Child, e)
+                PaintChildControls(Child, g)
+                g.Restore(State)
+            End If
+        Next
+    End Sub
+
     Public Function SaveBitMap()
         ' The capture covers the left panel only. A splitter at 800 on a 600-high form gives a 799
         ' x 560 bitmap. The constructor throws if SplitterDistance is 1 or less, or if the form is
         ' 40 pixels high or less.
         Dim imageTemp As New Bitmap(SplitContainer1.SplitterDistance - 1, Me.Height - 40)
-        SplitContainer1.Panel1.DrawToBitmap(imageTemp, New Rectangle(0, 0, SplitContainer1.SplitterDistance - 1, Me.Height - 40))
+        PanelToBitmap(imageTemp, New Rectangle(0, 0, SplitContainer1.SplitterDistance - 1, Me.Height - 40))
         Dim g As Graphics = Graphics.FromImage(imageTemp)
         Dim x As Integer
         Dim y As Integer

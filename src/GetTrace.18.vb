@@ -43,10 +43,10 @@ Partial Public Class GetTrace
 
         If (SendEmailTempBitmap) Then
 
-            SplitContainer1.Panel1.DrawToBitmap(MyBitmap, New Rectangle(0, 0, (SplitContainer1.SplitterDistance - 1), (Me.Height - 40)))
+            PanelToBitmap(MyBitmap, New Rectangle(0, 0, (SplitContainer1.SplitterDistance - 1), (Me.Height - 40)))
             ' Each alert overwrites Picture.png in the current directory, and SendEmail is called
             ' right after the file is written.
-            MyBitmap.Save((CurDir() + "\Picture.png"), System.Drawing.Imaging.ImageFormat.Png)
+            MyBitmap.Save((CurDir() + IO.Path.DirectorySeparatorChar + "Picture.png"), System.Drawing.Imaging.ImageFormat.Png)
             SettingEmailForm.SendEmail()
             Exit Function
         End If

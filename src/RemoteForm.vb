@@ -38,7 +38,7 @@ Public Class RemoteForm
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         If SettingEmailForm.SendemailCheckBox.Checked = True AndAlso ScreenPictureBox.Image IsNot Nothing Then
-            ScreenPictureBox.Image.Save(CurDir() & "\Picture.png", System.Drawing.Imaging.ImageFormat.Png)
+            ScreenPictureBox.Image.Save(CurDir() & IO.Path.DirectorySeparatorChar & "Picture.png", System.Drawing.Imaging.ImageFormat.Png)
             SettingEmailForm.SendEmail()
         End If
     End Sub

@@ -69,7 +69,7 @@ Public Class SettingEmailForm
             End If
 
             'attachments paths
-            .Attachments.Add(New Attachment(CurDir() & "\Picture.png"))
+            .Attachments.Add(New Attachment(CurDir() & IO.Path.DirectorySeparatorChar & "Picture.png"))
             .IsBodyHtml = True
             .Priority = System.Net.Mail.MailPriority.High
         End With

@@ -32,7 +32,7 @@ Public Class EmailTests
                                   End Sub)
             Assert.Equal({"Error: Invalid e-mail format : not an address", "Error: Range 0 to 65535" & "70000"}, shown)
             Using picture As New Bitmap(4, 4)
-                picture.Save(CurDir() & "\Picture.png", Imaging.ImageFormat.Png)
+                picture.Save(Path.Combine(CurDir(), "Picture.png"), Imaging.ImageFormat.Png)
             End Using
             Run(Sub()
                     FillEmailDialog(server)
@@ -40,14 +40,14 @@ Public Class EmailTests
                 End Sub)
             Assert.True(WaitFor(Function() server.Count() = 1))
             Assert.Contains("Subject: Limit exceeded", server.Messages(0))
-            Assert.Contains("Picture.png", server.Messages(0))
+            Assert.Matches("name=""?Picture.png", server.Messages(0))
             Assert.Contains("To: engineer@example.com", server.Messages(0))
         End Using
     End Sub
 
     <Fact>
     Public Sub TraceAboveTheLimitWhileRecordingMailsThePictureOnce()
-        Dim picture As String = CurDir() & "\Picture.png"
+        Dim picture As String = Path.Combine(CurDir(), "Picture.png")
         If File.Exists(picture) Then File.Delete(picture)
         Using server As New Smtp()
             Dim G As GetTrace = Nothing

@@ -118,6 +118,9 @@ Public Class GetTraceFileTests
             Dim normalColor As Color = first.GetPixel(5, 5)
             Assert.Equal(Color.FromArgb(255 - normalColor.R, 255 - normalColor.G, 255 - normalColor.B).ToArgb(), second.GetPixel(5, 5).ToArgb())
             Assert.NotEqual(normalColor.ToArgb(), second.GetPixel(5, 5).ToArgb())
+            ' The trace area is where the screen shows it, with trace 1 in yellow.
+            Dim area As Rectangle = G.TracePictureBox.Bounds
+            Assert.Contains(Enumerable.Range(area.Top, area.Height).SelectMany(Function(y) Enumerable.Range(area.Left, area.Width).Select(Function(x) first.GetPixel(x, y).ToArgb())), Function(c) c = Color.Yellow.ToArgb())
         End Using
     End Sub
 

@@ -50,6 +50,9 @@ Partial Public Class ReadTraceForm
     End Function
 
     Private Sub PrintToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripButton.Click
+        ' Mono's print preview leaves its own controller on the document: each button sets the one
+        ' it needs.
+        PrintDocument1.PrintController = New Printing.StandardPrintController()
         PrintDialog1.Document = PrintDocument1
         If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             PrintDocument1.Print()
@@ -57,6 +60,7 @@ Partial Public Class ReadTraceForm
     End Sub
 
     Private Sub printerpreviewToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles printerpreviewToolStripButton.Click
+        PrintDocument1.PrintController = New Printing.PreviewPrintController()
         PrintPreviewDialog1.Document = PrintDocument1
         PrintPreviewDialog1.ShowDialog()
     End Sub

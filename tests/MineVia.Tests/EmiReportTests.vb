@@ -60,6 +60,33 @@ Public Class EmiReportTests
     End Sub
 
     <Fact>
+    Public Sub PrintAndPreviewEachPrintThroughTheirOwnController()
+        ' Each print is stopped at its start, with whether it goes to the preview noted.
+        Dim previewed As New List(Of Boolean)
+        Dim started As PrintEventHandler = Sub(sender, e)
+                                               previewed.Add(R.PrintDocument1.PrintController.IsPreview)
+                                               e.Cancel = True
+                                           End Sub
+        ' The preview prints when it is painted.
+        DialogAnswer = Sub(dialog)
+                           TryCast(dialog, PrintPreviewDialog)?.PrintPreviewControl.Refresh()
+                           dialog.Close()
+                       End Sub
+        Try
+            Answering(Sub()
+                          AddHandler R.PrintDocument1.BeginPrint, started
+                          R.printerpreviewToolStripButton.PerformClick()
+                          R.PrintToolStripButton.PerformClick()
+                          R.printerpreviewToolStripButton.PerformClick()
+                      End Sub)
+        Finally
+            DialogAnswer = Nothing
+            Run(Sub() RemoveHandler R.PrintDocument1.BeginPrint, started)
+        End Try
+        Assert.Equal({True, False, True}, previewed)
+    End Sub
+
+    <Fact>
     Public Sub EUTNumberBoxesTakeDigitsOnly()
         Run(Sub()
                 For Each box In {R.HumidityTextBox, R.PowerHzTextBox, R.PowerVTextBox, R.TemperatureTextBox}

@@ -59,4 +59,20 @@ Public Class LimitLineTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub EveryRowClampsWhatIsTyped()
+        Run(Sub()
+                Using editor As New LimitEditForm()
+                    For Each row In {4, 50}
+                        Dim frequency = editor.Controls.Find("FreqRange" & row & "TextBox", True)(0)
+                        Dim level = editor.Controls.Find("AmpRange" & row & "TextBox", True)(0)
+                        frequency.Text = "5000"
+                        level.Text = "-30"
+                        Assert.Equal("3000", frequency.Text)
+                        Assert.Equal("-20", level.Text)
+                    Next
+                End Using
+            End Sub)
+    End Sub
+
 End Class

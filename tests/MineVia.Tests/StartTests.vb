@@ -33,6 +33,18 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub SettingsComeBackAsTheyWereSaved()
+        Run(Sub()
+                MySettings.Default.Ipaddr4 = "2"
+                MySettings.Default.Save()
+                MySettings.Default.Reload()
+                Assert.Equal("2", MySettings.Default.Ipaddr4)
+                Assert.Equal("℃", MySettings.Default.temperatureunit)
+                MySettings.Default.Ipaddr4 = "1"
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AboutShowsTheVersionAndRecordsFramesToAnAvi()
         Dim movie As String = Path.Combine(Environment.CurrentDirectory, "C:\Test.Avi")
         If File.Exists(movie) Then File.Delete(movie)

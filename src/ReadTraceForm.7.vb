@@ -67,21 +67,27 @@ Partial Public Class ReadTraceForm
 
     ''' <summary>
     ''' One report page: the logos, the EUT data, the trace picture and the peak table.
+    ''' It is drawn on a bitmap of the page at 3 pixels for each 1/100 in, then onto the page, so that text
+    ''' and pictures keep the same places and sizes on a printer as in the preview.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim ReportFont As New Font("Arial", 8)
+        Dim PageBitmap As New Bitmap(e.PageBounds.Width * 3, e.PageBounds.Height * 3)
+        PageBitmap.SetResolution(100, 100)
+        Dim PageGraphics As Graphics = Graphics.FromImage(PageBitmap)
+        PageGraphics.ScaleTransform(3, 3)
         Dim PageLeft As Integer = e.MarginBounds.Left
         Dim PageTop As Integer = e.MarginBounds.Top
         Dim EUTData() As TextBox = {EUTTextBox, ClientTextBox, ModelTextBox, SerialNoTextBox, PowerVTextBox, PowerHzTextBox, TemperatureTextBox, HumidityTextBox, DistanceTextBox, OperatorTextBox, ConditionTextBox, TestSiteTextBox, MemoTextBox}
         Dim EUTName() As String = {"EUT", "Client", "Model", "Serial No.", "Power (V)", "Power (Hz)", "Temperature (" & TemperatureUnitComboBox.Text & ")", "Humidity (%)", "Distance", "Operator", "Condition", "Test site", "Memo"}
-        e.Graphics.DrawImage(DocumentLeftLogo, PageLeft, PageTop, 120, 40)
-        e.Graphics.DrawImage(DocumentRightLogo, e.MarginBounds.Right - 120, PageTop, 120, 40)
+        PageGraphics.DrawImage(DocumentLeftLogo, PageLeft, PageTop, 120, 40)
+        PageGraphics.DrawImage(DocumentRightLogo, e.MarginBounds.Right - 120, PageTop, 120, 40)
         PageTop = PageTop + 50
         For index = 0 To EUTData.Length - 1
-            e.Graphics.DrawString(EUTName(index) & ": " & EUTData(index).Text, ReportFont, Brushes.Black, PageLeft + (index Mod 2) * e.MarginBounds.Width \ 2, PageTop + (index \ 2) * 14)
+            PageGraphics.DrawString(EUTName(index) & ": " & EUTData(index).Text, ReportFont, Brushes.Black, PageLeft + (index Mod 2) * e.MarginBounds.Width \ 2, PageTop + (index \ 2) * 14)
         Next
         PageTop = PageTop + 7 * 14 + 6
-        e.Graphics.DrawImage(TracePictureBox.Image, PageLeft, PageTop, e.MarginBounds.Width, CInt(e.MarginBounds.Width * TracePictureBox.Image.Height / TracePictureBox.Image.Width))
+        PageGraphics.DrawImage(TracePictureBox.Image, PageLeft, PageTop, e.MarginBounds.Width, CInt(e.MarginBounds.Width * TracePictureBox.Image.Height / TracePictureBox.Image.Width))
         PageTop = PageTop + CInt(e.MarginBounds.Width * TracePictureBox.Image.Height / TracePictureBox.Image.Width) + 6
         For index = 0 To PEAK_COUNTER
             Dim RowText() As String = {"No", "Freq (MHz)", "Read", "Probe", "Cable", "Preamp", "Level", "Limit", "Over", "Warn", "Fail"}
@@ -89,10 +95,13 @@ Partial Public Class ReadTraceForm
                 RowText = PeakRowText(index)
             End If
             For index2 = 0 To RowText.Length - 1
-                e.Graphics.DrawString(RowText(index2), ReportFont, Brushes.Black, PageLeft + index2 * e.MarginBounds.Width \ 11, PageTop + index * 14)
+                PageGraphics.DrawString(RowText(index2), ReportFont, Brushes.Black, PageLeft + index2 * e.MarginBounds.Width \ 11, PageTop + index * 14)
             Next
         Next
         ReportFont.Dispose()
+        PageGraphics.Dispose()
+        e.Graphics.DrawImage(PageBitmap, e.PageBounds)
+        PageBitmap.Dispose()
     End Sub
 
     Private Sub WebToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebToolStripButton.Click

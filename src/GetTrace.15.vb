@@ -367,6 +367,7 @@ Partial Public Class GetTrace
                 PauseButton.Image = My.Resources.Pause_icon
                 RecordTimer.Enabled = False
                 RecordPlayFile.BaseStream.Seek(0, SeekOrigin.Begin)
+                RecordPlayFile.DiscardBufferedData()
                 StrWords = RecordPlayFile.ReadLine()
                 DateProgressBar.Value = 1
                 PauseButton.Visible = False

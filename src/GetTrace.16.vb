@@ -152,8 +152,9 @@ Partial Public Class GetTrace
     End Sub
 
     Private Sub LimitTextBox_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LimitTextBox.Leave
-        ' An empty entry is put back to the previous text before the limit is applied.
-        If sender.text = "" Then
+        ' An empty entry, or any other text that is not a number, is put back to the previous text
+        ' before the limit is applied.
+        If Not Double.TryParse(sender.text, Globalization.NumberStyles.Float, Nothing, 0) Then
             sender.text = TextLastString
         End If
         LimitValueSetting(sender)

@@ -69,12 +69,12 @@ Partial Public Class GetTrace
                 End If
 
             Case "Volts"
-                If textValue > 7.07 Then    'Volts: maximum is 7.07, minimun is 0.0002236
+                If textValue > 7.07 Then    'Volts: maximum is 7.07, minimun is 0.0000002236
                     sender.Text = 7.07
                     sender.Select(sender.Text.Length, 0)
-                ElseIf textValue < 2.236E-04 Then
-                    ' Zero is below 2.236E-04, so a zero entry is raised to this minimum.
-                    sender.Text = 0.0002236
+                ElseIf textValue < 0.0000002236 Then
+                    ' Zero is below 2.236E-07 (-120 dBm), so a zero entry is raised to this minimum.
+                    sender.Text = "0.0000002236"
                     sender.Select(sender.Text.Length, 0)
                 ElseIf sender.Text = "00" Then  ' deal with the '0/00' problem
                     sender.Text = "0"

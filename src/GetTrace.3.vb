@@ -643,8 +643,8 @@ Partial Public Class GetTrace
     Private Sub IP1TextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IP1TextBox.TextChanged
         If IP1TextBox.Text <> "" Then
             ' The text is compared as a number, so only 1 to 223 are accepted as the first octet.
-            ' Non-numeric text throws here.
-            If (IP1TextBox.Text <= 0) Or (IP1TextBox.Text > 223) Then
+            ' Pasted text that is not a number is refused in the same way.
+            If Not Double.TryParse(IP1TextBox.Text, 0) OrElse (IP1TextBox.Text <= 0 Or IP1TextBox.Text > 223) Then
                 MessageBox.Show("Invalid value for IP address! Please, specify a value between 1 and 223", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 IP1TextBox.Text = 223
             End If

@@ -11,9 +11,9 @@ Partial Public Class GetTrace
 
         If IP2TextBox.Text <> "" Then
             ' With Option Strict off, the text is converted to a number for the comparison. An
-            ' out-of-range entry is replaced by 255. That assignment raises TextChanged again, and
+            ' out-of-range entry, or pasted text that is not a number, is replaced by 255. That assignment raises TextChanged again, and
             ' the new value then passes.
-            If IP2TextBox.Text > 255 Or IP2TextBox.Text < 0 Then
+            If Not Double.TryParse(IP2TextBox.Text, 0) OrElse (IP2TextBox.Text > 255 Or IP2TextBox.Text < 0) Then
                 MessageBox.Show("Invalid value for IP address! Please, specify a value between 0 and 255", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 IP2TextBox.Text = 255
             End If
@@ -30,7 +30,7 @@ Partial Public Class GetTrace
     Private Sub IP3TextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IP3TextBox.TextChanged
 
         If IP3TextBox.Text <> "" Then
-            If IP3TextBox.Text > 255 Or IP3TextBox.Text < 0 Then
+            If Not Double.TryParse(IP3TextBox.Text, 0) OrElse (IP3TextBox.Text > 255 Or IP3TextBox.Text < 0) Then
                 MessageBox.Show("Invalid value for IP address! Please, specify a value between 0 and 255", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 IP3TextBox.Text = 255
             End If
@@ -44,7 +44,7 @@ Partial Public Class GetTrace
     Private Sub IP4TextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IP4TextBox.TextChanged
 
         If IP4TextBox.Text <> "" Then
-            If IP4TextBox.Text > 255 Or IP4TextBox.Text < 0 Then
+            If Not Double.TryParse(IP4TextBox.Text, 0) OrElse (IP4TextBox.Text > 255 Or IP4TextBox.Text < 0) Then
                 MessageBox.Show("Invalid value for IP address! Please, specify a value between 0 and 255", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 IP4TextBox.Text = 255
             End If

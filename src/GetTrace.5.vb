@@ -402,15 +402,17 @@ Partial Public Class GetTrace
         Try
             '------------------------------------------------------------------------------------
             'disable transmission and dispose session
+            ' StopConnect enables the Connect button, so whether a session was open is read first.
+            Dim SessionOpen As Boolean = Not ConnectToolStripButton.Enabled
             StopConnect()
             '------------------------------------------------------------------------------------
             'Dispose the session
-            If ConnectToolStripButton.Enabled = False Then
+            If SessionOpen Then
                 ' A COM port uses spSession, while TCP/IP, USB and GPIB all share mbSession. The
                 ' session disposed follows the radio button checked at the time of the click.
                 If ComPortRadioButton.Checked = True Then
                     spSession.Dispose()
-                ElseIf TCPIPRadioButton.Checked = True Then
+                ElseIf TCPIPRadioButton.Checked = True Or WirelessRadioButton.Checked = True Then
                     mbSession.Dispose()
                 ElseIf USBRadioButton.Checked = True Then
                     mbSession.Dispose()

@@ -76,7 +76,7 @@ Partial Public Class GetTrace
 
                     ElseIf PrevNorValue + PrevDeltaValue < TempDouble3 Then
 
-                        PrevDeltaValue = PrevNorValue - TempDouble3
+                        PrevDeltaValue = TempDouble3 - PrevNorValue
                         Controls.Find("Mkr" & MkrNum & "DeltaTextBox", 1)(0).Text = Double.Parse(PrevDeltaValue, Globalization.NumberStyles.Float)
 
                     End If
@@ -253,8 +253,9 @@ Partial Public Class GetTrace
     End Function
 
     Private Sub MkrSpanTextBox_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Mkr3SpanTextBox.Leave, Mkr2SpanTextBox.Leave, Mkr1SpanTextBox.Leave, Mkr6SpanTextBox.Leave, Mkr5SpanTextBox.Leave, Mkr4SpanTextBox.Leave
-        ' Only an empty box is restored here. Any other unparsable text makes Double.Parse throw.
-        If sender.text = "" Then
+        ' An empty box or any other text that is not a number, such as a lone "-", is restored
+        ' before parsing.
+        If Not Double.TryParse(sender.text, Globalization.NumberStyles.Float, Nothing, 0) Then
             sender.text = TextLastString
         End If
         MkrSpanTextBoxSet(sender)
@@ -276,8 +277,10 @@ Partial Public Class GetTrace
             Dim TempDouble, TempDouble2 As Double
             Dim TempDouble3, TempDouble4, TempDouble5 As Double
             Dim tempstring As String
-            ' The range check adds the new span to the current Nor position.
-            ExtDeltaValue = Double.Parse(sender.text, Globalization.NumberStyles.Float) + Double.Parse(Controls.Find("Mkr" & MkrNum & "NorTextBox", 1)(0).Text, Globalization.NumberStyles.Float)
+            ' The range check puts both ends of the pair, Center - Span / 2 and Center + Span / 2,
+            ' inside Start..Stop, as a change of center does.
+            TempDouble = Double.Parse(sender.text, Globalization.NumberStyles.Float)
+            ExtDeltaValue = Double.Parse(Controls.Find("Mkr" & MkrNum & "CenterTextBox", 1)(0).Text, Globalization.NumberStyles.Float)
 
 
             TempDouble3 = Double.Parse(StartFreqTextBox.Text, Globalization.NumberStyles.Float)
@@ -285,7 +288,7 @@ Partial Public Class GetTrace
 
             'if input Mkr Nor value larger than Stop Freq. or smaller than Start Freq. put back previous vlaue
 
-            If TempDouble3 > ExtDeltaValue Or TempDouble4 < ExtDeltaValue Then
+            If TempDouble3 > ExtDeltaValue - Math.Abs(TempDouble / 2) Or TempDouble4 < ExtDeltaValue + Math.Abs(TempDouble / 2) Then
 
                 sender.text = TextLastString
 
@@ -321,7 +324,7 @@ Partial Public Class GetTrace
     End Function
 
     Private Sub MkrCenterTextBox_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Mkr3CenterTextBox.Leave, Mkr2CenterTextBox.Leave, Mkr1CenterTextBox.Leave, Mkr6CenterTextBox.Leave, Mkr5CenterTextBox.Leave, Mkr4CenterTextBox.Leave
-        If sender.text = "" Then
+        If Not Double.TryParse(sender.text, Globalization.NumberStyles.Float, Nothing, 0) Then
             sender.text = TextLastString
         End If
         MkrCenterTextBoxSet(sender)

@@ -285,7 +285,7 @@ Partial Public Class ReadTraceForm
             ' The first octet must be 1..223, the other octets 0..255. An out-of-range value is
             ' replaced by the upper limit, and that change raises TextChanged again with a valid
             ' value.
-            If (CDbl(IP1TextBox.Text) <= 0 Or CDbl(IP1TextBox.Text) > 223) Then
+            If Not Double.TryParse(IP1TextBox.Text, 0) OrElse (CDbl(IP1TextBox.Text) <= 0 Or CDbl(IP1TextBox.Text) > 223) Then
                 MessageBox.Show("Invalid value for IP address! Please, specify a value between 1 and 223", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 IP1TextBox.Text = 223
             End If
@@ -301,7 +301,7 @@ Partial Public Class ReadTraceForm
     Private Sub IP2TextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IP2TextBox.TextChanged
 
         If Not (IP2TextBox.Text = "") Then
-            If (CDbl(IP2TextBox.Text) > 255 Or CDbl(IP2TextBox.Text) < 0) Then
+            If Not Double.TryParse(IP2TextBox.Text, 0) OrElse (CDbl(IP2TextBox.Text) > 255 Or CDbl(IP2TextBox.Text) < 0) Then
                 MessageBox.Show("Invalid value for IP address! Please, specify a value between 0 and 255", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 IP2TextBox.Text = 255
             End If
@@ -314,7 +314,7 @@ Partial Public Class ReadTraceForm
     Private Sub IP3TextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IP3TextBox.TextChanged
 
         If Not (IP3TextBox.Text = "") Then
-            If (CDbl(IP3TextBox.Text) > 255 Or CDbl(IP3TextBox.Text) < 0) Then
+            If Not Double.TryParse(IP3TextBox.Text, 0) OrElse (CDbl(IP3TextBox.Text) > 255 Or CDbl(IP3TextBox.Text) < 0) Then
                 MessageBox.Show("Invalid value for IP address! Please, specify a value between 0 and 255", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 IP3TextBox.Text = 255
             End If
@@ -327,7 +327,7 @@ Partial Public Class ReadTraceForm
     '-----------------------------------------
     Private Sub IP4TextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IP4TextBox.TextChanged
         If Not (IP4TextBox.Text = "") Then
-            If (CDbl(IP4TextBox.Text) > 255 Or CDbl(IP4TextBox.Text) < 0) Then
+            If Not Double.TryParse(IP4TextBox.Text, 0) OrElse (CDbl(IP4TextBox.Text) > 255 Or CDbl(IP4TextBox.Text) < 0) Then
                 MessageBox.Show("Invalid value for IP address! Please, specify a value between 0 and 255", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 IP4TextBox.Text = 255
             End If

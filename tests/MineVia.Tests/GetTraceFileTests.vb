@@ -187,6 +187,19 @@ Public Class GetTraceFileTests
                 Assert.Equal("180MHz", G.ChannelBWTr1Label.Text)
                 Assert.EndsWith("dBm", G.ChPowerLabelTr1Label.Text)
                 Assert.Equal("--", G.ChannelBWTr3Label.Text)
+                ' Each trace is judged by its own points between the bars: trace 1 is zero only at
+                ' the first point, trace 2 is zero everywhere.
+                Dim status(,) As Integer = G.GetType().GetField("TraStat", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(G)
+                Dim shown As Integer = status(1, 0)
+                status(1, 0) = 0
+                Dim values(3, 600) As Double
+                For j = 1 To 600
+                    values(0, j) = -30
+                Next
+                G.ChannelPowerCalValue(values, "dBm")
+                status(1, 0) = shown
+                Assert.EndsWith("dBm", G.ChPowerLabelTr1Label.Text)
+                Assert.Equal("--", G.ChPowerLabelTr2Label.Text)
                 Click(G.ChannelPowerCheckBox)
                 Assert.False(G.IntervalPinkPictureBox.Visible)
             End Sub)

@@ -48,7 +48,10 @@ Public Class GetTraceLiveTests
                         Assert.False(G.ConnectionPortGroupBox.Visible)
                         Assert.Equal(names(port.Name), G.DeviceNameLabel.Text)
                         Assert.True(G.PictureToolStripButton.Enabled)
+                        Dim session As NationalInstruments.VisaNS.MessageBasedSession = G.GetType().GetField(If(port Is G.ComPortRadioButton, "spSession", "mbSession"), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(G)
                         G.DisconnectToolStripButton.PerformClick()
+                        ' The session is closed: nothing more can be sent through it.
+                        Assert.ThrowsAny(Of Exception)(Sub() session.Write("*IDN?"))
                         Assert.Equal("--", G.DeviceNameLabel.Text)
                         Assert.True(G.ConnectionPortGroupBox.Visible)
                         Assert.True(G.ConnectToolStripButton.Enabled)
@@ -191,6 +194,15 @@ Public Class GetTraceLiveTests
                 Pick(G.UnitComboBox, "dBuV")
                 Assert.Equal("DBUV" & vbLf, Ask(":UNIT:POW?"))
                 Assert.StartsWith("96.98", G.AmpTextBox.Text)
+                ' In Volts the limit box keeps 1e-5 V (-87 dBm), and text that is not a number is
+                ' put back.
+                Dim limit As String = G.LimitTextBox.Text
+                Pick(G.UnitComboBox, "Volts")
+                TypeInto(G.LimitTextBox, "0.00001")
+                Assert.Equal("0.00001", G.LimitTextBox.Text)
+                TypeInto(G.LimitTextBox, "-")
+                Assert.Equal("0.00001", G.LimitTextBox.Text)
+                G.LimitTextBox.Text = limit
                 Pick(G.UnitComboBox, "dBm")
                 TypeInto(G.AmpTextBox, "-10")
             End Sub)
@@ -289,6 +301,20 @@ Public Class GetTraceLiveTests
                 TypeInto(G.Mkr2DeltaTextBox, "30")
                 Assert.Equal("30", G.Mkr2SpanTextBox.Text)
                 Assert.Equal("135", G.Mkr2CenterTextBox.Text)
+                ' A span that would put the pair's start (135 - 40) below Start is refused.
+                TypeInto(G.Mkr2SpanTextBox, "80")
+                Assert.Equal("30", G.Mkr2SpanTextBox.Text)
+                Assert.Equal("120", G.Mkr2NorTextBox.Text)
+                ' A lone minus sign left in the span or center box is put back.
+                TypeInto(G.Mkr2SpanTextBox, "-")
+                Assert.Equal("30", G.Mkr2SpanTextBox.Text)
+                TypeInto(G.Mkr2CenterTextBox, "-")
+                Assert.Equal("135", G.Mkr2CenterTextBox.Text)
+                ' A negative delta is cut so that the delta marker stays on Start.
+                TypeInto(G.Mkr2DeltaTextBox, "-10")
+                TypeInto(G.Mkr2NorTextBox, "105")
+                Assert.Equal("-5", G.Mkr2DeltaTextBox.Text)
+                Assert.Equal("102.5", G.Mkr2CenterTextBox.Text)
                 G.Mkr2NorCheckBox.Checked = False
                 Assert.False(G.Mkr2DeltaCheckBox.Checked)
             End Sub)
@@ -329,13 +355,18 @@ Public Class GetTraceLiveTests
                                   Fire(G.IP2TextBox, "KeyPress", letter)
                                   Assert.True(letter.Handled)
                                   G.IP2TextBox.Text = "256"
+                                  ' Pasted text that is not a number is refused like a value out of range.
+                                  G.IP3TextBox.Text = "-"
                               End Sub)
-        Assert.Equal({"Error: Invalid value for IP address! Please, specify a value between 1 and 223", "Error: Invalid value for IP address! Please, specify a value between 0 and 255"}, shown)
+        Assert.Equal({"Error: Invalid value for IP address! Please, specify a value between 1 and 223", "Error: Invalid value for IP address! Please, specify a value between 0 and 255",
+                     "Error: Invalid value for IP address! Please, specify a value between 0 and 255"}, shown)
         Run(Sub()
                 Assert.Equal("223", G.IP1TextBox.Text)
                 Assert.Equal("255", G.IP2TextBox.Text)
+                Assert.Equal("255", G.IP3TextBox.Text)
                 G.IP1TextBox.Text = "127"
                 G.IP2TextBox.Text = "0"
+                G.IP3TextBox.Text = "0"
             End Sub)
     End Sub
 

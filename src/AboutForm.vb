@@ -63,6 +63,7 @@ Public Class AboutForm
         ' frames, none are added.
         For i As Integer = 0 To currentBitmap - 1
             aviwrt.AddFrame(screenBimaps(i))
+            screenBimaps(i).Dispose()
         Next
         aviwrt.Close()
     End Sub

@@ -51,6 +51,9 @@ Public Class ImageRead930Class
                     connectStateFlag = True
                     imageStateCallBack.Invoke(connectStateFlag)
                 Catch ex As Exception
+                    ' The failed client is released, and the next attempt waits a second.
+                    socket.Close()
+                    Thread.Sleep(1000)
                 End Try
                 If (connectStateFlag) Then
 

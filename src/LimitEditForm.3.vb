@@ -69,7 +69,7 @@ Partial Public Class LimitEditForm
                         End If
 
                     Loop
-                    If I < 50 Then
+                    If I <= 50 Then
                         Me.Controls.Find("FreqRange" & I & "TextBox", True)(0).Enabled = True
                         Me.Controls.Find("AmpRange" & I & "TextBox", True)(0).Enabled = True
                         Me.Controls.Find("Del" & I & "Button", True)(0).Enabled = True

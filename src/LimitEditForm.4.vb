@@ -92,6 +92,7 @@ Partial Public Class LimitEditForm
         Dim i As Integer
         Dim j As Integer
         Dim WorkUD As Double
+        Dim WorkAmp As String
         For i = 1 To 50
             If Me.Controls.Find("FreqRange" & i & "TextBox", True)(0).Text = "" Then
                 Exit For
@@ -108,9 +109,11 @@ Partial Public Class LimitEditForm
                         Me.Controls.Find("FreqRange" & j & "TextBox", True)(0).Text = Me.Controls.Find("FreqRange" & i & "TextBox", True)(0).Text
                         Me.Controls.Find("FreqRange" & i & "TextBox", True)(0).Text = WorkUD
 
-                        WorkUD = Me.Controls.Find("AmpRange" & j & "TextBox", True)(0).Text
+                        ' The amplitude moves as text, so a box still empty or holding a lone "-"
+                        ' moves as it is.
+                        WorkAmp = Me.Controls.Find("AmpRange" & j & "TextBox", True)(0).Text
                         Me.Controls.Find("AmpRange" & j & "TextBox", True)(0).Text = Me.Controls.Find("AmpRange" & i & "TextBox", True)(0).Text
-                        Me.Controls.Find("AmpRange" & i & "TextBox", True)(0).Text = WorkUD
+                        Me.Controls.Find("AmpRange" & i & "TextBox", True)(0).Text = WorkAmp
                     End If
                 Next
             End If

@@ -58,6 +58,8 @@ Public Class LimitSetForm
             LimitDataGridView.Rows.Clear()
             For Each sFile In aFilename
                 If My.Computer.FileSystem.FileExists(sFile) Then
+                    ' A file without a description line shows none.
+                    desstring = ""
                     readcsvStream = My.Computer.FileSystem.OpenTextFileReader(sFile, System.Text.Encoding.ASCII)
                     While readcsvStream.Peek >= 0
                         readcsvline = CType(readcsvStream.ReadLine(), Char())

@@ -41,21 +41,21 @@ Partial Public Class ReadTraceForm
 
             ' Serial links are held in spSession and every other interface in mbSession. Only the
             ' session for the checked option is disposed, so that option must not change between
-            ' connecting and stopping.
+            ' connecting and stopping; one that was never opened is passed over.
             If ComPortRadioButton.Checked = True Then
-                spSession.Dispose()
+                spSession?.Dispose()
                 Exit Try
             ElseIf TCPIPRadioButton.Checked = True Then
-                mbSession.Dispose()
+                mbSession?.Dispose()
                 Exit Try
             ElseIf USBRadioButton.Checked = True Then
-                mbSession.Dispose()
+                mbSession?.Dispose()
                 Exit Try
             ElseIf GPIBRadioButton.Checked = True Then
-                mbSession.Dispose()
+                mbSession?.Dispose()
                 Exit Try
             ElseIf WirelessRadioButton.Checked = True Then
-                mbSession.Dispose()
+                mbSession?.Dispose()
                 Exit Try
             End If
 
@@ -154,6 +154,7 @@ Partial Public Class ReadTraceForm
             Return TimeValue.ToString & "  " & "us"
             '---------------
         Else
+            TimeValue = TimeValue * 10 ^ 9
             Return TimeValue.ToString & "  " & "ns"
         End If
 
@@ -169,13 +170,13 @@ Partial Public Class ReadTraceForm
         FreqString = LCase(FreqString)
         If InStr(FreqString, "ghz", CompareMethod.Binary) > 0 Then ' have "GHZ"
             SplitString = Split(FreqString, "ghz")
-            Return CDbl(SplitString(0)) / 10 ^ 9                  'return value
+            Return CDbl(SplitString(0)) * 10 ^ 9                  'return value
         ElseIf InStr(FreqString, "mhz", CompareMethod.Binary) > 0 Then
             SplitString = Split(FreqString, "mhz")
-            Return CDbl(SplitString(0)) / 10 ^ 6
+            Return CDbl(SplitString(0)) * 10 ^ 6
         ElseIf InStr(FreqString, "khz", CompareMethod.Binary) > 0 Then
             SplitString = Split(FreqString, "khz")
-            Return CDbl(SplitString(0)) / 1000
+            Return CDbl(SplitString(0)) * 1000
         Else
             SplitString = Split(FreqString, "hz")
             Return CDbl(SplitString(0))

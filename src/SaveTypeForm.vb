@@ -8,10 +8,10 @@ Public Class SaveTypeForm
     End Sub
 
     ''' <summary>
-    ''' AutoCheck is False, so these Enter handlers set both buttons and both settings, leaving one
-    ''' True and the other False.
+    ''' AutoCheck is False, so these Click handlers set both buttons and both settings, leaving one
+    ''' True and the other False. Focus alone, as when the dialog opens, changes nothing.
     ''' </summary>
-    Private Sub NormalRadioButton_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NormalRadioButton.Enter
+    Private Sub NormalRadioButton_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NormalRadioButton.Click
         If (NormalRadioButton.Checked = False) Then
             NormalRadioButton.Checked = True
             SaveTonerRadioButton.Checked = False
@@ -20,7 +20,7 @@ Public Class SaveTypeForm
         End If
     End Sub
 
-    Private Sub SaveTonerRadioButton_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveTonerRadioButton.Enter
+    Private Sub SaveTonerRadioButton_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveTonerRadioButton.Click
         If (SaveTonerRadioButton.Checked = False) Then
             NormalRadioButton.Checked = False
             SaveTonerRadioButton.Checked = True

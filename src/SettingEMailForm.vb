@@ -53,7 +53,7 @@ Public Class SettingEmailForm
             .From = New System.Net.Mail.MailAddress(SenderTextBox.Text, SenderTextBox.Text)
             .Body = MessagebodyTextBox.Text
             .Subject = SubjectTextBox.Text
-            .BodyEncoding = System.Text.Encoding.GetEncoding("utf-32")
+            .BodyEncoding = System.Text.Encoding.GetEncoding("utf-8")
 
             Dim EMailAddressTemp As String
             'recipient
@@ -82,7 +82,11 @@ Public Class SettingEmailForm
                 .Port = PortTextBox.Text
                 .Credentials = New System.Net.NetworkCredential(AccountNumberTextBox.Text, PasswordTextBox.Text)
                 ' SendAsync returns before delivery, so this Catch only sees setup errors such as
-                ' a bad host or port. "TEST" is passed as the user state token.
+                ' a bad host or port. A failed delivery, such as a refused login or an unreachable
+                ' server, is shown when the send completes. "TEST" is passed as the user state token.
+                AddHandler .SendCompleted, Sub(completed, result)
+                                               If result.Error IsNot Nothing Then MessageBox.Show(If(result.Error.InnerException, result.Error).Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                           End Sub
                 .SendAsync(email, "TEST")
             End With
 

@@ -40,8 +40,25 @@ Public Class EmailTests
                 End Sub)
             Assert.True(WaitFor(Function() server.Count() = 1))
             Assert.Contains("Subject: Limit exceeded", server.Messages(0))
+            Assert.Contains("charset=utf-8", server.Messages(0))
             Assert.Matches("name=""?Picture.png", server.Messages(0))
             Assert.Contains("To: engineer@example.com", server.Messages(0))
+            ' A server that cannot be reached is reported once the send has failed.
+            Dim closed As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+            closed.Start()
+            Dim closedPort As Integer = CType(closed.LocalEndpoint, Net.IPEndPoint).Port
+            closed.Stop()
+            shown = Answering(Sub()
+                                  Forms.SettingEmailForm.PortTextBox.Text = closedPort.ToString()
+                                  Forms.SettingEmailForm.SendEmail()
+                                  Dim waited As Stopwatch = Stopwatch.StartNew()
+                                  While waited.ElapsedMilliseconds < 3000
+                                      Windows.Forms.Application.DoEvents()
+                                      Threading.Thread.Sleep(20)
+                                  End While
+                              End Sub)
+            Assert.Single(shown)
+            Assert.StartsWith("Error: ", shown(0))
         End Using
     End Sub
 

@@ -100,7 +100,7 @@ Public Class GetTraceFileTests
             DialogAnswer = Sub(dialog)
                                Dim saveType = TryCast(dialog, SaveTypeForm)
                                If saveType Is Nothing Then Return
-                               Fire(If(choice = toner, saveType.SaveTonerRadioButton, saveType.NormalRadioButton), "Enter")
+                               Click(If(choice = toner, saveType.SaveTonerRadioButton, saveType.NormalRadioButton))
                                saveType.SelectSaveOkButton.PerformClick()
                            End Sub
             Try

@@ -54,6 +54,20 @@ Public Class LimitLineTests
                     dialog.Close()
                 End Sub)
             Assert.False(File.Exists(Path.Combine(folder, "emc.csv")))
+            ' A file without a description line shows none, wherever it is listed.
+            File.WriteAllLines(Path.Combine(folder, "a.csv"), {"Description:Old limit,", "30,40"})
+            For Each name In {"b", "c", "d"}
+                File.WriteAllLines(Path.Combine(folder, name & ".csv"), {"30,40"})
+            Next
+            Run(Sub()
+                    Dim dialog = Forms.LimitSetForm
+                    dialog.Show()
+                    Assert.Equal(4, dialog.LimitDataGridView.RowCount)
+                    For Each row As DataGridViewRow In dialog.LimitDataGridView.Rows
+                        Assert.Equal(If(row.Cells(0).Value = "a.csv", "Old limit", ""), row.Cells(1).Value)
+                    Next
+                    dialog.Close()
+                End Sub)
         Finally
             DialogAnswer = Nothing
         End Try
@@ -71,6 +85,12 @@ Public Class LimitLineTests
                         Assert.Equal("3000", frequency.Text)
                         Assert.Equal("-20", level.Text)
                     Next
+                    ' A row sorted up while its level is still a lone "-" takes it along.
+                    editor.FreqRange1TextBox.Text = "300"
+                    editor.AmpRange1TextBox.Text = "47"
+                    editor.FreqRange2TextBox.Text = "100"
+                    TypeInto(editor.AmpRange2TextBox, "-")
+                    Assert.Equal({"100", "-", "300", "47"}, {editor.FreqRange1TextBox.Text, editor.AmpRange1TextBox.Text, editor.FreqRange2TextBox.Text, editor.AmpRange2TextBox.Text})
                 End Using
             End Sub)
     End Sub

@@ -9,23 +9,20 @@ Public Class SaveTypeForm
 
     ''' <summary>
     ''' AutoCheck is False, so these Click handlers set both buttons and both settings, leaving one
-    ''' True and the other False. Focus alone, as when the dialog opens, changes nothing.
+    ''' True and the other False, whatever the click itself did to the button. Focus alone, as
+    ''' when the dialog opens, changes nothing.
     ''' </summary>
     Private Sub NormalRadioButton_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NormalRadioButton.Click
-        If (NormalRadioButton.Checked = False) Then
-            NormalRadioButton.Checked = True
-            SaveTonerRadioButton.Checked = False
-            My.Settings.selectnormal = True
-            My.Settings.selectsavetoner = False
-        End If
+        NormalRadioButton.Checked = True
+        SaveTonerRadioButton.Checked = False
+        My.Settings.selectnormal = True
+        My.Settings.selectsavetoner = False
     End Sub
 
     Private Sub SaveTonerRadioButton_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveTonerRadioButton.Click
-        If (SaveTonerRadioButton.Checked = False) Then
-            NormalRadioButton.Checked = False
-            SaveTonerRadioButton.Checked = True
-            My.Settings.selectnormal = False
-            My.Settings.selectsavetoner = True
-        End If
+        NormalRadioButton.Checked = False
+        SaveTonerRadioButton.Checked = True
+        My.Settings.selectnormal = False
+        My.Settings.selectsavetoner = True
     End Sub
 End Class

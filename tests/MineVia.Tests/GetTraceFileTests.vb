@@ -100,7 +100,10 @@ Public Class GetTraceFileTests
             DialogAnswer = Sub(dialog)
                                Dim saveType = TryCast(dialog, SaveTypeForm)
                                If saveType Is Nothing Then Return
-                               Click(If(choice = toner, saveType.SaveTonerRadioButton, saveType.NormalRadioButton))
+                               ' A mouse click: the button takes the focus, then the click.
+                               Dim button As RadioButton = If(choice = toner, saveType.SaveTonerRadioButton, saveType.NormalRadioButton)
+                               Fire(button, "Enter")
+                               Click(button)
                                saveType.SelectSaveOkButton.PerformClick()
                            End Sub
             Try

@@ -268,6 +268,8 @@ Partial Public Class GetTrace
                 imageTemp.Save(ImageSaveFileDialog.FileName, System.Drawing.Imaging.ImageFormat.Png)
             End If
         End If
+        g.Dispose()
+        imageTemp.Dispose()
     End Function
     Private Sub SaveSettingToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveSettingToolStripButton.Click
         MainForm.MenuStrip1.Focus()

@@ -4,20 +4,20 @@ Partial Public Class GetTrace
     Inherits System.Windows.Forms.Form
 
     Public Function RestoreSetting()
+        ' Declared here so that the Catch below can close the file and give ConnectFlag back.
+        Dim ConnectFlagBack As Boolean = ConnectFlag
+        Dim SettingFile As StreamReader = Nothing
         Try
 
 
             If SettingOpenFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' Guards against an empty name even after OK.
                 If Not SettingOpenFileDialog.FileName = "" Then
-                    Dim ConnectFlagBack As Boolean
-                    ConnectFlagBack = ConnectFlag
                     ' ConnectFlag stays False while the controls are filled and is restored
                     ' afterwards. SettingAllParameter is then called once, only if it was set
                     ' before the load.
                     ConnectFlag = False
 
-                    Dim SettingFile As StreamReader
                     SettingFile = My.Computer.FileSystem.OpenTextFileReader(SettingOpenFileDialog.FileName, System.Text.Encoding.ASCII)
 
                     Do While SettingFile.Peek() >= 0
@@ -198,6 +198,8 @@ Partial Public Class GetTrace
 
             End If
         Catch ex As Exception
+            SettingFile?.Close()
+            ConnectFlag = ConnectFlagBack
             MessageBox.Show(ex.Message, "Error09", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         ' The function returns Object, and callers always receive Nothing.
@@ -288,13 +290,12 @@ Partial Public Class GetTrace
     End Sub
 
     Public Function SaveCSVFile()
+        Dim SaveFile As StreamWriter = Nothing
         Try
             ' A counter of zero means no trace has been read yet, so there is nothing to export.
             If Not TraReadCounter = 0 Then
                 If CSVSaveFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
                     If Not CSVSaveFileDialog.FileName = "" Then
-                        Dim SaveFile As StreamWriter
-
                         SaveFile = My.Computer.FileSystem.OpenTextFileWriter(CSVSaveFileDialog.FileName, False, System.Text.Encoding.ASCII)
                         ' Every header and data line ends with a comma.
                         SaveFile.WriteLine(DateLabel.Text)
@@ -352,6 +353,7 @@ Partial Public Class GetTrace
             End If
 
         Catch ex As Exception
+            SaveFile?.Close()
             MessageBox.Show(ex.Message, "Error11", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         Return Nothing

@@ -352,6 +352,8 @@ Partial Public Class GetTrace
 
             ' Markers are drawn after the traces so they appear on top of them.
             RecordMarkerShow(ShowMarker, DeltaFlag, GR)
+            GR.Dispose()
+            Array.ForEach(RePen, Sub(UsedPen) UsedPen?.Dispose())
 
 
             TracePictureBox.Image = TRBitmap

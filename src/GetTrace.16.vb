@@ -28,6 +28,7 @@ Partial Public Class GetTrace
                 If Xpos >= 0 And Xpos <= 601 And Ypos >= 0 And Ypos <= 601 Then
                     MarkerBitmap = New Bitmap(MarkerGraphic.image, Me.Controls.Find("Mkr" & MarkerIndex & "PictureBox", True)(0).Size.Width, Me.Controls.Find("Mkr" & MarkerIndex & "PictureBox", True)(0).Size.Height)
                     gbmp.DrawImage(MarkerBitmap, New Point(Xpos + 3, Ypos + 8))
+                    MarkerBitmap.Dispose()
                 End If
             Else
                 Me.Controls.Find("PlayMkr" & MarkerIndex & "FreqLabel", True)(0).Text = "--"
@@ -49,6 +50,7 @@ Partial Public Class GetTrace
                 If Xpos >= 0 And Xpos <= 601 And Ypos >= 0 And Ypos <= 601 Then
                     MarkerBitmap = New Bitmap(MarkerGraphic.image, Me.Controls.Find("DMkr" & DeltaMarkerIndex & "PictureBox", True)(0).Size.Width, Me.Controls.Find("DMkr" & DeltaMarkerIndex & "PictureBox", True)(0).Size.Height)
                     gbmp.DrawImage(MarkerBitmap, New Point(Xpos + 3, Ypos + 8))
+                    MarkerBitmap.Dispose()
                 End If
             Else
                 Me.Controls.Find("PlayDMkr" & DeltaMarkerIndex & "FreqLabel", True)(0).Text = "--"

@@ -43,8 +43,8 @@ Partial Public Class GetTrace
                 End If
 
             Case "dBuV"
-                If textValue > 136.9 Then    'dBuV: maximum is 136.9, minimun is -13.01
-                    sender.Text = 136.9
+                If textValue > 136.99 Then    'dBuV: maximum is 136.99, minimun is -13.01
+                    sender.Text = 136.99
                     sender.Select(sender.Text.Length, 0)
                 ElseIf textValue < -13.01 Then
                     sender.Text = -13.01

@@ -48,8 +48,8 @@ Partial Public Class GetTrace
             ' right after the file is written.
             MyBitmap.Save((CurDir() + IO.Path.DirectorySeparatorChar + "Picture.png"), System.Drawing.Imaging.ImageFormat.Png)
             SettingEmailForm.SendEmail()
-            Exit Function
         End If
+        MyBitmap.Dispose()
 
     End Function
     ''' <summary>

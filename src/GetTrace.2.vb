@@ -192,6 +192,8 @@ Partial Public Class GetTrace
 
             MarkerShow(MainPaperGraphics)
             TracePictureBox.Image = Temp2Bitmap
+            MainPaperGraphics.Dispose()
+            Array.ForEach(PenArray, Sub(UsedPen) UsedPen?.Dispose())
 
             If RecordFlag = True Then
                 SweepProgressBar.Value = 1

@@ -87,10 +87,11 @@ Partial Public Class GetTrace
                 If (x_Intervalshow >= 0 AndAlso x_Intervalshow <= 601 AndAlso y_Intervalshow >= 0 AndAlso y_Intervalshow <= 601) Then
                     'Put point in box.
 
-                    Dim canvas As New Bitmap(PictureBoxName.image, Me.Controls.Find("Mkr" & i & "PictureBox", True)(0).Size.Width, Me.Controls.Find("Mkr" & i & "PictureBox", True)(0).Size.Height)
-                    ' The offsets shift the marker image from trace coordinates into the picture
-                    ' box drawing area.
-                    gbmp.DrawImage(canvas, New Point(x_Intervalshow + 1, y_Intervalshow + 8))
+                    Using canvas As New Bitmap(PictureBoxName.image, Me.Controls.Find("Mkr" & i & "PictureBox", True)(0).Size.Width, Me.Controls.Find("Mkr" & i & "PictureBox", True)(0).Size.Height)
+                        ' The offsets shift the marker image from trace coordinates into the
+                        ' picture box drawing area.
+                        gbmp.DrawImage(canvas, New Point(x_Intervalshow + 1, y_Intervalshow + 8))
+                    End Using
 
                 End If
 
@@ -170,8 +171,9 @@ Partial Public Class GetTrace
                 'Judge the number between 0 and 601, because there are only 601 points can be on the screen.
                 'So, such as 602, 603 number will not burn the out of array.
                 If (x_Intervalshow >= 0 AndAlso x_Intervalshow <= 601 AndAlso y_Intervalshow >= 0 AndAlso y_Intervalshow <= 601) Then
-                    Dim canvas As New Bitmap(PictureBoxName.image, Me.Controls.Find("DMkr" & j & "PictureBox", True)(0).Size.Width, Me.Controls.Find("DMkr" & j & "PictureBox", True)(0).Size.Height)
-                    gbmp.DrawImage(canvas, New Point(x_Intervalshow + 1, y_Intervalshow + 8))
+                    Using canvas As New Bitmap(PictureBoxName.image, Me.Controls.Find("DMkr" & j & "PictureBox", True)(0).Size.Width, Me.Controls.Find("DMkr" & j & "PictureBox", True)(0).Size.Height)
+                        gbmp.DrawImage(canvas, New Point(x_Intervalshow + 1, y_Intervalshow + 8))
+                    End Using
 
                 End If
 
@@ -369,6 +371,9 @@ Partial Public Class GetTrace
         att.SetColorMatrix(matrix)
 
         Intervalg.DrawImage(bp, New Rectangle(0, 0, bp.Width, bp.Height), 0, 0, bp.Width, bp.Height, GraphicsUnit.Pixel, att)
+        att.Dispose()
+        Intervalg.Dispose()
+        bp.Dispose()
 
         IntervalPinkPictureBox.Location = New Point(MAIN_SHIFT_X, MAIN_SHIFT_Y)
         IntervalPinkPictureBox.Parent = TracePictureBox

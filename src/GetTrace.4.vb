@@ -200,7 +200,9 @@ Partial Public Class GetTrace
     ''' </summary>
     Public Function SendCommand_TraceReadByte(ByVal commandstring As String, ByVal selectcase As Boolean, ByRef sendflag As Boolean) As String
         'for trace data only!
-        Dim TRACK_FOUR As Byte()
+        ' Empty until a reply is read, so a plain write or a call while not connected decodes
+        ' nothing.
+        Dim TRACK_FOUR As Byte() = {}
         Dim SHIFT_TWO As Integer
         Dim temp1 As String = ""
         Dim dataflag As Boolean = True
@@ -410,6 +412,10 @@ Partial Public Class GetTrace
                 End If
             End If
         Catch ex As System.Exception
+            ' A session opened before the failure, such as a timed-out identity query, is released.
+            If ConnectFlag = False Then
+                If ComPortRadioButton.Checked Then spSession?.Dispose() Else mbSession?.Dispose()
+            End If
             MessageBox.Show(ex.Message, "Error04", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

@@ -46,8 +46,9 @@ Partial Public Class GetTrace
 
             Case "dBuV"
 
-                If amplitudeValue > 136.9 Then
-                    sender.Text = 136.9
+                ' The dBm limits shifted by 106.99 dB: 30 → 136.99, -120 → -13.01.
+                If amplitudeValue > 136.99 Then
+                    sender.Text = 136.99
                     sender.Select(sender.Text.Length, 0)
                 ElseIf amplitudeValue < -13.01 Then
                     sender.Text = -13.01

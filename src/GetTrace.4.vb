@@ -11,8 +11,8 @@ Partial Public Class GetTrace
 
         If IP2TextBox.Text <> "" Then
             ' With Option Strict off, the text is converted to a number for the comparison. An
-            ' out-of-range entry, or pasted text that is not a number, is replaced by 255. That assignment raises TextChanged again, and
-            ' the new value then passes.
+            ' out-of-range entry, or pasted text that is not a number, is replaced by 255. That
+            ' assignment raises TextChanged again, and the new value then passes.
             If Not Double.TryParse(IP2TextBox.Text, 0) OrElse (IP2TextBox.Text > 255 Or IP2TextBox.Text < 0) Then
                 MessageBox.Show("Invalid value for IP address! Please, specify a value between 0 and 255", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 IP2TextBox.Text = 255

@@ -130,6 +130,25 @@ Partial Public Class GetTrace
 
         If ChannelPowerCheckBox.Checked Then
 
+            ' The bars are the same for every trace.
+            'check x1 > x2 ?
+            If IntervalX1PictureBox.Location.X > IntervalX2PictureBox.Location.X Then
+                ' Markers can be dragged in either order, so the smaller pixel
+                ' position becomes the start. Subtracting MAIN_SHIFT_X turns a pixel
+                ' position into a trace point index.
+                IntervalValueChInteger = IntervalX2PictureBox.Location.X - MAIN_SHIFT_X
+                IntervalValueChIntegerTo = IntervalX1PictureBox.Location.X - MAIN_SHIFT_X
+            Else
+                IntervalValueChInteger = IntervalX1PictureBox.Location.X - MAIN_SHIFT_X
+                IntervalValueChIntegerTo = IntervalX2PictureBox.Location.X - MAIN_SHIFT_X
+            End If
+
+            'channel power cal.
+            If IntervalValueChInteger < 0 Then IntervalValueChInteger = 0
+            ' Clamp to the 601-point trace so a marker past the plot edge cannot index
+            ' outside the array.
+            If IntervalValueChIntegerTo > 600 Then IntervalValueChIntegerTo = 600
+
             For Integer1 = 1 To 4
                 IntegralDa = 0.0
                 TraCheck = False
@@ -137,23 +156,6 @@ Partial Public Class GetTrace
                     Me.Controls.Find("ChannelBWTr" + CStr(Integer1) + "Label", True)(0).Text = "--"
                     Me.Controls.Find("ChPowerLabelTr" + CStr(Integer1) + "Label", True)(0).Text = "--"
                 Else
-                    'check x1 > x2 ?
-                    If IntervalX1PictureBox.Location.X > IntervalX2PictureBox.Location.X Then
-                        ' Markers can be dragged in either order, so the smaller pixel
-                        ' position becomes the start. Subtracting MAIN_SHIFT_X turns a pixel
-                        ' position into a trace point index.
-                        IntervalValueChInteger = IntervalX2PictureBox.Location.X - MAIN_SHIFT_X
-                        IntervalValueChIntegerTo = IntervalX1PictureBox.Location.X - MAIN_SHIFT_X
-                    Else
-                        IntervalValueChInteger = IntervalX1PictureBox.Location.X - MAIN_SHIFT_X
-                        IntervalValueChIntegerTo = IntervalX2PictureBox.Location.X - MAIN_SHIFT_X
-                    End If
-
-                    'channel power cal.
-                    If IntervalValueChInteger < 0 Then IntervalValueChInteger = 0
-                    ' Clamp to the 601-point trace so a marker past the plot edge cannot index
-                    ' outside the array.
-                    If IntervalValueChIntegerTo > 600 Then IntervalValueChIntegerTo = 600
                     For FindTraValue = IntervalValueChInteger To IntervalValueChIntegerTo
                         If TraValue((Integer1 - 1), FindTraValue) <> 0 Then
                             TraCheck = True

@@ -12,14 +12,14 @@ Public Class SaveTypeForm
     ''' True and the other False, whatever the click itself did to the button. Focus alone, as
     ''' when the dialog opens, changes nothing.
     ''' </summary>
-    Private Sub NormalRadioButton_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NormalRadioButton.Click
+    Private Sub NormalRadioButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NormalRadioButton.Click
         NormalRadioButton.Checked = True
         SaveTonerRadioButton.Checked = False
         My.Settings.selectnormal = True
         My.Settings.selectsavetoner = False
     End Sub
 
-    Private Sub SaveTonerRadioButton_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveTonerRadioButton.Click
+    Private Sub SaveTonerRadioButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveTonerRadioButton.Click
         NormalRadioButton.Checked = False
         SaveTonerRadioButton.Checked = True
         My.Settings.selectnormal = False

@@ -67,6 +67,10 @@ Partial Public Class LimitEditForm
     Friend WithEvents FreqRange50TextBox As System.Windows.Forms.TextBox
     Friend WithEvents FreqRange49TextBox As System.Windows.Forms.TextBox
 
+#Region "Windows Form Designer generated code "
+
+#End Region
+
 #Region "Constants"
 
     ''' <summary>

@@ -257,7 +257,7 @@ Partial Public Class GetTrace
             ' pair. Each step reads two bytes as one big-endian 16-bit count. Bytes 26,44 give
             ' 26*256+44 = 6700, and 6700/100 - 58 = 9.
             For SHIFT_TWO = 6 To TRACK_FOUR.Length - 3 Step 2
-                temp2 = (TRACK_FOUR(SHIFT_TWO) * 256 + TRACK_FOUR(SHIFT_TWO + 1)) / PEAKEXC_MAXVALUE - 58
+                temp2 = (TRACK_FOUR(SHIFT_TWO) * 256 + TRACK_FOUR(SHIFT_TWO + 1)) / 100 - 58
                 Select Case UnitComboBox.Text
                     Case "Watts"
                         ' The offset is applied to RefLevel after it goes through

@@ -137,14 +137,14 @@ Partial Public Class GetTrace
                 If RecordFlag = True Then
                     ' Maximum is milliseconds divided by 100, e.g. 1 min 30 s gives 90000 ms and a
                     ' maximum of 900.
-                    SweepProgressBar.Maximum = Int(TotalSecond * 1000.0#) / PEAKEXC_MAXVALUE
+                    SweepProgressBar.Maximum = Int(TotalSecond * 1000.0#) / 100
                 Else
                     ' A sweep shorter than 100 ms gives a maximum under 1, e.g. 60 ms gives 0.6,
                     ' so the bar is floored at 1.
-                    If (Int(temp2) / PEAKEXC_MAXVALUE) < 1 Then
+                    If (Int(temp2) / 100) < 1 Then
                         SweepProgressBar.Maximum = 1
                     Else
-                        SweepProgressBar.Maximum = Int(temp2) / PEAKEXC_MAXVALUE
+                        SweepProgressBar.Maximum = Int(temp2) / 100
                     End If
                 End If
                 '以下进度条

@@ -117,7 +117,7 @@ Partial Public Class GetTrace
     End Sub
     ''' <summary>
     ''' Fills the bandwidth and power labels for traces 1 to 4 from the points between the two
-    ''' interval markers. Traces with status 4, or with all-zero values in the scanned range, show
+    ''' interval markers. Traces with status BLANK, or with all-zero values in the scanned range, show
     ''' "--".
     ''' </summary>
     Public Function ChannelPowerCalValue(ByVal TraValue(,) As Double, ByVal unitss As String)
@@ -152,7 +152,7 @@ Partial Public Class GetTrace
             For Integer1 = 1 To 4
                 IntegralDa = 0.0
                 TraCheck = False
-                If TraStat(Integer1 - 1, 0) = 4 Then
+                If TraStat(Integer1 - 1, 0) = BLANK Then
                     Me.Controls.Find("ChannelBWTr" + CStr(Integer1) + "Label", True)(0).Text = "--"
                     Me.Controls.Find("ChPowerLabelTr" + CStr(Integer1) + "Label", True)(0).Text = "--"
                 Else

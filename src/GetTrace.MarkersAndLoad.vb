@@ -138,13 +138,13 @@ Partial Public Class GetTrace
                 ' The delta reading is relative to the normal marker of the same number, read from
                 ' MkrYValue filled by the loop above, so that loop must run first. In dB units the
                 ' two are added: normal -30 dBm plus delta 5 dB plots at -25 dBm. In Watts or
-                ' Volts the delta is shown as %, so the product is divided by PEAKEXC_MAXVALUE
+                ' Volts the delta is shown as %, so the product is divided by 100
                 ' before the conversion.
                 Select Case UnitComboBox.Text
                     Case "Watts"
-                        y_Intervalshow = Int((Changunit_WattstodBm(RefLevel) - Changunit_WattstodBm((MkrYValue(j - 1) * DeltaMkrYValue(j - 1)) / PEAKEXC_MAXVALUE)) * 45 / ScaleValue)
+                        y_Intervalshow = Int((Changunit_WattstodBm(RefLevel) - Changunit_WattstodBm((MkrYValue(j - 1) * DeltaMkrYValue(j - 1)) / 100)) * 45 / ScaleValue)
                     Case "Volts"
-                        y_Intervalshow = Int((Changunit_VoltstodBm(RefLevel) - Changunit_VoltstodBm((MkrYValue(j - 1) * DeltaMkrYValue(j - 1)) / PEAKEXC_MAXVALUE)) * 45 / ScaleValue)
+                        y_Intervalshow = Int((Changunit_VoltstodBm(RefLevel) - Changunit_VoltstodBm((MkrYValue(j - 1) * DeltaMkrYValue(j - 1)) / 100)) * 45 / ScaleValue)
                     Case Else
                         y_Intervalshow = Int((RefLevel - (MkrYValue(j - 1) + DeltaMkrYValue(j - 1))) * 45 / ScaleValue)
                 End Select

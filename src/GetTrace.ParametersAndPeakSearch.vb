@@ -107,10 +107,10 @@ Partial Public Class GetTrace
                 TraStat(TraceNum - 1, 0) = 2
             ElseIf TraStatView.Checked = True Then
                 SendCommand(":DISP:TRAC" & TraceNum & ":MODE VIEW", False, False)
-                TraStat(TraceNum - 1, 0) = 3
+                TraStat(TraceNum - 1, 0) = VIEW
             ElseIf TraStatBlnak.Checked = True Then
                 SendCommand(":DISP:TRAC" & TraceNum & ":MODE BLANK", False, False)
-                TraStat(TraceNum - 1, 0) = 4
+                TraStat(TraceNum - 1, 0) = BLANK
                 StatPicBox.Image = My.Resources.tr_BLANK
             End If
             Select Case TraceDetectComboBox.Text
@@ -145,19 +145,19 @@ Partial Public Class GetTrace
                 TraceDetect = SendCommand(":DET?", True, False)
                 Select Case TraceDetect
                     Case "NORMAL" & vbLf
-                        TraStat(TraceNum - 1, 1) = 0
+                        TraStat(TraceNum - 1, 1) = NORMAL
                     Case "POSITIVE" & vbLf
-                        TraStat(TraceNum - 1, 1) = 1
+                        TraStat(TraceNum - 1, 1) = POSITIVE
                     Case "NEGATIVE" & vbLf
-                        TraStat(TraceNum - 1, 1) = 2
+                        TraStat(TraceNum - 1, 1) = NEGATIVE
                     Case "SAMPLE" & vbLf
-                        TraStat(TraceNum - 1, 1) = 3
+                        TraStat(TraceNum - 1, 1) = SAMPLE
                     Case "AVERAGE" & vbLf
-                        TraStat(TraceNum - 1, 1) = 4
+                        TraStat(TraceNum - 1, 1) = AVERAGE
                     Case "QUASI" & vbLf
-                        TraStat(TraceNum - 1, 1) = 5
+                        TraStat(TraceNum - 1, 1) = QUASI
                     Case "EAVERAGE" & vbLf
-                        TraStat(TraceNum - 1, 1) = 6
+                        TraStat(TraceNum - 1, 1) = EAVERAGE
                 End Select
             End If
 
@@ -224,10 +224,10 @@ Partial Public Class GetTrace
                 Else
                     StatPicBox.Image = My.Resources.tr_DVIEW
                 End If
-                TraStat(TraceNum - 1, 0) = 3
+                TraStat(TraceNum - 1, 0) = VIEW
             ElseIf TraStatBlnak.Checked = True Then
                 SendCommand(":DISP:TRAC" & TraceNum & ":MODE BLANK", False, False)
-                TraStat(TraceNum - 1, 0) = 4
+                TraStat(TraceNum - 1, 0) = BLANK
                 StatPicBox.Image = My.Resources.tr_BLANK
             End If
             Select Case TraceDetectComboBox.Text
@@ -266,7 +266,7 @@ Partial Public Class GetTrace
                         Else
                             DetPicBox.Image = My.Resources.ICOND_NML
                         End If
-                        TraStat(TraceNum - 1, 1) = 0
+                        TraStat(TraceNum - 1, 1) = NORMAL
                     Case "POSITIVE" & vbLf
                         If TraceNum = 1 Then
                             DetPicBox.Image = My.Resources.ICONA_PKP
@@ -277,7 +277,7 @@ Partial Public Class GetTrace
                         Else
                             DetPicBox.Image = My.Resources.ICOND_PKP
                         End If
-                        TraStat(TraceNum - 1, 1) = 1
+                        TraStat(TraceNum - 1, 1) = POSITIVE
                     Case "NEGATIVE" & vbLf
                         If TraceNum = 1 Then
                             DetPicBox.Image = My.Resources.ICONA_PKN
@@ -288,7 +288,7 @@ Partial Public Class GetTrace
                         Else
                             DetPicBox.Image = My.Resources.ICOND_PKN
                         End If
-                        TraStat(TraceNum - 1, 1) = 2
+                        TraStat(TraceNum - 1, 1) = NEGATIVE
                     Case "SAMPLE" & vbLf
                         If TraceNum = 1 Then
                             DetPicBox.Image = My.Resources.ICONA_SMP
@@ -299,7 +299,7 @@ Partial Public Class GetTrace
                         Else
                             DetPicBox.Image = My.Resources.ICOND_SMP
                         End If
-                        TraStat(TraceNum - 1, 1) = 3
+                        TraStat(TraceNum - 1, 1) = SAMPLE
                     Case "AVERAGE" & vbLf
                         If TraceNum = 1 Then
                             DetPicBox.Image = My.Resources.ICONA_AVG
@@ -310,7 +310,7 @@ Partial Public Class GetTrace
                         Else
                             DetPicBox.Image = My.Resources.ICOND_AVG
                         End If
-                        TraStat(TraceNum - 1, 1) = 4
+                        TraStat(TraceNum - 1, 1) = AVERAGE
                     Case "QUASI" & vbLf
                         If TraceNum = 1 Then
                             DetPicBox.Image = My.Resources.ICONA_QP
@@ -321,7 +321,7 @@ Partial Public Class GetTrace
                         Else
                             DetPicBox.Image = My.Resources.ICOND_QP
                         End If
-                        TraStat(TraceNum - 1, 1) = 5
+                        TraStat(TraceNum - 1, 1) = QUASI
                     Case "EAVERAGE" & vbLf
                         If TraceNum = 1 Then
                             DetPicBox.Image = My.Resources.ICONA_AVG1
@@ -332,7 +332,7 @@ Partial Public Class GetTrace
                         Else
                             DetPicBox.Image = My.Resources.ICOND_AVG1
                         End If
-                        TraStat(TraceNum - 1, 1) = 6
+                        TraStat(TraceNum - 1, 1) = EAVERAGE
                 End Select
             End If
 

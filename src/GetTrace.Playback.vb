@@ -106,7 +106,7 @@ Partial Public Class GetTrace
                         If XOut(1) = "Blank," Then
                             Tra1StatPictureBox.Image = My.Resources.tr_BLANK
                             Trace1PictureBox.Image = My.Resources.ICONBLANK
-                            TraStat(0, 0) = 4
+                            TraStat(0, 0) = BLANK
                         Else
                             MeasValue = Split(XOut(1), ",")
                             ' MeasValue(0) selects the trace mode image (0-3) and MeasValue(1) the
@@ -154,7 +154,7 @@ Partial Public Class GetTrace
                         If XOut(1) = "Blank," Then
                             Tra2StatPictureBox.Image = My.Resources.tr_BLANK
                             Trace2PictureBox.Image = My.Resources.ICONBLANK
-                            TraStat(1, 0) = 4
+                            TraStat(1, 0) = BLANK
                         Else
                             MeasValue = Split(XOut(1), ",")
                             TraStat(1, 0) = MeasValue(0)
@@ -195,7 +195,7 @@ Partial Public Class GetTrace
                         If XOut(1) = "Blank," Then
                             Tra3StatPictureBox.Image = My.Resources.tr_BLANK
                             Trace3PictureBox.Image = My.Resources.ICONBLANK
-                            TraStat(2, 0) = 4
+                            TraStat(2, 0) = BLANK
                         Else
                             MeasValue = Split(XOut(1), ",")
                             TraStat(2, 0) = MeasValue(0)
@@ -241,7 +241,7 @@ Partial Public Class GetTrace
                         If XOut(1) = "Blank," Then
                             Tra4StatPictureBox.Image = My.Resources.tr_BLANK
                             Trace4PictureBox.Image = My.Resources.ICONBLANK
-                            TraStat(3, 0) = 4
+                            TraStat(3, 0) = BLANK
                         Else
                             MeasValue = Split(XOut(1), ",")
                             TraStat(3, 0) = MeasValue(0)
@@ -324,7 +324,7 @@ Partial Public Class GetTrace
             TRBitmap = My.Resources.mainpb
             GR = Graphics.FromImage(TRBitmap)
             For Lin = 0 To 3
-                If TraStat(Lin, 0) <> 4 Then
+                If TraStat(Lin, 0) <> BLANK Then
                     For Y = 0 To 600
                         DRecordValue(Lin, Y) = Double.Parse(SRecordValue(Lin, Y), NumberStyles.Float)
                         ' The reference level sits at row 0, and each scale division is 45 pixels.

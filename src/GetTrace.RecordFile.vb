@@ -49,8 +49,8 @@ Partial Public Class GetTrace
             Dim TraOut As String
             For i As Integer = 0 To 3
                 'Save the trace status
-                If (TraStat(i, 0) = 4) Then
-                    ' Trace status 4 is recorded as Blank, and no point data follows it.
+                If (TraStat(i, 0) = BLANK) Then
+                    ' Trace status BLANK is recorded as Blank, and no point data follows it.
                     RecordFile.WriteLine("Trace" & (i + 1) & ":Blank" & ",")
                 Else
 

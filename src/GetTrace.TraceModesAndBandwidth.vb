@@ -1,10 +1,6 @@
 Partial Public Class GetTrace
     Inherits System.Windows.Forms.Form
 
-#Region "Const821"
-
-#End Region
-
     ''' <summary>
     ''' Offline ceiling for the stop frequency, in MHz. The literal 3249.9999 in StopFreqChange is
     ''' this minus the 0.0001 gap.
@@ -13,10 +9,10 @@ Partial Public Class GetTrace
 
     '-------Trace Constants------
 
-    Const VIEW As Integer = 3
     ''' <summary>
     ''' Mode codes stored in TraStat column 0.
     ''' </summary>
+    Const VIEW As Integer = 3
     Const BLANK As Integer = 4
 
     ''' <summary>
@@ -29,8 +25,6 @@ Partial Public Class GetTrace
     Const AVERAGE As Integer = 4
     Const QUASI As Integer = 5
     Const EAVERAGE As Integer = 6
-
-#Region "Const89"
 
     Private Sub TrcViewRadioButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tra1ViewRadioButton.CheckedChanged, _
         Tra2ViewRadioButton.CheckedChanged, Tra3ViewRadioButton.CheckedChanged, Tra4ViewRadioButton.CheckedChanged
@@ -462,8 +456,6 @@ Partial Public Class GetTrace
         If RecordFlag Then RecordRunChangeFlag = True
 
     End Sub
-
-#End Region
 
 
 End Class

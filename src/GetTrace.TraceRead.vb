@@ -83,9 +83,9 @@ Partial Public Class GetTrace
             CapturingGroupBox.Visible = False
 
             For i = 0 To 3
-                ' Status 4 leaves the trace out entirely: it is not queried or drawn, and its
+                ' Status BLANK leaves the trace out entirely: it is not queried or drawn, and its
                 ' pixels stay at 451.
-                If TraStat(i, 0) <> 4 Then
+                If TraStat(i, 0) <> BLANK Then
                     If TraStat(i, 0) = 0 Then
                         IsDrawn(i) = True
                         IsConnected = False
@@ -143,7 +143,7 @@ Partial Public Class GetTrace
 
 
             For i = 0 To 3    ''traces are in outer loop since traces are discontinous
-                If TraStat(i, 0) <> 4 Then
+                If TraStat(i, 0) <> BLANK Then
                     For j = 0 To 600
                         TempForArray(i, j) = Double.Parse(temp(i, j), Globalization.NumberStyles.Float)
                         Select Case UnitComboBox.Text
@@ -211,14 +211,14 @@ Partial Public Class GetTrace
                 End If
 
                 If RecordFlag = True Then
-                    SweepProgressBar.Maximum = CType(Int(MarkerTemp * 1000) / PEAKEXC_MAXVALUE, Integer)
+                    SweepProgressBar.Maximum = CType(Int(MarkerTemp * 1000) / 100, Integer)
                 Else
                     ' Keeps the progress bar maximum at least 1 when the sweep time is shorter
-                    ' than PEAKEXC_MAXVALUE.
-                    If Int(SweepTimeValue) / PEAKEXC_MAXVALUE < 1 Then
+                    ' than 100 ms.
+                    If Int(SweepTimeValue) / 100 < 1 Then
                         SweepProgressBar.Maximum = 1
                     Else
-                        SweepProgressBar.Maximum = CType(Int(SweepTimeValue) / PEAKEXC_MAXVALUE, Integer)
+                        SweepProgressBar.Maximum = CType(Int(SweepTimeValue) / 100, Integer)
                     End If
 
                 End If

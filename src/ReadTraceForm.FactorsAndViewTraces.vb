@@ -129,7 +129,7 @@ Partial Public Class ReadTraceForm
         'one line a point: slot, frequency (MHz), level (dBuV)
         If SaveViewTraceFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Dim fileWriter As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(SaveViewTraceFileDialog.FileName, False, System.Text.Encoding.ASCII)
-            For TraceSlot = 0 To MAIN_SHIFT_X - 1
+            For TraceSlot = 0 To 9
                 For index = 0 To ViewTraCount(TraceSlot) - 1
                     fileWriter.WriteLine(TraceSlot + 1 & "," & Str(ViewTraFreqValue(TraceSlot, index \ 601, index Mod 601)) & "," & Str(ViewTraAmpValue(TraceSlot, index \ 601, index Mod 601)))
                 Next
@@ -145,7 +145,7 @@ Partial Public Class ReadTraceForm
             For Each textLine As String In IO.File.ReadAllLines(OpenViewTraceFileDialog.FileName)
                 Dim TraceString() As String = Split(textLine, ",")
                 Dim TraceSlot As Integer = Val(TraceString(0)) - 1
-                If TraceString.Length = 3 And TraceSlot >= 0 And TraceSlot < MAIN_SHIFT_X Then
+                If TraceString.Length = 3 And TraceSlot >= 0 And TraceSlot <= 9 Then
                     ViewTraFreqValue(TraceSlot, ViewTraCount(TraceSlot) \ 601, ViewTraCount(TraceSlot) Mod 601) = Val(TraceString(1))
                     ViewTraAmpValue(TraceSlot, ViewTraCount(TraceSlot) \ 601, ViewTraCount(TraceSlot) Mod 601) = Val(TraceString(2))
                     ViewTraCount(TraceSlot) = ViewTraCount(TraceSlot) + 1
@@ -160,7 +160,7 @@ Partial Public Class ReadTraceForm
     ''' A slot's ViewTrace item is enabled once the slot holds a trace, and checked while it is shown.
     ''' </summary>
     Public Function ShowViewTraceMenu()
-        For TraceSlot = 0 To MAIN_SHIFT_X - 1
+        For TraceSlot = 0 To 9
             ViewTraceToolStripMenuItemFlag(TraceSlot) = ViewTraCount(TraceSlot) > 0
             ViewTraceToolStripMenuItemCheckedFlag(TraceSlot) = ViewTraceToolStripMenuItemCheckedFlag(TraceSlot) And ViewTraceToolStripMenuItemFlag(TraceSlot)
             ToolStripDropDownButton1.DropDownItems(TraceSlot).Enabled = ViewTraceToolStripMenuItemFlag(TraceSlot)
@@ -172,7 +172,7 @@ Partial Public Class ReadTraceForm
 
     Public Function DrawViewTrace(ByVal gbmp As Graphics)
         Dim ViewTraceColor() As Color = {Color.Cyan, Color.Lime, Color.Violet, Color.White, Color.Pink, Color.SkyBlue, Color.Gold, Color.SpringGreen, Color.Salmon, Color.Khaki}
-        For TraceSlot = 0 To MAIN_SHIFT_X - 1
+        For TraceSlot = 0 To 9
             If ViewTraceToolStripMenuItemCheckedFlag(TraceSlot) Then
                 Dim ViewTracePen As New Pen(ViewTraceColor(TraceSlot))
                 For index = 1 To ViewTraCount(TraceSlot) - 1

@@ -45,15 +45,14 @@ Partial Public Class ReadTraceForm
     Dim CableLossTraValue(100, 600) As Double
     Dim PreampFactorTraValue(100, 600) As Double
     ''' <summary>
-    ''' The first dimension is MAIN_SHIFT_X - 1. With 10 this gives slots 0 to 9, the same count
-    ''' as ViewTraCount and the two menu flag arrays. Changing MAIN_SHIFT_X resizes all five
-    ''' together.
+    ''' The first dimension is the view trace slot, 0 to 9, the same count as ViewTraCount and the
+    ''' two menu flag arrays.
     ''' </summary>
-    Dim ViewTraFreqValue(MAIN_SHIFT_X - 1, 100, 600) As Double
-    Dim ViewTraAmpValue(MAIN_SHIFT_X - 1, 100, 600) As Double
-    Dim ViewTraCount(MAIN_SHIFT_X - 1) As Integer
-    Dim ViewTraceToolStripMenuItemFlag(MAIN_SHIFT_X - 1) As Boolean
-    Dim ViewTraceToolStripMenuItemCheckedFlag(MAIN_SHIFT_X - 1) As Boolean
+    Dim ViewTraFreqValue(9, 100, 600) As Double
+    Dim ViewTraAmpValue(9, 100, 600) As Double
+    Dim ViewTraCount(9) As Integer
+    Dim ViewTraceToolStripMenuItemFlag(9) As Boolean
+    Dim ViewTraceToolStripMenuItemCheckedFlag(9) As Boolean
     Dim SingleSweep As Boolean = False
     ''' <summary>
     ''' These six ascending edges mark five bands between neighbouring values. The outer edges

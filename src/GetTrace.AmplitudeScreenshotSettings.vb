@@ -351,8 +351,6 @@ Partial Public Class GetTrace
                 Next
 #End Region
 #Region "Marker Setting"
-                Dim CenterTextBox As TextBox
-                Dim DeltaTextBox As TextBox
                 Dim DeltaCheckBox As CheckBox
                 Dim NorCheckBox As CheckBox
                 Dim TacComboBox As ComboBox

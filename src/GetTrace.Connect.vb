@@ -143,41 +143,40 @@ Partial Public Class GetTrace
     ''' </summary>
     Public Function SendCommand(ByVal commandstring As String, ByVal selectcase As Boolean, ByRef sendflag As Boolean) As String
         Dim temp1 As String = ""
-        Dim dataflag As Boolean = True
         Try
             If ConnectFlag = True Then
                 If ComPortRadioButton.Checked Then
                     If selectcase = False Then
                         spSession.Write(commandstring & vbCrLf)
-                    ElseIf selectcase = dataflag Then
+                    Else
                         temp1 = spSession.Query(commandstring & vbCrLf)
                     End If
                     sendflag = True
                 ElseIf TCPIPRadioButton.Checked Then
                     If selectcase = False Then
                         mbSession.Write(commandstring)
-                    ElseIf selectcase = dataflag Then
+                    Else
                         temp1 = mbSession.Query(commandstring)
                     End If
                     sendflag = True
                 ElseIf USBRadioButton.Checked Then
                     If selectcase = False Then
                         mbSession.Write(commandstring & vbCrLf)
-                    ElseIf selectcase = dataflag Then
+                    Else
                         temp1 = mbSession.Query(commandstring & vbCrLf)
                     End If
                     sendflag = True
                 ElseIf GPIBRadioButton.Checked Then
                     If selectcase = False Then
                         mbSession.Write(commandstring & vbCrLf)
-                    ElseIf selectcase = dataflag Then
+                    Else
                         temp1 = mbSession.Query(commandstring & vbCrLf)
                     End If
                     sendflag = True
                 ElseIf WirelessRadioButton.Checked Then
                     If selectcase = False Then
                         mbSession.Write(commandstring & vbCrLf)
-                    ElseIf selectcase = dataflag Then
+                    Else
                         temp1 = mbSession.Query(commandstring & vbCrLf)
                     End If
                     sendflag = True
@@ -202,51 +201,50 @@ Partial Public Class GetTrace
         'for trace data only!
         ' Empty until a reply is read, so a plain write or a call while not connected decodes
         ' nothing.
-        Dim TRACK_FOUR As Byte() = {}
-        Dim SHIFT_TWO As Integer
+        Dim ReplyBytes As Byte() = {}
+        Dim ByteIndex As Integer
         Dim temp1 As String = ""
-        Dim dataflag As Boolean = True
         Dim temp2 As Double
         Try
             If ConnectFlag = True Then
                 If ComPortRadioButton.Checked Then
                     If selectcase = False Then
                         spSession.Write(commandstring & vbCrLf)
-                    ElseIf selectcase = dataflag Then
+                    Else
                         spSession.Write(commandstring & vbCrLf)
-                        TRACK_FOUR = spSession.ReadByteArray
+                        ReplyBytes = spSession.ReadByteArray
                     End If
                     sendflag = True
                 ElseIf TCPIPRadioButton.Checked Then
                     If selectcase = False Then
                         mbSession.Write(commandstring)
-                    ElseIf selectcase = dataflag Then
+                    Else
                         mbSession.Write(commandstring)
-                        TRACK_FOUR = mbSession.ReadByteArray
+                        ReplyBytes = mbSession.ReadByteArray
                     End If
                     sendflag = True
                 ElseIf USBRadioButton.Checked Then
                     If selectcase = False Then
                         mbSession.Write(commandstring & vbCrLf)
-                    ElseIf selectcase = dataflag Then
+                    Else
                         mbSession.Write(commandstring & vbCrLf)
-                        TRACK_FOUR = mbSession.ReadByteArray
+                        ReplyBytes = mbSession.ReadByteArray
                     End If
                     sendflag = True
                 ElseIf GPIBRadioButton.Checked Then
                     If selectcase = False Then
                         mbSession.Write(commandstring & vbCrLf)
-                    ElseIf selectcase = dataflag Then
+                    Else
                         mbSession.Write(commandstring & vbCrLf)
-                        TRACK_FOUR = mbSession.ReadByteArray
+                        ReplyBytes = mbSession.ReadByteArray
                     End If
                     sendflag = True
                 ElseIf WirelessRadioButton.Checked Then
                     If selectcase = False Then
                         mbSession.Write(commandstring & vbCrLf)
-                    ElseIf selectcase = dataflag Then
+                    Else
                         mbSession.Write(commandstring & vbCrLf)
-                        TRACK_FOUR = mbSession.ReadByteArray
+                        ReplyBytes = mbSession.ReadByteArray
                     End If
                     sendflag = True
                 End If
@@ -256,8 +254,8 @@ Partial Public Class GetTrace
             ' The first six bytes of the reply are skipped, and so is the tail after the last full
             ' pair. Each step reads two bytes as one big-endian 16-bit count. Bytes 26,44 give
             ' 26*256+44 = 6700, and 6700/100 - 58 = 9.
-            For SHIFT_TWO = 6 To TRACK_FOUR.Length - 3 Step 2
-                temp2 = (TRACK_FOUR(SHIFT_TWO) * 256 + TRACK_FOUR(SHIFT_TWO + 1)) / 100 - 58
+            For ByteIndex = 6 To ReplyBytes.Length - 3 Step 2
+                temp2 = (ReplyBytes(ByteIndex) * 256 + ReplyBytes(ByteIndex + 1)) / 100 - 58
                 Select Case UnitComboBox.Text
                     Case "Watts"
                         ' The offset is applied to RefLevel after it goes through
@@ -292,7 +290,7 @@ Partial Public Class GetTrace
         Dim temp As String = ""
         Dim sendflag As Boolean
 
-        Dim ComboBoxListV2 As String()
+        Dim RBWList As String()
         Try
             If ComPortRadioButton.Checked = True Then
                 spSession = CType(NationalInstruments.VisaNS.ResourceManager.GetLocalManager().Open(COMComboBox.Text), NationalInstruments.VisaNS.SerialSession)
@@ -369,10 +367,10 @@ Partial Public Class GetTrace
             If InStr(temp, "V3") > 0 Then
                 ' The list is shown as written. Entries marked with * are passed through
                 ' unchanged.
-                ComboBoxListV2 = {"Auto", "1MHz", "300kHz", "100kHz", "120kHz*", "30kHz", "10kHz", "9kHz*", "3kHz", "1kHz", "300Hz", "200Hz*", "100Hz", "30Hz", "10Hz", "3Hz", "1Hz"}
+                RBWList = {"Auto", "1MHz", "300kHz", "100kHz", "120kHz*", "30kHz", "10kHz", "9kHz*", "3kHz", "1kHz", "300Hz", "200Hz*", "100Hz", "30Hz", "10Hz", "3Hz", "1Hz"}
                 IDNSelect = True
                 RBWComboBox.Items.Clear()
-                RBWComboBox.Items.AddRange(ComboBoxListV2)
+                RBWComboBox.Items.AddRange(RBWList)
 
                 ConnectToolStripButton.Enabled = False
                 RefreshToolStripButton.Enabled = False

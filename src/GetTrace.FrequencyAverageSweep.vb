@@ -7,9 +7,9 @@ Partial Public Class GetTrace
     Inherits System.Windows.Forms.Form
 
     Function CenterFreqChange(ByVal sender) '中心频率
-        Dim SendMYserialPortFlag As Boolean
+        Dim SendFlag As Boolean
 
-        SendCommand(":FREQ:CENT " & sender.text & " MHz", False, SendMYserialPortFlag)
+        SendCommand(":FREQ:CENT " & sender.text & " MHz", False, SendFlag)
         MainFreqCheck()
         ' Offline, the start, stop and span are worked out locally. When connected, MainFreqCheck
         ' has already loaded the instrument's values.
@@ -41,9 +41,9 @@ Partial Public Class GetTrace
     End Sub
 
     Function SpanFreqChange(ByVal sender) '频宽
-        Dim SendMYserialPortFlag As Boolean
+        Dim SendFlag As Boolean
 
-        SendCommand(":FREQ:SPAN " & sender.text & " MHz", False, SendMYserialPortFlag)
+        SendCommand(":FREQ:SPAN " & sender.text & " MHz", False, SendFlag)
         MainFreqCheck()
         If ConnectFlag = False Then
             ' Unlike a centre change, this keeps the span and moves the centre, e.g. span 200 and
@@ -78,7 +78,7 @@ Partial Public Class GetTrace
     End Function
 
     Function MainFreqCheck() '起始、终止、中心和频宽
-        Dim SendMYserialPortFlag As Boolean
+        Dim SendFlag As Boolean
         Dim temp As String
         Dim temp2 As Double
         Dim TotalSecond As Double
@@ -92,7 +92,7 @@ Partial Public Class GetTrace
 
         Try
             If ConnectFlag = True Then
-                temp = SendCommand(":FREQ:STAR?", True, SendMYserialPortFlag)
+                temp = SendCommand(":FREQ:STAR?", True, SendFlag)
                 temp2 = Double.Parse(temp, System.Globalization.NumberStyles.Float)
                 ' The instrument answers in Hz. The box is rewritten only when the value differs,
                 ' because each write fires the clamping TextChanged handler.
@@ -100,29 +100,29 @@ Partial Public Class GetTrace
                     StartFreqTextBox.Text = MHzValueToString(temp2)
                 End If
 
-                temp = SendCommand(":FREQ:STOP?", True, SendMYserialPortFlag)
+                temp = SendCommand(":FREQ:STOP?", True, SendFlag)
                 temp2 = Double.Parse(temp, System.Globalization.NumberStyles.Float)
                 If StopFreqTextBox.Text <> (temp2 / 1000000) Then
                     StopFreqTextBox.Text = MHzValueToString(temp2)
                 End If
 
-                temp = SendCommand(":FREQ:CENT?", True, SendMYserialPortFlag)
+                temp = SendCommand(":FREQ:CENT?", True, SendFlag)
                 temp2 = Double.Parse(temp, System.Globalization.NumberStyles.Float)
                 If CenterFreqTextBox.Text <> (temp2 / 1000000) Then
                     CenterFreqTextBox.Text = MHzValueToString(temp2)
                 End If
 
-                temp = SendCommand(":FREQ:SPAN?", True, SendMYserialPortFlag)
+                temp = SendCommand(":FREQ:SPAN?", True, SendFlag)
                 temp2 = Double.Parse(temp, System.Globalization.NumberStyles.Float)
                 If SpanTextBox.Text <> (temp2 / 1000000) Then
                     SpanTextBox.Text = MHzValueToString(temp2)
                 End If
 
-                temp = SendCommand(":band?", True, SendMYserialPortFlag)
-                temp = SendCommand(":band:vid?", True, SendMYserialPortFlag)
+                temp = SendCommand(":band?", True, SendFlag)
+                temp = SendCommand(":band:vid?", True, SendFlag)
 
                 '以下进度条
-                temp = SendCommand(":SWEep:TIME?", True, SendMYserialPortFlag)
+                temp = SendCommand(":SWEep:TIME?", True, SendFlag)
                 temp2 = Double.Parse(temp, System.Globalization.NumberStyles.Float)
                 '修正北京出现的时间不足timer1.interval的时间，导致连续波形不出现的情况。
                 temp2 = temp2 * 1000.0#
@@ -196,20 +196,20 @@ Partial Public Class GetTrace
 
     '--------------------------AvgGroupBox------------------------
     Private Sub AvgOFFRadioButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AvgOFFRadioButton.CheckedChanged
-        Dim SendMYserialPortFlag As Boolean
+        Dim SendFlag As Boolean
         If sender.checked = True Then
             AvgONValueTextBox.Enabled = False
-            SendCommand(":AVER:STAT OFF", False, SendMYserialPortFlag)
+            SendCommand(":AVER:STAT OFF", False, SendFlag)
         End If
     End Sub
 
     Private Sub AvgONRadioButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AvgONRadioButton.CheckedChanged
-        Dim SendMYserialPortFlag As Boolean
+        Dim SendFlag As Boolean
         If sender.checked = True Then
             ' Averaging is switched on before the count is sent.
-            SendCommand(":AVER:STAT ON", False, SendMYserialPortFlag)
+            SendCommand(":AVER:STAT ON", False, SendFlag)
             AvgONValueTextBox.Enabled = True
-            SendCommand(":AVER:COUN " + AvgONValueTextBox.Text, False, SendMYserialPortFlag)
+            SendCommand(":AVER:COUN " + AvgONValueTextBox.Text, False, SendFlag)
         End If
     End Sub
 
@@ -235,7 +235,7 @@ Partial Public Class GetTrace
     End Sub
 
     Function AvgValueChange(ByVal sender) '平均值
-        Dim SendMYserialPortFlag As Boolean
+        Dim SendFlag As Boolean
         ' OrElse keeps an empty string from being compared as a number. The count is kept between
         ' 4 and 200.
         If (sender.Text = "" OrElse sender.Text < 4) Then
@@ -245,7 +245,7 @@ Partial Public Class GetTrace
             sender.Text = 200
             sender.Select(sender.Text.Length, 0)
         End If
-        SendCommand(":AVER:COUN " + AvgONValueTextBox.Text, False, SendMYserialPortFlag)
+        SendCommand(":AVER:COUN " + AvgONValueTextBox.Text, False, SendFlag)
         Return Nothing
     End Function
 
@@ -259,32 +259,30 @@ Partial Public Class GetTrace
         End If
     End Sub
     Private Sub AvgTypeComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles AvgTypeComboBox.SelectedIndexChanged
-        AvgTypeChang(sender) '平均方式
+        AvgTypeChange(sender) '平均方式
     End Sub
 
-    Function AvgTypeChang(ByVal sender) '平均方式
-        Dim SendMYserialPortFlag As Boolean
-        Dim TempProcessList As Object
-        TempProcessList = sender.text
+    Function AvgTypeChange(ByVal sender) '平均方式
+        Dim SendFlag As Boolean
         ' Any other text sends no command.
-        If TempProcessList = "LOG Power" Then
-            SendCommand(":AVER:TYPE LOG", False, SendMYserialPortFlag)
-        ElseIf TempProcessList = "Volt Average" Then
-            SendCommand(":AVER:TYPE VOLT", False, SendMYserialPortFlag)
-        ElseIf TempProcessList = "Power Average" Then
-            SendCommand(":AVER:TYPE POW", False, SendMYserialPortFlag)
+        If sender.Text = "LOG Power" Then
+            SendCommand(":AVER:TYPE LOG", False, SendFlag)
+        ElseIf sender.Text = "Volt Average" Then
+            SendCommand(":AVER:TYPE VOLT", False, SendFlag)
+        ElseIf sender.Text = "Power Average" Then
+            SendCommand(":AVER:TYPE POW", False, SendFlag)
         End If
         Return Nothing
     End Function
     '--------------------------SweepGroupBox------------------------
 
     Private Sub SweepAutoRadioButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SweepAutoRadioButton.CheckedChanged
-        Dim SendMYserialPortFlag As Boolean
+        Dim SendFlag As Boolean
         ' CheckedChanged also fires on the button being unchecked, so the command is sent only for
         ' the checked one.
         If SweepAutoRadioButton.Checked = True Then
             SweepManTextBox.Enabled = False
-            SendCommand(":SWE:TIME:AUTO ON", False, SendMYserialPortFlag)
+            SendCommand(":SWE:TIME:AUTO ON", False, SendFlag)
         End If
         If RecordFlag = True Then
             RecordRunChangeFlag = True

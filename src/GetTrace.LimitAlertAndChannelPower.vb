@@ -56,11 +56,11 @@ Partial Public Class GetTrace
     ''' Rebuilds the limit-trace list from the traces that are not blank, keeping the current choice
     ''' when it is still listed.
     ''' </summary>
-    Public Function ChcekLimitTrace()
-        'chcek limit trace status. if trace blank, unable to show in limit trace box.
+    Public Function CheckLimitTrace()
+        'check limit trace status. if trace blank, unable to show in limit trace box.
         If (LimitTraceSelectComboBox.Text <> "") Then
 
-            Dim SelttingLimitTrace, Column As Integer
+            Dim TraceNum, ItemIndex As Integer
             Dim RadioButton As RadioButton
             Dim LabText As String
             Dim LimitTraceSelectComboBoxString() As String
@@ -70,10 +70,10 @@ Partial Public Class GetTrace
             LimitTraceSelectComboBoxString = Split(LimitTraceSelectComboBox.Text, "Trace")
             RadioButton = Me.Controls.Find("Tra" + LimitTraceSelectComboBoxString(1) + "BlankRadioButton", True)(0)
             LimitTraceSelectComboBox.Items.Clear()
-            For SelttingLimitTrace = 1 To 4
-                Dim CheckTraBlank As RadioButton = Me.Controls.Find("Tra" + CStr(SelttingLimitTrace) + "BlankRadioButton", True)(0)
+            For TraceNum = 1 To 4
+                Dim CheckTraBlank As RadioButton = Me.Controls.Find("Tra" + CStr(TraceNum) + "BlankRadioButton", True)(0)
                 If CheckTraBlank.Checked = False Then
-                    LimitTraceSelectComboBox.Items.Add("Trace" + CStr(SelttingLimitTrace))
+                    LimitTraceSelectComboBox.Items.Add("Trace" + CStr(TraceNum))
                 End If
             Next
 
@@ -88,8 +88,8 @@ Partial Public Class GetTrace
             Else
                 ' Step through the list until the earlier text is shown again. The earlier trace
                 ' is not blank here, so it is in the list.
-                For Column = 0 To LimitTraceSelectComboBox.Items.Count
-                    LimitTraceSelectComboBox.SelectedIndex = Column
+                For ItemIndex = 0 To LimitTraceSelectComboBox.Items.Count
+                    LimitTraceSelectComboBox.SelectedIndex = ItemIndex
                     If LabText = LimitTraceSelectComboBox.Text Then
                         Exit For
                     End If
@@ -123,10 +123,10 @@ Partial Public Class GetTrace
     Public Function ChannelPowerCalValue(ByVal TraValue(,) As Double, ByVal unitss As String)
         'calculate interval value in trace X. 
 
-        Dim ChannelScanFrom, ChannelScanTo, ChannelBW, ChannelPower, IntegralDa As Double
-        Dim Integer1 As Integer
+        Dim ChannelBW, ChannelPower, IntegralDa As Double
+        Dim TraceNum As Integer
         Dim TraCheck As Boolean = False
-        Dim IntervalValueChInteger, IntervalValueChIntegerTo As Integer
+        Dim IntervalFrom, IntervalTo As Integer
 
         If ChannelPowerCheckBox.Checked Then
 
@@ -136,55 +136,55 @@ Partial Public Class GetTrace
                 ' Markers can be dragged in either order, so the smaller pixel
                 ' position becomes the start. Subtracting MAIN_SHIFT_X turns a pixel
                 ' position into a trace point index.
-                IntervalValueChInteger = IntervalX2PictureBox.Location.X - MAIN_SHIFT_X
-                IntervalValueChIntegerTo = IntervalX1PictureBox.Location.X - MAIN_SHIFT_X
+                IntervalFrom = IntervalX2PictureBox.Location.X - MAIN_SHIFT_X
+                IntervalTo = IntervalX1PictureBox.Location.X - MAIN_SHIFT_X
             Else
-                IntervalValueChInteger = IntervalX1PictureBox.Location.X - MAIN_SHIFT_X
-                IntervalValueChIntegerTo = IntervalX2PictureBox.Location.X - MAIN_SHIFT_X
+                IntervalFrom = IntervalX1PictureBox.Location.X - MAIN_SHIFT_X
+                IntervalTo = IntervalX2PictureBox.Location.X - MAIN_SHIFT_X
             End If
 
             'channel power cal.
-            If IntervalValueChInteger < 0 Then IntervalValueChInteger = 0
+            If IntervalFrom < 0 Then IntervalFrom = 0
             ' Clamp to the 601-point trace so a marker past the plot edge cannot index
             ' outside the array.
-            If IntervalValueChIntegerTo > 600 Then IntervalValueChIntegerTo = 600
+            If IntervalTo > 600 Then IntervalTo = 600
 
-            For Integer1 = 1 To 4
+            For TraceNum = 1 To 4
                 IntegralDa = 0.0
                 TraCheck = False
-                If TraStat(Integer1 - 1, 0) = BLANK Then
-                    Me.Controls.Find("ChannelBWTr" + CStr(Integer1) + "Label", True)(0).Text = "--"
-                    Me.Controls.Find("ChPowerLabelTr" + CStr(Integer1) + "Label", True)(0).Text = "--"
+                If TraStat(TraceNum - 1, 0) = BLANK Then
+                    Me.Controls.Find("ChannelBWTr" + CStr(TraceNum) + "Label", True)(0).Text = "--"
+                    Me.Controls.Find("ChPowerLabelTr" + CStr(TraceNum) + "Label", True)(0).Text = "--"
                 Else
-                    For FindTraValue = IntervalValueChInteger To IntervalValueChIntegerTo
-                        If TraValue((Integer1 - 1), FindTraValue) <> 0 Then
+                    For FindTraValue = IntervalFrom To IntervalTo
+                        If TraValue((TraceNum - 1), FindTraValue) <> 0 Then
                             TraCheck = True
                             Exit For
                         End If
                     Next
 
                     If TraCheck = False Then
-                        Me.Controls.Find("ChannelBWTr" + CStr(Integer1) + "Label", True)(0).Text = "--"
-                        Me.Controls.Find("ChPowerLabelTr" + CStr(Integer1) + "Label", True)(0).Text = "--"
+                        Me.Controls.Find("ChannelBWTr" + CStr(TraceNum) + "Label", True)(0).Text = "--"
+                        Me.Controls.Find("ChPowerLabelTr" + CStr(TraceNum) + "Label", True)(0).Text = "--"
                     Else
                         ' Each dBm value is turned into linear power (10^(dBm/10)) before summing,
                         ' because dB values cannot be added directly.
-                        For Integer4 = IntervalValueChInteger To IntervalValueChIntegerTo
-                            IntegralDa = IntegralDa + (10 ^ (TraValue(Integer1 - 1, Integer4) / 10))
+                        For PointIndex = IntervalFrom To IntervalTo
+                            IntegralDa = IntegralDa + (10 ^ (TraValue(TraceNum - 1, PointIndex) / 10))
                         Next
 
 
                         'cal interval delta 
-                        ChannelBW = (FreqSpanValue / 601) * ((IntervalValueChIntegerTo - IntervalValueChInteger) + 1)
+                        ChannelBW = (FreqSpanValue / 601) * ((IntervalTo - IntervalFrom) + 1)
                         ' Each point covers span/601. With a span of 6.01 MHz, points 0 to 100 are
                         ' 101 points of 10 kHz each, giving a bandwidth of 1.01 MHz.
-                        Me.Controls.Find("ChannelBWTr" + CStr(Integer1) + "Label", True)(0).Text = FreqUnitChange(Fix(ChannelBW))
+                        Me.Controls.Find("ChannelBWTr" + CStr(TraceNum) + "Label", True)(0).Text = FreqUnitChange(Fix(ChannelBW))
                         ' Mean linear power times ChannelBW / (1.1 × RBW), in dB, truncated to six
                         ' decimals. With 101 points at -30 dBm, a bandwidth of 1.01 MHz and an RBW
                         ' of 10 kHz: 10·log10(1.01e6 × 0.001 / 11000) ≈ -10.37. RBWValue must be
                         ' non-zero.
-                        ChannelPower = Fix(10.0 * Math.Log10((ChannelBW * IntegralDa) / ((IntervalValueChIntegerTo - IntervalValueChInteger) + 1) / (RBWValue * 1.1)) * 1000000) / 1000000
-                        Me.Controls.Find("ChPowerLabelTr" + CStr(Integer1) + "Label", True)(0).Text = AmpUnitChang(ChannelPower, unitss)
+                        ChannelPower = Fix(10.0 * Math.Log10((ChannelBW * IntegralDa) / ((IntervalTo - IntervalFrom) + 1) / (RBWValue * 1.1)) * 1000000) / 1000000
+                        Me.Controls.Find("ChPowerLabelTr" + CStr(TraceNum) + "Label", True)(0).Text = AmpUnitChange(ChannelPower, unitss)
 
                     End If
 

@@ -43,7 +43,7 @@ Partial Public Class GetTrace
                 'Convert x value and y value.
 
                 'Find the label to display value.
-                Me.Controls.Find("Mkr" & i & "AmpLabel", True)(0).Text = AmpUnitChang(MkrYValue(i - 1), UnitComboBox.Text)
+                Me.Controls.Find("Mkr" & i & "AmpLabel", True)(0).Text = AmpUnitChange(MkrYValue(i - 1), UnitComboBox.Text)
 
                 ' 45 pixels per vertical division and ScaleValue per division. With RefLevel 0
                 ' dBm, marker -20 dBm and scale 10, the marker sits 20 * 45 / 10 = 90 px below the
@@ -133,7 +133,7 @@ Partial Public Class GetTrace
                 'Convert x value and y value.
 
                 'Find the label to display value.
-                Me.Controls.Find("DeltaMkr" & j & "AmpLabel", True)(0).Text = DeltaAmpUnitChang(DeltaMkrYValue(j - 1), UnitComboBox.Text)
+                Me.Controls.Find("DeltaMkr" & j & "AmpLabel", True)(0).Text = DeltaAmpUnitChange(DeltaMkrYValue(j - 1), UnitComboBox.Text)
 
                 ' The delta reading is relative to the normal marker of the same number, read from
                 ' MkrYValue filled by the loop above, so that loop must run first. In dB units the
@@ -195,7 +195,7 @@ Partial Public Class GetTrace
 
     'This function can give a string use dB or dBm to count its units. Watts and Volts can change to dBm.
     'But when these trance select delta-markers, the units change to %.
-    Public Function AmpUnitChang(ByVal AmpValue As Double, ByVal ss As String) As String
+    Public Function AmpUnitChange(ByVal AmpValue As Double, ByVal ss As String) As String
 
         If SpanTextBox.Text = 0 Then
 
@@ -244,7 +244,7 @@ Partial Public Class GetTrace
     End Function
 
     'Chang the unit during delta mark.
-    Public Function DeltaAmpUnitChang(ByVal AmpValue As Double, ByVal ss As String) As String
+    Public Function DeltaAmpUnitChange(ByVal AmpValue As Double, ByVal ss As String) As String
         'Chang unit of amplitude.
         Select Case ss
             ' In dB units a delta is a difference and shows as dB. Linear units show the delta as
@@ -359,13 +359,13 @@ Partial Public Class GetTrace
 
         Intervalg.Clear(Color.Transparent)
         Dim matrix As New System.Drawing.Imaging.ColorMatrix()
-        matrix.Matrix00 = CSng(1)
-        matrix.Matrix11 = CSng(1)
-        matrix.Matrix22 = CSng(1)
-        matrix.Matrix44 = CSng(1)
+        matrix.Matrix00 = 1
+        matrix.Matrix11 = 1
+        matrix.Matrix22 = 1
+        matrix.Matrix44 = 1
         ' Matrix33 scales alpha to 30%, so the pink window is translucent over the trace while RGB
         ' stays unchanged.
-        matrix.Matrix33 = CSng(0.3)
+        matrix.Matrix33 = 0.3F
 
         Dim att As New System.Drawing.Imaging.ImageAttributes()
         att.SetColorMatrix(matrix)
@@ -388,7 +388,7 @@ Partial Public Class GetTrace
         PlayGroupBox.Parent = SplitContainer1.Panel2
         PlayGroupBox.Location = New Point(ConnectionPortGroupBox.Location.X, ConnectionPortGroupBox.Location.Y)
 
-        SeachDevice()
+        SearchDevice()
 
         SettingGroupBox.Visible = True
 
@@ -399,7 +399,7 @@ Partial Public Class GetTrace
 
         Timer2.Enabled = True
 
-        ChcekLimitTrace()
+        CheckLimitTrace()
 
         'Unless the time is too long, this command to change the time to every minites.
         'Reset time to change the range of exceeding.
@@ -540,7 +540,7 @@ Partial Public Class GetTrace
     End Sub
 
     'Search all connection port.
-    Public Function SeachDevice()
+    Public Function SearchDevice()
 
         ' All lists are cleared and every interface is disabled first, so only interfaces found in
         ' this scan become selectable.
@@ -579,9 +579,9 @@ Partial Public Class GetTrace
         Try
             ' "?*INSTR" asks VISA for every instrument resource. An empty result shows a message,
             ' and the default below then falls to Wireless.
-            Dim isInstr() As String = ResourceManager.GetLocalManager().FindResources("?*INSTR")
+            Dim InstrResources() As String = ResourceManager.GetLocalManager().FindResources("?*INSTR")
 
-            If (isInstr.Length = 0) Then
+            If (InstrResources.Length = 0) Then
                 MessageBox.Show("Communication source not found!!")
             End If
 
@@ -589,12 +589,10 @@ Partial Public Class GetTrace
 
             Dim Port As HardwareInterfaceType
             Dim Num As Short
-            Dim AliasName As String
 
-            For Each device In isInstr
+            For Each device In InstrResources
                 ' Keeps the form responsive while each resource is parsed.
                 Application.DoEvents()
-                AliasName = ""
                 ResourceManager.GetLocalManager().ParseResource(device, Port, Num)
 
                 ' The first matching substring wins, so a resource lands in exactly one list.

@@ -6,7 +6,7 @@ Partial Public Class GetTrace
         ' The marker number is the 4th character of the control name ("Mkr3NorTextBox" gives "3"),
         ' so this only works for single-digit markers named Mkr1 to Mkr6.
         Dim MkrNum As String = Mid(sender.name, 4, 1)
-        Dim PrevDeltaValue, ExtDeltaValue As Double
+        Dim PrevDeltaValue, NorValue As Double
         Dim PrevNorValue As Double
         Dim SendErr As Boolean
         ' A span of 0 means zero-span mode. There the box value is sent with a factor of 1e-3.
@@ -21,10 +21,9 @@ Partial Public Class GetTrace
 
         End If
 
-        Dim TempDouble, TempDouble2 As Double
+        Dim TempDouble As Double
 
-        Dim TempDouble3, TempDouble4, TempDouble5 As Double
-        Dim tempstring As String
+        Dim StartValue, StopValue As Double
 
         Dim TempDeltaCheckBox As CheckBox
         If ConnectFlag Then
@@ -47,14 +46,14 @@ Partial Public Class GetTrace
 
             ' Offline, the entered position must lie within Start..Stop inclusive. Otherwise
             ' TextLastString is restored and nothing else changes.
-            ExtDeltaValue = Double.Parse(sender.text, Globalization.NumberStyles.Float)
-            TempDouble3 = Double.Parse(StartFreqTextBox.Text, Globalization.NumberStyles.Float)
-            TempDouble4 = Double.Parse(StopFreqTextBox.Text, Globalization.NumberStyles.Float)
+            NorValue = Double.Parse(sender.text, Globalization.NumberStyles.Float)
+            StartValue = Double.Parse(StartFreqTextBox.Text, Globalization.NumberStyles.Float)
+            StopValue = Double.Parse(StopFreqTextBox.Text, Globalization.NumberStyles.Float)
 
             TempDeltaCheckBox = Controls.Find("Mkr" & MkrNum & "DeltaCheckBox", 1)(0)
 
             'if input Mkr Nor value larger than Stop Freq. or smaller than Start Freq. put back previous vlaue
-            If TempDouble3 > ExtDeltaValue Or TempDouble4 < ExtDeltaValue Then
+            If StartValue > NorValue Or StopValue < NorValue Then
 
                 sender.text = TextLastString
 
@@ -69,14 +68,14 @@ Partial Public Class GetTrace
 
                     ' This keeps the delta marker (Nor + Delta) from passing Stop. With Stop 1000,
                     ' Nor 950 and Delta 100, the delta becomes 50.
-                    If PrevNorValue + PrevDeltaValue > TempDouble4 Then
+                    If PrevNorValue + PrevDeltaValue > StopValue Then
 
-                        PrevDeltaValue = TempDouble4 - PrevNorValue
+                        PrevDeltaValue = StopValue - PrevNorValue
                         Controls.Find("Mkr" & MkrNum & "DeltaTextBox", 1)(0).Text = Double.Parse(PrevDeltaValue, Globalization.NumberStyles.Float)
 
-                    ElseIf PrevNorValue + PrevDeltaValue < TempDouble3 Then
+                    ElseIf PrevNorValue + PrevDeltaValue < StartValue Then
 
-                        PrevDeltaValue = TempDouble3 - PrevNorValue
+                        PrevDeltaValue = StartValue - PrevNorValue
                         Controls.Find("Mkr" & MkrNum & "DeltaTextBox", 1)(0).Text = Double.Parse(PrevDeltaValue, Globalization.NumberStyles.Float)
 
                     End If
@@ -91,12 +90,11 @@ Partial Public Class GetTrace
 
                     ' Span always equals Delta, and Center is the midpoint of the pair, Nor +
                     ' Delta / 2. With Nor 100 and Delta 20, Span is 20 and Center is 110.
-                    TempDouble2 = PrevDeltaValue
                     TempDouble = Double.Parse(Controls.Find("Mkr" & MkrNum & "CenterTextBox", 1)(0).Text, Globalization.NumberStyles.Float)
 
-                    If TempDouble <> Double.Parse(PrevNorValue + TempDouble2 / 2, Globalization.NumberStyles.Float) Then
+                    If TempDouble <> Double.Parse(PrevNorValue + PrevDeltaValue / 2, Globalization.NumberStyles.Float) Then
 
-                        Controls.Find("Mkr" & MkrNum & "CenterTextBox", 1)(0).Text = Double.Parse(PrevNorValue + TempDouble2 / 2, Globalization.NumberStyles.Float)
+                        Controls.Find("Mkr" & MkrNum & "CenterTextBox", 1)(0).Text = Double.Parse(PrevNorValue + PrevDeltaValue / 2, Globalization.NumberStyles.Float)
 
                     End If
 
@@ -129,7 +127,7 @@ Partial Public Class GetTrace
     Function MkrDeltaTextBoxSetting(ByVal sender)
 
         Dim MkrNum As String = Mid(sender.name, 4, 1)
-        Dim PrevDeltaValue, ExtDeltaValue As Double
+        Dim PrevSpanValue, DeltaMarkerValue As Double
         Dim PrevNorValue As Double
         Dim SendErr As Boolean
 
@@ -144,20 +142,19 @@ Partial Public Class GetTrace
             End If
         Else
 
-            Dim TempDouble, TempDouble2 As Double
-            Dim TempDouble3, TempDouble4, TempDouble5 As Double
-            Dim tempstring As String
+            Dim TempDouble, DeltaValue As Double
+            Dim StartValue, StopValue As Double
             ' This is the absolute position of the delta marker, Delta + Nor. It is the value
             ' checked against the frequency range, not the delta itself. With Nor 100 and Delta
             ' 20, 120 is checked.
-            ExtDeltaValue = Double.Parse(sender.text, Globalization.NumberStyles.Float) + Double.Parse(Controls.Find("Mkr" & MkrNum & "NorTextBox", 1)(0).Text, Globalization.NumberStyles.Float)
+            DeltaMarkerValue = Double.Parse(sender.text, Globalization.NumberStyles.Float) + Double.Parse(Controls.Find("Mkr" & MkrNum & "NorTextBox", 1)(0).Text, Globalization.NumberStyles.Float)
 
 
-            TempDouble3 = Double.Parse(StartFreqTextBox.Text, Globalization.NumberStyles.Float)
-            TempDouble4 = Double.Parse(StopFreqTextBox.Text, Globalization.NumberStyles.Float)
+            StartValue = Double.Parse(StartFreqTextBox.Text, Globalization.NumberStyles.Float)
+            StopValue = Double.Parse(StopFreqTextBox.Text, Globalization.NumberStyles.Float)
 
             'if input Mkr Nor value larger than Stop Freq. or smaller than Start Freq. put back previous vlaue
-            If TempDouble3 > ExtDeltaValue Or TempDouble4 < ExtDeltaValue Then
+            If StartValue > DeltaMarkerValue Or StopValue < DeltaMarkerValue Then
 
                 sender.text = TextLastString
 
@@ -166,24 +163,22 @@ Partial Public Class GetTrace
 
                 PrevNorValue = Double.Parse(Controls.Find("Mkr" & MkrNum & "NorTextBox", 1)(0).Text, Globalization.NumberStyles.Float)
 
-                TempDouble2 = Double.Parse(sender.Text, Globalization.NumberStyles.Float)
+                DeltaValue = Double.Parse(sender.Text, Globalization.NumberStyles.Float)
 
                 ' Span mirrors Delta, so it is written only when it differs.
-                PrevDeltaValue = Double.Parse(Controls.Find("Mkr" & MkrNum & "SpanTextBox", 1)(0).Text, Globalization.NumberStyles.Float)
-                If PrevDeltaValue <> TempDouble2 Then
+                PrevSpanValue = Double.Parse(Controls.Find("Mkr" & MkrNum & "SpanTextBox", 1)(0).Text, Globalization.NumberStyles.Float)
+                If PrevSpanValue <> DeltaValue Then
 
-                    Controls.Find("Mkr" & MkrNum & "SpanTextBox", 1)(0).Text = Double.Parse(TempDouble2, Globalization.NumberStyles.Float)
+                    Controls.Find("Mkr" & MkrNum & "SpanTextBox", 1)(0).Text = Double.Parse(DeltaValue, Globalization.NumberStyles.Float)
 
                 End If
-
-                TempDouble2 = TempDouble2
 
                 ' Center is recomputed from the unchanged Nor and the new Delta.
                 TempDouble = Double.Parse(Controls.Find("Mkr" & MkrNum & "CenterTextBox", 1)(0).Text, Globalization.NumberStyles.Float)
 
-                If TempDouble <> Double.Parse(PrevNorValue + TempDouble2 / 2, Globalization.NumberStyles.Float) Then
+                If TempDouble <> Double.Parse(PrevNorValue + DeltaValue / 2, Globalization.NumberStyles.Float) Then
 
-                    Controls.Find("Mkr" & MkrNum & "CenterTextBox", 1)(0).Text = Double.Parse(PrevNorValue + TempDouble2 / 2, Globalization.NumberStyles.Float)
+                    Controls.Find("Mkr" & MkrNum & "CenterTextBox", 1)(0).Text = Double.Parse(PrevNorValue + DeltaValue / 2, Globalization.NumberStyles.Float)
 
                 End If
 
@@ -204,32 +199,32 @@ Partial Public Class GetTrace
     ''' arithmetic.
     ''' </summary>
     Function ChangeMarkerSpanCenter(ByVal index As Integer)
-        Dim TempDoubleCenter, TempDoubleSpan As Double
-        Dim TempDouble, TempDouble2 As Double
+        Dim NorValue, SpanValue As Double
+        Dim TempDouble As Double
         Dim SendErr As Boolean
         If ConnectFlag Then
             TempDouble = Double.Parse(SendCommand(":CALC:MARK" & index & ":X?", True, SendErr), Globalization.NumberStyles.Float)
             If SpanTextBox.Text = 0 Then
                 Controls.Find("Mkr" & index & "NorTextBox", 1)(0).Text = TempDouble * 1000
-                TempDoubleCenter = TempDouble * 1000
+                NorValue = TempDouble * 1000
             Else
                 Controls.Find("Mkr" & index & "NorTextBox", 1)(0).Text = TempDouble / 1000 ^ 2
-                TempDoubleCenter = TempDouble / 1000 ^ 2
+                NorValue = TempDouble / 1000 ^ 2
             End If
 
             TempDouble = Double.Parse(SendCommand(":CALC:DELT" & index & ":X?", True, SendErr), Globalization.NumberStyles.Float)
 
-            ' In zero span the Span and Center boxes are forced to 0 below. TempDoubleSpan is not
+            ' In zero span the Span and Center boxes are forced to 0 below. SpanValue is not
             ' used in that case.
             If SpanTextBox.Text = 0 Then
 
                 Controls.Find("Mkr" & index & "DeltaTextBox", 1)(0).Text = TempDouble * 1000
-                TempDoubleSpan = TempDouble / 1000
+                SpanValue = TempDouble / 1000
 
             Else
 
                 Controls.Find("Mkr" & index & "DeltaTextBox", 1)(0).Text = TempDouble / 1000 ^ 2
-                TempDoubleSpan = TempDouble / 1000 ^ 2
+                SpanValue = TempDouble / 1000 ^ 2
 
             End If
 
@@ -241,10 +236,9 @@ Partial Public Class GetTrace
 
             Else
 
-                Controls.Find("Mkr" & index & "SpanTextBox", 1)(0).Text = Double.Parse(TempDoubleSpan, Globalization.NumberStyles.Float)
-                TempDouble = TempDoubleSpan
+                Controls.Find("Mkr" & index & "SpanTextBox", 1)(0).Text = Double.Parse(SpanValue, Globalization.NumberStyles.Float)
                 ' Center is Nor + Delta / 2, using the values just read back.
-                Controls.Find("Mkr" & index & "CenterTextBox", 1)(0).Text = Double.Parse(TempDoubleCenter + TempDouble / 2, Globalization.NumberStyles.Float)
+                Controls.Find("Mkr" & index & "CenterTextBox", 1)(0).Text = Double.Parse(NorValue + SpanValue / 2, Globalization.NumberStyles.Float)
 
             End If
         End If
@@ -265,30 +259,29 @@ Partial Public Class GetTrace
     Function MkrSpanTextBoxSet(ByVal sender)
 
         Dim MkrNum As String = Mid(sender.name, 4, 1)
-        Dim PrevDeltaValue, ExtDeltaValue As Double
+        Dim PrevCenterValue, CenterValue As Double
         Dim PrevNorValue As Double
         Dim SendErr As Boolean
-        Dim Temp1, Temp2 As Double
+        Dim Temp2 As Double
         If ConnectFlag Then
             ' The pair span is always sent with a factor of 1e6, with no zero-span branch.
             SendCommand(":CALC:DELT" & MkrNum & ":PAIR:SPAN " & sender.text & "e6", False, SendErr)
 
         Else
-            Dim TempDouble, TempDouble2 As Double
-            Dim TempDouble3, TempDouble4, TempDouble5 As Double
-            Dim tempstring As String
+            Dim SpanValue As Double
+            Dim StartValue, StopValue As Double
             ' The range check puts both ends of the pair, Center - Span / 2 and Center + Span / 2,
             ' inside Start..Stop, as a change of center does.
-            TempDouble = Double.Parse(sender.text, Globalization.NumberStyles.Float)
-            ExtDeltaValue = Double.Parse(Controls.Find("Mkr" & MkrNum & "CenterTextBox", 1)(0).Text, Globalization.NumberStyles.Float)
+            SpanValue = Double.Parse(sender.text, Globalization.NumberStyles.Float)
+            CenterValue = Double.Parse(Controls.Find("Mkr" & MkrNum & "CenterTextBox", 1)(0).Text, Globalization.NumberStyles.Float)
 
 
-            TempDouble3 = Double.Parse(StartFreqTextBox.Text, Globalization.NumberStyles.Float)
-            TempDouble4 = Double.Parse(StopFreqTextBox.Text, Globalization.NumberStyles.Float)
+            StartValue = Double.Parse(StartFreqTextBox.Text, Globalization.NumberStyles.Float)
+            StopValue = Double.Parse(StopFreqTextBox.Text, Globalization.NumberStyles.Float)
 
             'if input Mkr Nor value larger than Stop Freq. or smaller than Start Freq. put back previous vlaue
 
-            If TempDouble3 > ExtDeltaValue - Math.Abs(TempDouble / 2) Or TempDouble4 < ExtDeltaValue + Math.Abs(TempDouble / 2) Then
+            If StartValue > CenterValue - Math.Abs(SpanValue / 2) Or StopValue < CenterValue + Math.Abs(SpanValue / 2) Then
 
                 sender.text = TextLastString
 
@@ -296,24 +289,22 @@ Partial Public Class GetTrace
                 'Set Marker Nor value when is not larger than stop or smaller than start
 
 
-                PrevDeltaValue = Double.Parse(Controls.Find("Mkr" & MkrNum & "CenterTextBox", 1)(0).Text, Globalization.NumberStyles.Float)
+                PrevCenterValue = Double.Parse(Controls.Find("Mkr" & MkrNum & "CenterTextBox", 1)(0).Text, Globalization.NumberStyles.Float)
 
                 ' Changing span keeps Center fixed and moves Nor to Center - Span / 2. With Center
                 ' 110 and Span 40, Nor becomes 90 and Delta becomes 40.
-                TempDouble2 = Double.Parse(sender.Text, Globalization.NumberStyles.Float)
-
                 PrevNorValue = Double.Parse(Controls.Find("Mkr" & MkrNum & "NorTextBox", 1)(0).Text, Globalization.NumberStyles.Float)
 
-                If Not PrevNorValue = PrevDeltaValue - (TempDouble2 / 2) Then
+                If Not PrevNorValue = PrevCenterValue - (SpanValue / 2) Then
 
-                    Controls.Find("Mkr" & MkrNum & "NorTextBox", 1)(0).Text = PrevDeltaValue - TempDouble2 / 2
+                    Controls.Find("Mkr" & MkrNum & "NorTextBox", 1)(0).Text = PrevCenterValue - SpanValue / 2
 
                 End If
 
                 ' Temp2 uses the Nor value from before the update above.
                 Temp2 = PrevNorValue + Double.Parse(Controls.Find("Mkr" & MkrNum & "DeltaTextBox", 1)(0).Text, Globalization.NumberStyles.Float)
-                If Not Temp2 = PrevDeltaValue + (TempDouble2 / 2) Then
-                    Controls.Find("Mkr" & MkrNum & "DeltaTextBox", 1)(0).Text = TempDouble2
+                If Not Temp2 = PrevCenterValue + (SpanValue / 2) Then
+                    Controls.Find("Mkr" & MkrNum & "DeltaTextBox", 1)(0).Text = SpanValue
                 End If
 
             End If
@@ -334,28 +325,27 @@ Partial Public Class GetTrace
     Function MkrCenterTextBoxSet(ByVal sender)
 
         Dim MkrNum As String = Mid(sender.name, 4, 1)
-        Dim PrevDeltaValue, ExtDeltaValue As Double
         Dim PrevNorValue As Double
         Dim SendErr As Boolean
-        Dim Temp1, Temp2 As Double
+        Dim Temp2 As Double
         If ConnectFlag Then
             ' The pair center is always sent with a factor of 1e6, with no zero-span branch.
             SendCommand(":CALC:DELT" & MkrNum & ":PAIR:CENT " & sender.text & "e6", False, SendErr)
 
         Else
-            Dim TempDoulbe1, TempDouble2 As Double
-            Dim TempDouble3, TempDouble4, TempDouble5 As Double
-            TempDoulbe1 = Double.Parse(sender.Text, Globalization.NumberStyles.Float)
+            Dim CenterValue, SpanValue As Double
+            Dim StartValue, StopValue As Double
+            CenterValue = Double.Parse(sender.Text, Globalization.NumberStyles.Float)
 
-            TempDouble2 = Double.Parse(Controls.Find("Mkr" & MkrNum & "SpanTextBox", 1)(0).Text, Globalization.NumberStyles.Float)
-            TempDouble3 = Double.Parse(StartFreqTextBox.Text, Globalization.NumberStyles.Float)
-            TempDouble4 = Double.Parse(StopFreqTextBox.Text, Globalization.NumberStyles.Float)
+            SpanValue = Double.Parse(Controls.Find("Mkr" & MkrNum & "SpanTextBox", 1)(0).Text, Globalization.NumberStyles.Float)
+            StartValue = Double.Parse(StartFreqTextBox.Text, Globalization.NumberStyles.Float)
+            StopValue = Double.Parse(StopFreqTextBox.Text, Globalization.NumberStyles.Float)
 
 
             ' Both ends of the pair must stay inside Start..Stop. With Start 0, Stop 1000 and Span
             ' 40, a center of 990 is rejected because 990 + 20 = 1010 > 1000. Abs lets a negative
             ' span pass the same check.
-            If TempDouble3 > TempDoulbe1 - Math.Abs(TempDouble2 / 2) Or TempDouble4 < TempDoulbe1 + Math.Abs(TempDouble2 / 2) Then
+            If StartValue > CenterValue - Math.Abs(SpanValue / 2) Or StopValue < CenterValue + Math.Abs(SpanValue / 2) Then
 
                 sender.text = TextLastString
 
@@ -364,16 +354,16 @@ Partial Public Class GetTrace
                 PrevNorValue = Double.Parse(Controls.Find("Mkr" & MkrNum & "NorTextBox", 1)(0).Text, Globalization.NumberStyles.Float)
 
                 ' Changing center keeps Span fixed and moves Nor to Center - Span / 2.
-                If Not PrevNorValue = TempDoulbe1 - TempDouble2 / 2 Then
+                If Not PrevNorValue = CenterValue - SpanValue / 2 Then
 
-                    Controls.Find("Mkr" & MkrNum & "NorTextBox", 1)(0).Text = TempDoulbe1 - TempDouble2 / 2
+                    Controls.Find("Mkr" & MkrNum & "NorTextBox", 1)(0).Text = CenterValue - SpanValue / 2
 
                 End If
 
                 Temp2 = PrevNorValue + Double.Parse(Controls.Find("Mkr" & MkrNum & "DeltaTextBox", 1)(0).Text, Globalization.NumberStyles.Float)
-                If Not Temp2 = TempDoulbe1 + (TempDouble2 / 2) Then
+                If Not Temp2 = CenterValue + (SpanValue / 2) Then
                     ' Delta is set equal to the unchanged span.
-                    Controls.Find("Mkr" & MkrNum & "DeltaTextBox", 1)(0).Text = TempDouble2
+                    Controls.Find("Mkr" & MkrNum & "DeltaTextBox", 1)(0).Text = SpanValue
                 End If
 
             End If
@@ -422,7 +412,7 @@ Partial Public Class GetTrace
 
     ''' <summary>
     ''' CheckedChanged fires both on the button being unchecked and on the one being checked. Only
-    ''' the checked one sends a mode. ChcekLimitTrace still runs for both, so a single switch calls
+    ''' the checked one sends a mode. CheckLimitTrace still runs for both, so a single switch calls
     ''' it twice.
     ''' </summary>
     Private Sub TraCWRadioButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tra1CWRadioButton.CheckedChanged, Tra2CWRadioButton.CheckedChanged, Tra4CWRadioButton.CheckedChanged, Tra3CWRadioButton.CheckedChanged
@@ -464,7 +454,7 @@ Partial Public Class GetTrace
             End If
 
         End If
-        ChcekLimitTrace()
+        CheckLimitTrace()
 
     End Sub
 
@@ -502,7 +492,7 @@ Partial Public Class GetTrace
             End If
 
         End If
-        ChcekLimitTrace()
+        CheckLimitTrace()
 
     End Sub
 
@@ -540,7 +530,7 @@ Partial Public Class GetTrace
             End If
 
         End If
-        ChcekLimitTrace()
+        CheckLimitTrace()
 
     End Sub
 

@@ -52,7 +52,7 @@ Partial Public Class GetTrace
             ' not sent.
             SendCommand(":AVER:COUN " & AvgONValueTextBox.Text, False, False)
         End If
-        AvgTypeChang(AvgTypeComboBox)
+        AvgTypeChange(AvgTypeComboBox)
         '----------------------------------------------------------------------------------------
         'Peak------------------------------------------------------------------------------------
         If PeakThresholdCheckBox.Checked = True Then
@@ -81,7 +81,7 @@ Partial Public Class GetTrace
         Dim TraStatMAX As RadioButton
         Dim TraStatMIN As RadioButton
         Dim TraStatView As RadioButton
-        Dim TraStatBlnak As RadioButton
+        Dim TraStatBlank As RadioButton
         Dim TraceDetectComboBox As ComboBox
         Dim StatPicBox As PictureBox
         Dim DetPicBox As PictureBox
@@ -92,7 +92,7 @@ Partial Public Class GetTrace
             TraStatMAX = Me.Controls.Find("Tra" & TraceNum & "MaxRadioButton", True)(0)
             TraStatMIN = Me.Controls.Find("Tra" & TraceNum & "MinRadioButton", True)(0)
             TraStatView = Me.Controls.Find("Tra" & TraceNum & "ViewRadioButton", True)(0)
-            TraStatBlnak = Me.Controls.Find("Tra" & TraceNum & "BlankRadioButton", True)(0)
+            TraStatBlank = Me.Controls.Find("Tra" & TraceNum & "BlankRadioButton", True)(0)
             TraceDetectComboBox = Me.Controls.Find("Trace" & TraceNum & "DetComboBox", True)(0)
             StatPicBox = Me.Controls.Find("Tra" & TraceNum & "StatPictureBox", True)(0)
             DetPicBox = Me.Controls.Find("Trace" & TraceNum & "PictureBox", True)(0)
@@ -108,7 +108,7 @@ Partial Public Class GetTrace
             ElseIf TraStatView.Checked = True Then
                 SendCommand(":DISP:TRAC" & TraceNum & ":MODE VIEW", False, False)
                 TraStat(TraceNum - 1, 0) = VIEW
-            ElseIf TraStatBlnak.Checked = True Then
+            ElseIf TraStatBlank.Checked = True Then
                 SendCommand(":DISP:TRAC" & TraceNum & ":MODE BLANK", False, False)
                 TraStat(TraceNum - 1, 0) = BLANK
                 StatPicBox.Image = My.Resources.tr_BLANK
@@ -136,7 +136,7 @@ Partial Public Class GetTrace
 
             ' A blank trace skips the detector query, so its column 1 keeps whatever code it held
             ' before.
-            If TraStatBlnak.Checked = True Then
+            If TraStatBlank.Checked = True Then
                 DetPicBox.Image = My.Resources.ICONBLANK
             Else
                 ' The reply is matched with its trailing line feed, so it must end in exactly one
@@ -171,7 +171,7 @@ Partial Public Class GetTrace
             TraStatMAX = Me.Controls.Find("Tra" & TraceNum & "MaxRadioButton", True)(0)
             TraStatMIN = Me.Controls.Find("Tra" & TraceNum & "MinRadioButton", True)(0)
             TraStatView = Me.Controls.Find("Tra" & TraceNum & "ViewRadioButton", True)(0)
-            TraStatBlnak = Me.Controls.Find("Tra" & TraceNum & "BlankRadioButton", True)(0)
+            TraStatBlank = Me.Controls.Find("Tra" & TraceNum & "BlankRadioButton", True)(0)
             TraceDetectComboBox = Me.Controls.Find("Trace" & TraceNum & "DetComboBox", True)(0)
             StatPicBox = Me.Controls.Find("Tra" & TraceNum & "StatPictureBox", True)(0)
             DetPicBox = Me.Controls.Find("Trace" & TraceNum & "PictureBox", True)(0)
@@ -225,7 +225,7 @@ Partial Public Class GetTrace
                     StatPicBox.Image = My.Resources.tr_DVIEW
                 End If
                 TraStat(TraceNum - 1, 0) = VIEW
-            ElseIf TraStatBlnak.Checked = True Then
+            ElseIf TraStatBlank.Checked = True Then
                 SendCommand(":DISP:TRAC" & TraceNum & ":MODE BLANK", False, False)
                 TraStat(TraceNum - 1, 0) = BLANK
                 StatPicBox.Image = My.Resources.tr_BLANK
@@ -249,7 +249,7 @@ Partial Public Class GetTrace
                     SendCommand(":DET EAV", False, False)
             End Select
 
-            If TraStatBlnak.Checked = True Then
+            If TraStatBlank.Checked = True Then
                 DetPicBox.Image = My.Resources.ICONBLANK
             Else
                 ' The reply is matched exactly as in the first pass. An unmatched reply also
@@ -478,10 +478,10 @@ Partial Public Class GetTrace
         '-----------------------------------------------------------------------------------
         'set focus to menustrip to ensure the textbox content is update
         MainForm.MenuStrip1.Focus()
-        ' Connect stays disabled while SeachDevice runs. If SeachDevice throws, the lines after it
+        ' Connect stays disabled while SearchDevice runs. If SearchDevice throws, the lines after it
         ' do not run and Connect stays disabled.
         ConnectToolStripButton.Enabled = False
-        SeachDevice()
+        SearchDevice()
         ConnectToolStripButton.Enabled = True
         ConnectFlag = False
     End Sub

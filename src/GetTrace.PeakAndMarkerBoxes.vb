@@ -89,7 +89,7 @@ Partial Public Class GetTrace
     ''' Same filtering as FreqTextBox_KeyPress but also accepts "-" at any position, for delta, span
     ''' and threshold values that can be negative.
     ''' </summary>
-    Private Sub DeltaFrwqTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Mkr1SpanTextBox.KeyPress, Mkr2SpanTextBox.KeyPress, Mkr3SpanTextBox.KeyPress, Mkr4SpanTextBox.KeyPress, Mkr5SpanTextBox.KeyPress, Mkr6SpanTextBox.KeyPress, _
+    Private Sub DeltaFreqTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Mkr1SpanTextBox.KeyPress, Mkr2SpanTextBox.KeyPress, Mkr3SpanTextBox.KeyPress, Mkr4SpanTextBox.KeyPress, Mkr5SpanTextBox.KeyPress, Mkr6SpanTextBox.KeyPress, _
     Mkr1DeltaTextBox.KeyPress, Mkr2DeltaTextBox.KeyPress, Mkr3DeltaTextBox.KeyPress, Mkr4DeltaTextBox.KeyPress, Mkr5DeltaTextBox.KeyPress, Mkr6DeltaTextBox.KeyPress, PeakThresholdTextBox.KeyPress
         If e.KeyChar = "." AndAlso sender.text = "" Then
             e.Handled = True
@@ -154,51 +154,51 @@ Partial Public Class GetTrace
     ''' Switches one marker on or off and enables or disables its fields to match.
     ''' </summary>
     Private Sub MkrNorCheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Mkr1NorCheckBox.CheckedChanged, Mkr2NorCheckBox.CheckedChanged, Mkr3NorCheckBox.CheckedChanged, Mkr4NorCheckBox.CheckedChanged, Mkr5NorCheckBox.CheckedChanged, Mkr6NorCheckBox.CheckedChanged
-        Dim Frequency As String
+        Dim MkrNum As String
         Dim ErrState As Boolean
-        Dim CheckFrequncy As Double
+        Dim MkrXValue As Double
 
         ' Takes the character after "Mkr" as the marker number, e.g. "Mkr3NorCheckBox" gives "3";
         ' this holds only for single-digit markers.
-        Frequency = Mid(sender.name, 4, 1)
+        MkrNum = Mid(sender.name, 4, 1)
 
 
         ' Unchecking delta first raises its own handler, which sends TYPE NORM before STAT OFF is
         ' sent here.
         If sender.checked = False Then
             Dim CheckBox As CheckBox
-            CheckBox = CType(Me.Controls.Find("Mkr" & Frequency & "DeltaCheckBox", True)(0), CheckBox)
+            CheckBox = CType(Me.Controls.Find("Mkr" & MkrNum & "DeltaCheckBox", True)(0), CheckBox)
             CheckBox.Checked = False
             CheckBox.Enabled = False
-            Me.Controls.Find("Mkr" & Frequency & "NorTextBox", True)(0).Enabled = False
-            Me.Controls.Find("Mkr" & Frequency & "DeltaTextBox", True)(0).Enabled = False
-            Me.Controls.Find("Mkr" & Frequency & "SpanTextBox", True)(0).Enabled = False
-            Me.Controls.Find("Mkr" & Frequency & "CenterTextBox", True)(0).Enabled = False
-            SendCommand(":CALC:MARK" & Frequency & ":STAT OFF", False, ErrState)
+            Me.Controls.Find("Mkr" & MkrNum & "NorTextBox", True)(0).Enabled = False
+            Me.Controls.Find("Mkr" & MkrNum & "DeltaTextBox", True)(0).Enabled = False
+            Me.Controls.Find("Mkr" & MkrNum & "SpanTextBox", True)(0).Enabled = False
+            Me.Controls.Find("Mkr" & MkrNum & "CenterTextBox", True)(0).Enabled = False
+            SendCommand(":CALC:MARK" & MkrNum & ":STAT OFF", False, ErrState)
         Else
             ' The marker is switched on before its position is queried, so the query reads an
             ' active marker.
-            SendCommand(":CALC:MARK" & Frequency & ":STAT ON", False, ErrState)
+            SendCommand(":CALC:MARK" & MkrNum & ":STAT ON", False, ErrState)
 
             Dim CheckBox As CheckBox
-            CheckBox = CType(Me.Controls.Find("Mkr" & Frequency & "DeltaCheckBox", True)(0), CheckBox)
+            CheckBox = CType(Me.Controls.Find("Mkr" & MkrNum & "DeltaCheckBox", True)(0), CheckBox)
             CheckBox.Enabled = True
-            Me.Controls.Find("Mkr" & Frequency & "NorTextBox", True)(0).Enabled = True
+            Me.Controls.Find("Mkr" & MkrNum & "NorTextBox", True)(0).Enabled = True
             If ConnectFlag = True Then
                 ' NumberStyles.Float accepts exponent replies such as "2.4E+09".
-                CheckFrequncy = Double.Parse(SendCommand(":CALC:MARK" & Frequency & ":X?", True, ErrState), Globalization.NumberStyles.Float)
+                MkrXValue = Double.Parse(SendCommand(":CALC:MARK" & MkrNum & ":X?", True, ErrState), Globalization.NumberStyles.Float)
                 ' With span 0 the X reading is multiplied by 1000 (0.002 shows as 2); otherwise it
                 ' is divided by 1e6 (2.4E9 shows as 2400).
                 If SpanTextBox.Text = 0 Then
-                    Me.Controls.Find("Mkr" & Frequency & "NorTextBox", True)(0).Text = CheckFrequncy * 1000
+                    Me.Controls.Find("Mkr" & MkrNum & "NorTextBox", True)(0).Text = MkrXValue * 1000
                 Else
-                    Me.Controls.Find("Mkr" & Frequency & "NorTextBox", True)(0).Text = CheckFrequncy / 1000000
+                    Me.Controls.Find("Mkr" & MkrNum & "NorTextBox", True)(0).Text = MkrXValue / 1000000
                 End If
             Else
                 ' Without a connection the marker shows the current center frequency instead of a
                 ' queried position.
-                If Not Frequency = "" Then
-                    Me.Controls.Find("Mkr" & Frequency & "NorTextBox", True)(0).Text = Double.Parse(CenterFreqTextBox.Text, Globalization.NumberStyles.Float)
+                If Not MkrNum = "" Then
+                    Me.Controls.Find("Mkr" & MkrNum & "NorTextBox", True)(0).Text = Double.Parse(CenterFreqTextBox.Text, Globalization.NumberStyles.Float)
                 End If
             End If
         End If
@@ -208,48 +208,48 @@ Partial Public Class GetTrace
     ''' Switches delta mode for one marker; delta fields are usable only while this box is checked.
     ''' </summary>
     Private Sub MkrDeltaCheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Mkr1DeltaCheckBox.CheckedChanged, Mkr2DeltaCheckBox.CheckedChanged, Mkr3DeltaCheckBox.CheckedChanged, Mkr4DeltaCheckBox.CheckedChanged, Mkr5DeltaCheckBox.CheckedChanged, Mkr6DeltaCheckBox.CheckedChanged
-        Dim Frequency As String
+        Dim MkrNum As String
         Dim ErrState As Boolean
 
-        Frequency = Mid(sender.name, 4, 1)
+        MkrNum = Mid(sender.name, 4, 1)
 
 
         ' The normal field is enabled again as well, since delta mode builds on the marker
         ' position.
         If sender.checked = True Then
-            Me.Controls.Find("Mkr" & Frequency & "NorTextBox", True)(0).Enabled = True
-            Me.Controls.Find("Mkr" & Frequency & "DeltaTextBox", True)(0).Enabled = True
-            Me.Controls.Find("Mkr" & Frequency & "SpanTextBox", True)(0).Enabled = True
-            Me.Controls.Find("Mkr" & Frequency & "CenterTextBox", True)(0).Enabled = True
+            Me.Controls.Find("Mkr" & MkrNum & "NorTextBox", True)(0).Enabled = True
+            Me.Controls.Find("Mkr" & MkrNum & "DeltaTextBox", True)(0).Enabled = True
+            Me.Controls.Find("Mkr" & MkrNum & "SpanTextBox", True)(0).Enabled = True
+            Me.Controls.Find("Mkr" & MkrNum & "CenterTextBox", True)(0).Enabled = True
             ' The delta offset is reset to 0 before it is read back, so the display starts from
             ' the instrument's value.
-            SendCommand(":CALC:DELT" & Frequency & ":X 0", False, ErrState)
+            SendCommand(":CALC:DELT" & MkrNum & ":X 0", False, ErrState)
             If ConnectFlag = True Then
-                Dim CheckFrequncy As Double
-                CheckFrequncy = Double.Parse(SendCommand(":CALC:DELT" & Frequency & ":X?", True, ErrState), Globalization.NumberStyles.Float)
+                Dim MkrXValue As Double
+                MkrXValue = Double.Parse(SendCommand(":CALC:DELT" & MkrNum & ":X?", True, ErrState), Globalization.NumberStyles.Float)
                 ' Same scaling as the normal marker: ×1000 at zero span, otherwise ÷1e6.
                 If SpanTextBox.Text = 0 Then
-                    Me.Controls.Find("Mkr" & Frequency & "DeltaTextBox", True)(0).Text = CheckFrequncy * 1000
+                    Me.Controls.Find("Mkr" & MkrNum & "DeltaTextBox", True)(0).Text = MkrXValue * 1000
                 Else
-                    Me.Controls.Find("Mkr" & Frequency & "DeltaTextBox", True)(0).Text = CheckFrequncy / 1000000
+                    Me.Controls.Find("Mkr" & MkrNum & "DeltaTextBox", True)(0).Text = MkrXValue / 1000000
                 End If
                 ' Span and center fields are refreshed only after the delta text has been filled.
-                ChangeMarkerSpanCenter(Frequency)
+                ChangeMarkerSpanCenter(MkrNum)
             Else
                 ' Offline defaults: delta and span 0, center equal to the main center frequency.
-                If Not Frequency = "" Then
-                    Me.Controls.Find("Mkr" & Frequency & "DeltaTextBox", True)(0).Text = 0
-                    Me.Controls.Find("Mkr" & Frequency & "SpanTextBox", True)(0).Text = 0
-                    Me.Controls.Find("Mkr" & Frequency & "CenterTextBox", True)(0).Text = Double.Parse(CenterFreqTextBox.Text, Globalization.NumberStyles.Float)
+                If Not MkrNum = "" Then
+                    Me.Controls.Find("Mkr" & MkrNum & "DeltaTextBox", True)(0).Text = 0
+                    Me.Controls.Find("Mkr" & MkrNum & "SpanTextBox", True)(0).Text = 0
+                    Me.Controls.Find("Mkr" & MkrNum & "CenterTextBox", True)(0).Text = Double.Parse(CenterFreqTextBox.Text, Globalization.NumberStyles.Float)
                 End If
             End If
         Else
-            Me.Controls.Find("Mkr" & Frequency & "DeltaTextBox", True)(0).Enabled = False
-            Me.Controls.Find("Mkr" & Frequency & "SpanTextBox", True)(0).Enabled = False
-            Me.Controls.Find("Mkr" & Frequency & "CenterTextBox", True)(0).Enabled = False
+            Me.Controls.Find("Mkr" & MkrNum & "DeltaTextBox", True)(0).Enabled = False
+            Me.Controls.Find("Mkr" & MkrNum & "SpanTextBox", True)(0).Enabled = False
+            Me.Controls.Find("Mkr" & MkrNum & "CenterTextBox", True)(0).Enabled = False
             ' Leaving delta mode sets the marker back to normal type; the normal field stays
             ' enabled.
-            SendCommand(":CALC:MARK" & Frequency & ":TYPE NORM", False, ErrState)
+            SendCommand(":CALC:MARK" & MkrNum & ":TYPE NORM", False, ErrState)
         End If
     End Sub
 

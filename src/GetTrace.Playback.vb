@@ -11,27 +11,19 @@ Partial Public Class GetTrace
     ''' </summary>
     Private Sub RecordTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RecordTimer.Tick
         Dim StrWords As String
-        Dim TRBitmap As Bitmap
-        Dim MemoryImage As Bitmap
-        Dim PauseState As Boolean
+        Dim TraceBitmap As Bitmap
         Dim DeltaFlag(6) As Boolean
 
-        MemoryImage = New Bitmap(TracePictureBox.Image.Width, TracePictureBox.Image.Height)
         Dim GR As Graphics
         Dim MkrIndex As Integer
         Dim ShowMarker(6) As Boolean
-        Dim FPixelValue(,) As Integer
         Dim SRecordValue(4, 600) As String
         Dim MeasValue() As String
-        Dim XOut() As String
+        Dim LineFields() As String
         Dim mkrsplt() As String
         Dim DRecordValue(4, 600) As Double
-        Dim RePen() As Pen
-        Dim Lin As Integer
-        Dim Lout1(600) As String
-        ReDim FPixelValue(4, 600)
-        ReDim RePen(4)
-        PauseState = False
+        Dim RePen(4) As Pen
+        Dim TraceIndex As Integer
         Try
             TimerRun = True
             ' The timer stays off while the record is read and drawn, so no tick can start
@@ -40,25 +32,25 @@ Partial Public Class GetTrace
             RecordTimer.Enabled = False
             ' 451 is one below the 0-450 range that drawn points are clamped to, so a blank trace
             ' holds a value no drawn point can have.
-            For Lin = 0 To 3
+            For TraceIndex = 0 To 3
                 For j = 0 To 600
-                    TraPixelValue(Lin, j) = 451
+                    TraPixelValue(TraceIndex, j) = 451
                 Next
             Next
             ' A record ends at the DMkr6 line. Without that line, this loop reads on to the end of
             ' the file in a single tick.
             While RecordPlayFile.Peek >= 0
                 StrWords = RecordPlayFile.ReadLine()
-                ' Splitting on ":" leaves XOut(1) holding only the text up to the next colon. The
+                ' Splitting on ":" leaves LineFields(1) holding only the text up to the next colon. The
                 ' Data line is split on "Data:" instead, so colons in the recording time survive.
-                XOut = Split(StrWords, ":")
-                Select Case XOut(0)
+                LineFields = Split(StrWords, ":")
+                Select Case LineFields(0)
                     Case "Data"
                         mkrsplt = Split(StrWords, "Data:")
                         PlayDateLabel.Text = "Recording time:" + mkrsplt(1)
 
                     Case "Ref"
-                        MeasValue = Split(XOut(1), ",")
+                        MeasValue = Split(LineFields(1), ",")
                         RefValueLabel.Text = MeasValue(0)
                         ' Double.Parse with NumberStyles.Float uses the current culture, so the
                         ' decimal separator in the file must match the culture of the machine
@@ -66,49 +58,49 @@ Partial Public Class GetTrace
                         RefLevel = Double.Parse(MeasValue(1), NumberStyles.Float)
                         ShowRelBarValue(RefLevel)
                     Case "Att"
-                        MeasValue = Split(XOut(1), "dB,")
+                        MeasValue = Split(LineFields(1), "dB,")
                         AttLabel.Text = MeasValue(0)
                     ' The case label must match the key in the file character for character.
                     Case "Sacle"
-                        MeasValue = Split(XOut(1), "dB/,")
+                        MeasValue = Split(LineFields(1), "dB/,")
                         ScaleLabel.Text = MeasValue(0)
                         ScaleValue = ScaleLabel.Text
                     Case "Start Freq"
-                        MeasValue = Split(XOut(1), ",")
+                        MeasValue = Split(LineFields(1), ",")
                         StartFreqLabel.Text = FreqUnitChange(MeasValue(0))
                         FreqStartValue = Double.Parse(MeasValue(0), NumberStyles.Float)
                     Case "Center"
-                        MeasValue = Split(XOut(1), ",")
+                        MeasValue = Split(LineFields(1), ",")
                         CenterFreqLabel.Text = MeasValue(0)
                     Case "Stop Freq"
-                        MeasValue = Split(XOut(1), ",")
+                        MeasValue = Split(LineFields(1), ",")
                         StopFreqLabel.Text = MeasValue(0)
                     Case "RBW"
-                        MeasValue = Split(XOut(1), ",")
+                        MeasValue = Split(LineFields(1), ",")
                         RBWLabel.Text = FreqUnitChange(MeasValue(0))
                         RBWValue = Double.Parse(MeasValue(0), NumberStyles.Float)
                     Case "VBW"
-                        MeasValue = Split(XOut(1), ",")
+                        MeasValue = Split(LineFields(1), ",")
                         VBWLabel.Text = MeasValue(0)
                     Case "Span"
-                        MeasValue = Split(XOut(1), ",")
+                        MeasValue = Split(LineFields(1), ",")
                         SpanFreqLabel.Text = FreqUnitChange(MeasValue(0))
                         FreqSpanValue = Double.Parse(MeasValue(0), NumberStyles.Float)
                     Case "Sweep"
-                        MeasValue = Split(XOut(1), ",")
+                        MeasValue = Split(LineFields(1), ",")
                         SweepLabel.Text = MeasValue(0)
                     Case "Unit"
-                        MeasValue = Split(XOut(1), ",")
+                        MeasValue = Split(LineFields(1), ",")
                         UnitString = MeasValue(0)
                     Case "Trace1"
                         ' A blank trace line must be exactly "Blank," with the trailing comma. No
                         ' data line follows it. TraStat 4 makes the drawing loop skip this trace.
-                        If XOut(1) = "Blank," Then
+                        If LineFields(1) = "Blank," Then
                             Tra1StatPictureBox.Image = My.Resources.tr_BLANK
                             Trace1PictureBox.Image = My.Resources.ICONBLANK
                             TraStat(0, 0) = BLANK
                         Else
-                            MeasValue = Split(XOut(1), ",")
+                            MeasValue = Split(LineFields(1), ",")
                             ' MeasValue(0) selects the trace mode image (0-3) and MeasValue(1) the
                             ' detector icon (0-6). A value outside these ranges leaves the
                             ' previous image in place.
@@ -151,12 +143,12 @@ Partial Public Class GetTrace
                             Next
                         End If
                     Case "Trace2"
-                        If XOut(1) = "Blank," Then
+                        If LineFields(1) = "Blank," Then
                             Tra2StatPictureBox.Image = My.Resources.tr_BLANK
                             Trace2PictureBox.Image = My.Resources.ICONBLANK
                             TraStat(1, 0) = BLANK
                         Else
-                            MeasValue = Split(XOut(1), ",")
+                            MeasValue = Split(LineFields(1), ",")
                             TraStat(1, 0) = MeasValue(0)
                             Select Case MeasValue(0)
                                 Case 0
@@ -192,12 +184,12 @@ Partial Public Class GetTrace
                             Next
                         End If
                     Case "Trace3"
-                        If XOut(1) = "Blank," Then
+                        If LineFields(1) = "Blank," Then
                             Tra3StatPictureBox.Image = My.Resources.tr_BLANK
                             Trace3PictureBox.Image = My.Resources.ICONBLANK
                             TraStat(2, 0) = BLANK
                         Else
-                            MeasValue = Split(XOut(1), ",")
+                            MeasValue = Split(LineFields(1), ",")
                             TraStat(2, 0) = MeasValue(0)
                             Select Case MeasValue(0)
                                 Case 0
@@ -238,12 +230,12 @@ Partial Public Class GetTrace
                             Next
                         End If
                     Case "Trace4"
-                        If XOut(1) = "Blank," Then
+                        If LineFields(1) = "Blank," Then
                             Tra4StatPictureBox.Image = My.Resources.tr_BLANK
                             Trace4PictureBox.Image = My.Resources.ICONBLANK
                             TraStat(3, 0) = BLANK
                         Else
-                            MeasValue = Split(XOut(1), ",")
+                            MeasValue = Split(LineFields(1), ",")
                             TraStat(3, 0) = MeasValue(0)
                             Select Case MeasValue(0)
                                 Case 0
@@ -282,67 +274,66 @@ Partial Public Class GetTrace
                         End If
                     Case "Mkr1", "Mkr2", "Mkr3", "Mkr4", "Mkr5", "Mkr6"
 
-                        mkrsplt = Split(XOut(0), "Mkr")
+                        mkrsplt = Split(LineFields(0), "Mkr")
                         ' For example, "Mkr3" splits to "3", which gives index 2. Only indexes 0-5
                         ' are reachable here.
                         MkrIndex = CDbl(mkrsplt(1)) - 1
-                        If XOut(1) = "OFF" Then
+                        If LineFields(1) = "OFF" Then
                             ShowMarker(MkrIndex) = False
                         Else
                             ShowMarker(MkrIndex) = True
-                            MeasValue = Split(XOut(1), ",")
+                            MeasValue = Split(LineFields(1), ",")
                             MkrXValue(MkrIndex) = Double.Parse(MeasValue(0), NumberStyles.Float)
                             MkrYValue(MkrIndex) = Double.Parse(MeasValue(1), NumberStyles.Float)
 
                         End If
                     Case "DMkr1", "DMkr2", "DMkr3", "DMkr4", "DMkr5", "DMkr6"
 
-                        mkrsplt = Split(XOut(0), "DMkr")
+                        mkrsplt = Split(LineFields(0), "DMkr")
                         MkrIndex = CDbl(mkrsplt(1)) - 1
 
-                        If XOut(1) = "OFF" Then
+                        If LineFields(1) = "OFF" Then
                             DeltaFlag(MkrIndex) = False
                         Else
                             DeltaFlag(MkrIndex) = True
-                            MeasValue = Split(XOut(1), ",")
+                            MeasValue = Split(LineFields(1), ",")
                             DeltaMkrXValue(MkrIndex) = Double.Parse(MeasValue(0), NumberStyles.Float)
                             DeltaMkrYValue(MkrIndex) = Double.Parse(MeasValue(1), NumberStyles.Float)
                         End If
                         ' The next tick resumes reading at the line after DMkr6.
-                        If XOut(0) = "DMkr6" Then Exit While
+                        If LineFields(0) = "DMkr6" Then Exit While
                 End Select
 
 
             End While
-            TRBitmap = New Bitmap(TracePictureBox.Width, TracePictureBox.Height)
             RePen(0) = New Pen(Color.Yellow, 1)
             RePen(1) = New Pen(Color.Fuchsia, 1)
             RePen(2) = New Pen(Color.Cyan, 1)
             RePen(3) = New Pen(Color.FromArgb(255, 128, 0), 1)
             ' Each tick draws onto the mainpb image, so traces from the previous record are not
             ' carried over.
-            TRBitmap = My.Resources.mainpb
-            GR = Graphics.FromImage(TRBitmap)
-            For Lin = 0 To 3
-                If TraStat(Lin, 0) <> BLANK Then
+            TraceBitmap = My.Resources.mainpb
+            GR = Graphics.FromImage(TraceBitmap)
+            For TraceIndex = 0 To 3
+                If TraStat(TraceIndex, 0) <> BLANK Then
                     For Y = 0 To 600
-                        DRecordValue(Lin, Y) = Double.Parse(SRecordValue(Lin, Y), NumberStyles.Float)
+                        DRecordValue(TraceIndex, Y) = Double.Parse(SRecordValue(TraceIndex, Y), NumberStyles.Float)
                         ' The reference level sits at row 0, and each scale division is 45 pixels.
                         ' For example, with RefLevel 0, a value of -20 and a scale of 10, the row
                         ' is (0 + 20) * 45 / 10 = 90. Rows are clamped to 0-450, which is 10
                         ' divisions.
-                        TraPixelValue(Lin, Y) = Int((RefLevel - DRecordValue(Lin, Y)) * 45 / ScaleValue)
-                        If TraPixelValue(Lin, Y) < 0 Then TraPixelValue(Lin, Y) = 0
-                        If TraPixelValue(Lin, Y) > 450 Then TraPixelValue(Lin, Y) = 450
+                        TraPixelValue(TraceIndex, Y) = Int((RefLevel - DRecordValue(TraceIndex, Y)) * 45 / ScaleValue)
+                        If TraPixelValue(TraceIndex, Y) < 0 Then TraPixelValue(TraceIndex, Y) = 0
+                        If TraPixelValue(TraceIndex, Y) > 450 Then TraPixelValue(TraceIndex, Y) = 450
                         ' Each point is joined to the previous column, so the first column draws
                         ' no segment. MAIN_SHIFT_X and MAIN_SHIFT_Y offset the plot inside the
                         ' image.
                         If Y > 0 Then
-                            GR.DrawLine(RePen(Lin), Y - 1 + MAIN_SHIFT_X, TraPixelValue(Lin, Y - 1) + MAIN_SHIFT_Y, Y + MAIN_SHIFT_X, TraPixelValue(Lin, Y) + MAIN_SHIFT_Y)
+                            GR.DrawLine(RePen(TraceIndex), Y - 1 + MAIN_SHIFT_X, TraPixelValue(TraceIndex, Y - 1) + MAIN_SHIFT_Y, Y + MAIN_SHIFT_X, TraPixelValue(TraceIndex, Y) + MAIN_SHIFT_Y)
                         End If
                         ' TraDataValue keeps the values in level units for the channel power
                         ' calculation. A blank trace keeps whatever values it held before.
-                        TraDataValue(Lin, Y) = DRecordValue(Lin, Y)
+                        TraDataValue(TraceIndex, Y) = DRecordValue(TraceIndex, Y)
                     Next
                 End If
             Next
@@ -356,7 +347,7 @@ Partial Public Class GetTrace
             Array.ForEach(RePen, Sub(UsedPen) UsedPen?.Dispose())
 
 
-            TracePictureBox.Image = TRBitmap
+            TracePictureBox.Image = TraceBitmap
             DateProgressBar.PerformStep()
 
             ChannelPowerCalValue(TraDataValue, UnitString)

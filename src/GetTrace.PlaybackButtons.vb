@@ -13,7 +13,7 @@ Partial Public Class GetTrace
         For MarkerIndex As Integer = 1 To 6
             If mkrflagarr(MarkerIndex - 1) Then
                 Me.Controls.Find("PlayMkr" & MarkerIndex & "FreqLabel", True)(0).Text = FreqUnitChange(MkrXValue(MarkerIndex - 1))
-                Me.Controls.Find("PlayMkr" & MarkerIndex & "AmpLabel", True)(0).Text = AmpUnitChang(MkrYValue(MarkerIndex - 1), UnitComboBox.Text)
+                Me.Controls.Find("PlayMkr" & MarkerIndex & "AmpLabel", True)(0).Text = AmpUnitChange(MkrYValue(MarkerIndex - 1), UnitComboBox.Text)
 
                 MarkerGraphic = Me.Controls.Find("Mkr" & MarkerIndex & "PictureBox", True)(0)
                 ' Rows are 45 pixels per division of ScaleValue below RefLevel; Int truncates
@@ -39,7 +39,7 @@ Partial Public Class GetTrace
         For DeltaMarkerIndex As Integer = 1 To 6
             If dmkrflagarr(DeltaMarkerIndex - 1) Then
                 Me.Controls.Find("PlayDMkr" & DeltaMarkerIndex & "FreqLabel", True)(0).Text = FreqUnitChange(DeltaMkrXValue(DeltaMarkerIndex - 1))
-                Me.Controls.Find("PlayDMkr" & DeltaMarkerIndex & "AmpLabel", True)(0).Text = DeltaAmpUnitChang(DeltaMkrYValue(DeltaMarkerIndex - 1), UnitComboBox.Text)
+                Me.Controls.Find("PlayDMkr" & DeltaMarkerIndex & "AmpLabel", True)(0).Text = DeltaAmpUnitChange(DeltaMkrYValue(DeltaMarkerIndex - 1), UnitComboBox.Text)
 
                 MarkerGraphic = Me.Controls.Find("DMkr" & DeltaMarkerIndex & "PictureBox", True)(0)
                 ' A delta marker sits relative to the marker with the same number, so its position

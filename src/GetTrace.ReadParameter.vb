@@ -24,7 +24,7 @@ Partial Public Class GetTrace
         Dim Imp As String
         Dim bRet As Boolean
 
-        ' The power unit is read first because AmpUnitChang needs it to label the reference level.
+        ' The power unit is read first because AmpUnitChange needs it to label the reference level.
         RefValueUnitString = SendCommand(":UNIT:POWer?", True, bRet)
         Dim SweepTimeString As String = SendCommand(":SWEep:TIME?", True, bRet)
 
@@ -45,7 +45,7 @@ Partial Public Class GetTrace
         Try
             ' NumberStyles.Float accepts exponent replies such as "-1.0E+01".
             RefLevel = Double.Parse(RelValue, System.Globalization.NumberStyles.Float)
-            RefValueLabel.Text = ReadTraceForm.AmpUnitChang(RefLevel, RefValueUnitString.ToString)
+            RefValueLabel.Text = ReadTraceForm.AmpUnitChange(RefLevel, RefValueUnitString.ToString)
             ShowRelBarValue(RefLevel)
             ' Val takes only the leading number and ignores any trailing text. It gives 0 when
             ' there is no number.

@@ -189,7 +189,7 @@ Partial Public Class GetTrace
 
                     ConnectFlag = ConnectFlagBack
                     ' Runs after every completed load, whether or not a connection is active.
-                    ChcekLimitTrace()
+                    CheckLimitTrace()
                     If ConnectFlag = True Then
                         SettingAllParameter()
                     End If

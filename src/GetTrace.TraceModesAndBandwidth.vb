@@ -62,7 +62,7 @@ Partial Public Class GetTrace
         End If
 
         ' This runs for both the unchecked and the checked button, and also when offline.
-        ChcekLimitTrace()
+        CheckLimitTrace()
 
     End Sub
 
@@ -88,7 +88,7 @@ Partial Public Class GetTrace
             End If
         End If
 
-        ChcekLimitTrace()
+        CheckLimitTrace()
 
     End Sub
 
@@ -99,7 +99,7 @@ Partial Public Class GetTrace
         Dim TrcNum As String
         Dim TrcFlag As Boolean
         Dim TraceStatusPictureBox As PictureBox
-        Dim TracePictureBox As PictureBox
+        Dim DetectorPictureBox As PictureBox
         Dim TraceModeMax As RadioButton
         Dim TraceModeMin As RadioButton
         Dim TraceModeWrite As RadioButton
@@ -115,7 +115,7 @@ Partial Public Class GetTrace
             TraceModeMin = Controls.Find("Tra" + TrcNum + "MinRadioButton", True)(0)
             TraceModeView = Controls.Find("Tra" + TrcNum + "ViewRadioButton", True)(0)
             TraceModeBlank = Controls.Find("Tra" + TrcNum + "BlankRadioButton", True)(0)
-            TracePictureBox = Controls.Find("Trace" + TrcNum + "PictureBox", True)(0)
+            DetectorPictureBox = Controls.Find("Trace" + TrcNum + "PictureBox", True)(0)
             TraceStatusPictureBox = Controls.Find("Tra" + TrcNum + "StatPictureBox", True)(0)
             If TraceModeWrite.Checked Then
                 SendCommand(":DISP:TRAC" & TrcNum & ":MODE WRIT", False, TrcFlag)
@@ -153,7 +153,7 @@ Partial Public Class GetTrace
 
             If RecordFlag Then
                 If TraceModeBlank.Checked Then
-                    TracePictureBox.Image = My.Resources.ICONBLANK
+                    DetectorPictureBox.Image = My.Resources.ICONBLANK
                 Else
                     DetStatStr = SendCommand(":DET?", True, TrcFlag)
                     Select Case DetStatStr
@@ -161,85 +161,85 @@ Partial Public Class GetTrace
                         ' leaves both the icon and TraStat unchanged.
                         Case "NORMAL" & Chr(10)
                             If TrcNum = 1 Then
-                                TracePictureBox.Image = My.Resources.ICONA_NML
+                                DetectorPictureBox.Image = My.Resources.ICONA_NML
                             ElseIf TrcNum = 2 Then
-                                TracePictureBox.Image = My.Resources.ICONB_NML
+                                DetectorPictureBox.Image = My.Resources.ICONB_NML
                             ElseIf TrcNum = 3 Then
-                                TracePictureBox.Image = My.Resources.ICONC_NML
+                                DetectorPictureBox.Image = My.Resources.ICONC_NML
                             Else
-                                TracePictureBox.Image = My.Resources.ICOND_NML
+                                DetectorPictureBox.Image = My.Resources.ICOND_NML
                             End If
                             TraStat(TrcNum - 1, 1) = NORMAL
 
                         Case "POSITIVE" & Chr(10)
                             If TrcNum = 1 Then
-                                TracePictureBox.Image = My.Resources.ICONA_PKP
+                                DetectorPictureBox.Image = My.Resources.ICONA_PKP
                             ElseIf TrcNum = 2 Then
-                                TracePictureBox.Image = My.Resources.ICONB_PKP
+                                DetectorPictureBox.Image = My.Resources.ICONB_PKP
                             ElseIf TrcNum = 3 Then
-                                TracePictureBox.Image = My.Resources.ICONC_PKP
+                                DetectorPictureBox.Image = My.Resources.ICONC_PKP
                             Else
-                                TracePictureBox.Image = My.Resources.ICOND_PKP
+                                DetectorPictureBox.Image = My.Resources.ICOND_PKP
                             End If
                             TraStat(TrcNum - 1, 1) = POSITIVE
 
                         Case "NEGATIVE" & Chr(10)
                             If TrcNum = 1 Then
-                                TracePictureBox.Image = My.Resources.ICONA_PKN
+                                DetectorPictureBox.Image = My.Resources.ICONA_PKN
                             ElseIf TrcNum = 2 Then
-                                TracePictureBox.Image = My.Resources.ICONB_PKN
+                                DetectorPictureBox.Image = My.Resources.ICONB_PKN
                             ElseIf TrcNum = 3 Then
-                                TracePictureBox.Image = My.Resources.ICONC_PKN
+                                DetectorPictureBox.Image = My.Resources.ICONC_PKN
                             Else
-                                TracePictureBox.Image = My.Resources.ICOND_PKN
+                                DetectorPictureBox.Image = My.Resources.ICOND_PKN
                             End If
                             TraStat(TrcNum - 1, 1) = NEGATIVE
 
                         Case "SAMPLE" & Chr(10)
                             If TrcNum = 1 Then
-                                TracePictureBox.Image = My.Resources.ICONA_SMP
+                                DetectorPictureBox.Image = My.Resources.ICONA_SMP
                             ElseIf TrcNum = 2 Then
-                                TracePictureBox.Image = My.Resources.ICONB_SMP
+                                DetectorPictureBox.Image = My.Resources.ICONB_SMP
                             ElseIf TrcNum = 3 Then
-                                TracePictureBox.Image = My.Resources.ICONC_SMP
+                                DetectorPictureBox.Image = My.Resources.ICONC_SMP
                             Else
-                                TracePictureBox.Image = My.Resources.ICOND_SMP
+                                DetectorPictureBox.Image = My.Resources.ICOND_SMP
                             End If
                             TraStat(TrcNum - 1, 1) = SAMPLE
 
                         Case "AVERAGE" & Chr(10)
                             If TrcNum = 1 Then
-                                TracePictureBox.Image = My.Resources.ICONA_AVG
+                                DetectorPictureBox.Image = My.Resources.ICONA_AVG
                             ElseIf TrcNum = 2 Then
-                                TracePictureBox.Image = My.Resources.ICONB_AVG
+                                DetectorPictureBox.Image = My.Resources.ICONB_AVG
                             ElseIf TrcNum = 3 Then
-                                TracePictureBox.Image = My.Resources.ICONC_AVG
+                                DetectorPictureBox.Image = My.Resources.ICONC_AVG
                             Else
-                                TracePictureBox.Image = My.Resources.ICOND_AVG
+                                DetectorPictureBox.Image = My.Resources.ICOND_AVG
                             End If
                             TraStat(TrcNum - 1, 1) = AVERAGE
 
                         Case "QUASI" & Chr(10)
                             If TrcNum = 1 Then
-                                TracePictureBox.Image = My.Resources.ICONA_QP
+                                DetectorPictureBox.Image = My.Resources.ICONA_QP
                             ElseIf TrcNum = 2 Then
-                                TracePictureBox.Image = My.Resources.ICONB_QP
+                                DetectorPictureBox.Image = My.Resources.ICONB_QP
                             ElseIf TrcNum = 3 Then
-                                TracePictureBox.Image = My.Resources.ICONC_QP
+                                DetectorPictureBox.Image = My.Resources.ICONC_QP
                             Else
-                                TracePictureBox.Image = My.Resources.ICOND_QP
+                                DetectorPictureBox.Image = My.Resources.ICOND_QP
                             End If
                             TraStat(TrcNum - 1, 1) = QUASI
 
                         Case "EAVERAGE" & Chr(10)
                             If TrcNum = 1 Then
-                                TracePictureBox.Image = My.Resources.ICONA_AVG1
+                                DetectorPictureBox.Image = My.Resources.ICONA_AVG1
                             ElseIf TrcNum = 2 Then
-                                TracePictureBox.Image = My.Resources.ICONB_AVG1
+                                DetectorPictureBox.Image = My.Resources.ICONB_AVG1
                             ElseIf TrcNum = 3 Then
-                                TracePictureBox.Image = My.Resources.ICONC_AVG1
+                                DetectorPictureBox.Image = My.Resources.ICONC_AVG1
                             Else
-                                TracePictureBox.Image = My.Resources.ICOND_AVG1
+                                DetectorPictureBox.Image = My.Resources.ICOND_AVG1
                             End If
                             TraStat(TrcNum - 1, 1) = EAVERAGE
                     End Select
@@ -262,8 +262,8 @@ Partial Public Class GetTrace
 
 
         Dim TrcFlag As Boolean
-        Dim RteRBW As Double
-        Dim RteResult As String
+        Dim RBWReplyValue As Double
+        Dim RBWReply As String
         Dim I As Integer
 
         ' A reply that Double.Parse cannot read ends here with an error box instead of an
@@ -290,22 +290,22 @@ Partial Public Class GetTrace
                 ' The bandwidth commands above are sent even when not connected; only the readback
                 ' check needs a connection.
                 If ConnectFlag Then
-                    RteResult = SendCommand(":BAND?", True, TrcFlag)
-                    RteRBW = Double.Parse(RteResult, Globalization.NumberStyles.Float)
+                    RBWReply = SendCommand(":BAND?", True, TrcFlag)
+                    RBWReplyValue = Double.Parse(RBWReply, Globalization.NumberStyles.Float)
                     ' The reply is in Hz, and FreqUnitChange must yield exactly the list's item
                     ' text, e.g. 120000 becomes "120kHz".
-                    RteResult = FreqUnitChange(RteRBW)
+                    RBWReply = FreqUnitChange(RBWReplyValue)
 
                     ' The starred entries read back without the star (for example "120kHz"), so
                     ' those three pairs count as accepted and no warning is shown.
-                    If RteResult <> sender.text Then
-                        If sender.Text = "120kHz*" AndAlso RteResult = "120kHz" Then Exit Function
-                        If sender.Text = "9kHz*" AndAlso RteResult = "9kHz" Then Exit Function
-                        If sender.Text = "200Hz*" AndAlso RteResult = "200Hz" Then Exit Function
+                    If RBWReply <> sender.text Then
+                        If sender.Text = "120kHz*" AndAlso RBWReply = "120kHz" Then Exit Function
+                        If sender.Text = "9kHz*" AndAlso RBWReply = "9kHz" Then Exit Function
+                        If sender.Text = "200Hz*" AndAlso RBWReply = "200Hz" Then Exit Function
                         ' Items 1 to 57 are compared, so item 0 is never matched. A list shorter
                         ' than 58 items throws, and the error is shown as Error07.
                         For I = 1 To 57
-                            If RteResult = sender.items.item(I) Then
+                            If RBWReply = sender.items.item(I) Then
                                 ' Setting SelectedIndex raises SelectedIndexChanged again, which
                                 ' re-enters RBWChangeSet with the instrument's own value; that
                                 ' readback then matches, so the re-entry stops there.

@@ -43,12 +43,10 @@ Partial Public Class GetTrace
     Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim TempBitmap As New Bitmap(TracePictureBox.Image.Width, TracePictureBox.Image.Height)
         Dim MainPaperGraphics As Graphics
-        Dim TempPixel(4, 600) As Integer
         Dim PenArray(4) As Pen
-        Dim IsConnected As Boolean = False
-        Dim ConnectMOC As Integer
+        Dim SameTraceFound As Boolean = False
+        Dim EarlierTrace As Integer
         Dim SameTraceIndex As Integer
         Dim Flag As Boolean
         Dim IsDrawn(3) As Boolean
@@ -60,12 +58,12 @@ Partial Public Class GetTrace
         ' Upper bounds are inclusive, so each row holds 601 samples, index 0 to 600.
         Dim temp(4, 600) As String
         Dim TempForData(600) As String
-        Dim MarkerTemp As Double
+        Dim RecordInterval As Double
 
         Dim TempForArray(4, 600) As Double
         Dim i, j As Integer
         ' The recording interval in seconds. Example: 2 min 5 s gives 125.
-        MarkerTemp = CType(IntervalMinuteNumericUpDown.Value * 60 + IntervalSecondNumericUpDown.Value, Double)
+        RecordInterval = IntervalMinuteNumericUpDown.Value * 60 + IntervalSecondNumericUpDown.Value
         Try
             For i = 0 To 3
                 For j = 0 To 600
@@ -88,23 +86,23 @@ Partial Public Class GetTrace
                 If TraStat(i, 0) <> BLANK Then
                     If TraStat(i, 0) = 0 Then
                         IsDrawn(i) = True
-                        IsConnected = False
+                        SameTraceFound = False
                         ' Only earlier traces with status 0 are checked. When one has the same
                         ' TraStat(i, 1), its data is copied instead of querying the instrument
                         ' again. If several match, the last one wins.
-                        For ConnectMOC = 0 To i
-                            If ConnectMOC = i Then
+                        For EarlierTrace = 0 To i
+                            If EarlierTrace = i Then
                                 Exit For
                             End If
-                            If IsDrawn(ConnectMOC) = True Then
-                                If TraStat(i, 1) = TraStat(ConnectMOC, 1) Then
-                                    SameTraceIndex = ConnectMOC
-                                    IsConnected = True
+                            If IsDrawn(EarlierTrace) = True Then
+                                If TraStat(i, 1) = TraStat(EarlierTrace, 1) Then
+                                    SameTraceIndex = EarlierTrace
+                                    SameTraceFound = True
                                 End If
                             End If
                         Next
 
-                        If IsConnected = False Then
+                        If SameTraceFound = False Then
                             If IDNSelect = False Then
                                 TempForData = Split(SendCommand(":trac? trac" & i + 1, True, Flag), ",")
                             Else
@@ -130,14 +128,13 @@ Partial Public Class GetTrace
                 End If
             Next i
 
-            Dim Temp2Bitmap As New Bitmap(TracePictureBox.Width, TracePictureBox.Height)
             PenArray(0) = New Pen(Color.Yellow, 1.0F)
             PenArray(1) = New Pen(Color.Fuchsia, 1.0F)
             PenArray(2) = New Pen(Color.Cyan, 1.0F)
 
             PenArray(3) = New Pen(Color.FromArgb(255, 128, 0), 1.0F)
 
-            Temp2Bitmap = My.Resources.MainPB
+            Dim Temp2Bitmap As Bitmap = My.Resources.MainPB
 
             MainPaperGraphics = Graphics.FromImage(Temp2Bitmap)
 
@@ -203,22 +200,22 @@ Partial Public Class GetTrace
                 ' False after that call, the sweep time sets the interval.
                 If RecordFlag = True Then
 
-                    ' MarkerTemp is in seconds, so 1 min 30 s gives 90000 ms. A zero interval
+                    ' RecordInterval is in seconds, so 1 min 30 s gives 90000 ms. A zero interval
                     ' makes the Timer throw, which lands in the Catch.
-                    Timer1.Interval = CType((MarkerTemp) * 1000, Integer)
+                    Timer1.Interval = RecordInterval * 1000
                 Else
-                    Timer1.Interval = CType(SweepTimeValue, Integer)
+                    Timer1.Interval = SweepTimeValue
                 End If
 
                 If RecordFlag = True Then
-                    SweepProgressBar.Maximum = CType(Int(MarkerTemp * 1000) / 100, Integer)
+                    SweepProgressBar.Maximum = Int(RecordInterval * 1000) / 100
                 Else
                     ' Keeps the progress bar maximum at least 1 when the sweep time is shorter
                     ' than 100 ms.
                     If Int(SweepTimeValue) / 100 < 1 Then
                         SweepProgressBar.Maximum = 1
                     Else
-                        SweepProgressBar.Maximum = CType(Int(SweepTimeValue) / 100, Integer)
+                        SweepProgressBar.Maximum = Int(SweepTimeValue) / 100
                     End If
 
                 End If

@@ -62,7 +62,6 @@ Public Class ImageRead930Class
                     Try 'TCP数据读取开始
                         Dim ns As NetworkStream
                         Dim currentByteCount As UInt32 = 0 'Image.byteCount
-                        Dim readByte As UInt32 'Image.oneByte
                         Dim expectedBytes As UInt32 'Image.everyTime
                         Dim oneByteCount As UInt32 = 0
                         expectedBytes = 512

@@ -71,7 +71,7 @@ Partial Public Class ReadTraceForm
 #End Region
 
     '-----------------------------------------------------------------------------
-    Public Function AmpUnitChang(ByVal AmpValue As Double, ByVal Paramstring As String) As String
+    Public Function AmpUnitChange(ByVal AmpValue As Double, ByVal Paramstring As String) As String
         ' change amp value to EX: dBm,dBmV,dBuV/m,uw,mw
         Select Case Paramstring
             ' The unit string must match exactly, in upper case with a trailing line feed. Any
@@ -185,7 +185,7 @@ Partial Public Class ReadTraceForm
 
 #Region "Full Search Device"
     '------------------------------------------------------------
-    Public Function SeachDevice()
+    Public Function SearchDevice()
         'search any com port ,GPIB port and USB,also TCPIP
         COMComboBox.Items.Clear()
         COMComboBox.Text = ""

@@ -18,7 +18,7 @@ Partial Public Class ReadTraceForm
         End If
         ModeNameLabel.Text = ModeNameComboBox.Text
         ThresholdNumericUpDown.Enabled = ThresholdCheckBox.Checked
-        SeachDevice()
+        SearchDevice()
         StartToolStripButton.Enabled = True
         PictureToolStripButton.Enabled = True
         MainForm.ReShowList()
@@ -28,7 +28,7 @@ Partial Public Class ReadTraceForm
     End Sub
 
     Private Sub RefreshToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshToolStripButton.Click
-        SeachDevice()
+        SearchDevice()
         StartToolStripButton.Enabled = True
         PictureToolStripButton.Enabled = True
     End Sub
@@ -103,7 +103,7 @@ Partial Public Class ReadTraceForm
                 TraMaxDataValue(index, index2) = -999
             Next
         Next
-        flag_tra = 0
+        SweepBandIndex = 0
         Timer1.Enabled = True
         Timer4.Enabled = True
         Return Nothing
@@ -128,16 +128,16 @@ Partial Public Class ReadTraceForm
 #Region "Sweep"
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         'one band a tick: set it, read its 601 points and place them on the log axis
-        Dim BandComboBox As ComboBox = Controls.Find("Band" & Chr(Asc("A") + flag_tra) & "ComboBox", True)(0)
+        Dim BandComboBox As ComboBox = Controls.Find("Band" & Chr(Asc("A") + SweepBandIndex) & "ComboBox", True)(0)
         Dim TraceString() As String
         Dim ProbeFactorTable As SortedList(Of Double, Double) = FactorTable(ProbeFactorDataGridView)
         Dim CableLossTable As SortedList(Of Double, Double) = FactorTable(CableLossDataGridView)
         Dim PreampFactorTable As SortedList(Of Double, Double) = FactorTable(PreampFactorDataGridView)
-        Dim BandSpan As Double = Band_Range(flag_tra + 1) - Band_Range(flag_tra)
+        Dim BandSpan As Double = Band_Range(SweepBandIndex + 1) - Band_Range(SweepBandIndex)
         Timer1.Enabled = False
         Try
-            SendCommand(":FREQ:STAR " & Band_Range(flag_tra) * 10 ^ 6, False)
-            SendCommand(":FREQ:STOP " & Band_Range(flag_tra + 1) * 10 ^ 6, False)
+            SendCommand(":FREQ:STAR " & Band_Range(SweepBandIndex) * 10 ^ 6, False)
+            SendCommand(":FREQ:STOP " & Band_Range(SweepBandIndex + 1) * 10 ^ 6, False)
             SendCommand(":BAND " & BandComboBox.Text, False)
             If VBWComboBox.Text = "Auto" Then
                 SendCommand(":BAND:VID:AUTO ON", False)
@@ -164,15 +164,15 @@ Partial Public Class ReadTraceForm
             End Select
             TraceString = Split(SendCommand(":TRAC? TRACE1", True), ",")
             For index = 0 To 600
-                TraDataValue(flag_tra, index) = Val(TraceString(index))
-                If MaxHoldRadioButton.Checked And TraMaxDataValue(flag_tra, index) > TraDataValue(flag_tra, index) Then
-                    TraDataValue(flag_tra, index) = TraMaxDataValue(flag_tra, index)
+                TraDataValue(SweepBandIndex, index) = Val(TraceString(index))
+                If MaxHoldRadioButton.Checked And TraMaxDataValue(SweepBandIndex, index) > TraDataValue(SweepBandIndex, index) Then
+                    TraDataValue(SweepBandIndex, index) = TraMaxDataValue(SweepBandIndex, index)
                 End If
-                TraMaxDataValue(flag_tra, index) = TraDataValue(flag_tra, index)
-                Dim PointFreq As Double = Band_Range(flag_tra) + BandSpan * index / 600
-                ProbeFactorTraValue(flag_tra, index) = FactorValue(ProbeFactorTable, PointFreq)
-                CableLossTraValue(flag_tra, index) = FactorValue(CableLossTable, PointFreq)
-                PreampFactorTraValue(flag_tra, index) = FactorValue(PreampFactorTable, PointFreq)
+                TraMaxDataValue(SweepBandIndex, index) = TraDataValue(SweepBandIndex, index)
+                Dim PointFreq As Double = Band_Range(SweepBandIndex) + BandSpan * index / 600
+                ProbeFactorTraValue(SweepBandIndex, index) = FactorValue(ProbeFactorTable, PointFreq)
+                CableLossTraValue(SweepBandIndex, index) = FactorValue(CableLossTable, PointFreq)
+                PreampFactorTraValue(SweepBandIndex, index) = FactorValue(PreampFactorTable, PointFreq)
             Next
             RBWLabel.Text = FreqUnitChange(Val(SendCommand(":BAND?", True)))
             VBWLabel.Text = FreqUnitChange(Val(SendCommand(":BAND:VID?", True)))
@@ -187,15 +187,15 @@ Partial Public Class ReadTraceForm
         CenterFreqLabel.Text = FreqUnitChange(Math.Round(Math.Sqrt(FreqStartValue * (FreqStartValue + FreqSpanValue))))
         StopFreqLabel.Text = FreqUnitChange(FreqStartValue + FreqSpanValue)
         SpanFreqLabel.Text = FreqUnitChange(FreqSpanValue)
-        PlaceBand(flag_tra)
+        PlaceBand(SweepBandIndex)
         DrawTraceImage()
-        flag_tra = flag_tra + 1
-        If flag_tra < Band_Range.Length - 1 Then
+        SweepBandIndex = SweepBandIndex + 1
+        If SweepBandIndex < Band_Range.Length - 1 Then
             Timer1.Enabled = True
             Exit Sub
         End If
         'the whole range is read
-        flag_tra = 0
+        SweepBandIndex = 0
         PeakTableShow()
         If SingleSweep Then
             StopSweep()
@@ -314,7 +314,7 @@ Partial Public Class ReadTraceForm
         For index = 1 To 11
             Controls.Find("Rel" & index & "Label", True)(0).Text = Val(ReflevelTextBox.Text) - (index - 1) * Val(ScaleComboBox.Text)
         Next
-        RefValueLabel.Text = AmpUnitChang(Val(ReflevelTextBox.Text), "DBUV" & Chr(10))
+        RefValueLabel.Text = AmpUnitChange(Val(ReflevelTextBox.Text), "DBUV" & Chr(10))
         ScaleLabel.Text = ScaleComboBox.Text
         DrawTraceImage()
         ReDrawMarker()

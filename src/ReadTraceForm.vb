@@ -8,8 +8,7 @@ Partial Public Class ReadTraceForm
 
     ' #Region "變數宣告"
     Const MAIN_SHIFT_X As Integer = 10
-    Private flag_tra As Integer = 0
-    Private VIEW_CONT_TEMP As Integer = 0
+    Private SweepBandIndex As Integer = 0
     Const FREQ_MAXVALUE As Double = 3000
     Const FREQ_MINVALUE As Double = 0.009
     ''' <summary>
